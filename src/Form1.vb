@@ -48,6 +48,15 @@ Partial Public Class Form1
     Public second2(0 To 80) As Integer
     Public alert(0 To 40) As String
     Private kolsabad As Integer = 0
+    Public setting1, setting2, setting3, setting4, setting5, setting6, setting7, setting8 As String
+    Public prisetting(), mailset(), shconsoles() As String
+    Public cnames(0 To 36) As String
+    Public dc, dr As Integer
+    Public dcstate, rondset, debp As String
+    Private bedehkar3, codm, onetimeemail As Integer
+    Private kvd As Double
+    Private emrooz2, kolebedehkaran2, kolemoaref, newuser As String
+    Private lmoaref(), lun(), luser(), tedadbedehkaran(), un2(), unumber(), usl(), usvl() As String
     Private tedad As Integer = 0
     Public note(0 To 36) As String
     Private baghi As String = "***"

@@ -2,6 +2,11 @@ Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
     Private medit As Integer
+    Public vijeh() As String
+    Private bedehi(), consoles(), sett() As String
+    Private bedehkar As Integer
+    Private mablagh, hdas As Double
+    Private code, daste, emrooz, info, khadamat, kolebedehkaran, times As String
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -19,6 +19,7 @@ Partial Public Class Form4
     Private setting7 As String()
     Private setting8 As String()
     Private backupsett As String()
+    Private setting9, setting10, setting11, setting12 As String()
 
     ''' <summary>
     ''' TextBox51 to TextBox74 each have a guard handler below that resets non-numeric text to "0";
