@@ -92,6 +92,108 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Reads the Game Club folder into the fields the stations and the other forms use, as Form4
+    ''' reloads them after a save. On a first start, each missing file is written with the default
+    ''' that Form4's reset or its settings page gives. Then the licence: license.cb is compared with
+    ''' the codes Form6 accepts for this machine's system code; without a valid one the window stays
+    ''' hidden behind the activation form.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim gc As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\"
+        Dim defaults() As String = {"setting.cb", "setting2.cb", "setting3.cb", "setting4.cb", "setting5.cb", "setting6.cb", "setting7.cb", "setting8.cb"}
+        My.Computer.FileSystem.CreateDirectory(gc & "temp")
+        My.Computer.FileSystem.CreateDirectory(gc & "photos")
+        For Each f In defaults
+            If Not My.Computer.FileSystem.FileExists(gc & f) Then My.Computer.FileSystem.WriteAllText(gc & f, "1000~500~800~123~123~1~1~1000~2000~3000~4000", False)
+        Next
+        defaults = {"bedehkar.cb", "0`0", "khadamatvijeh.cb", "0", "moaref.cb", "0`0", "pardakht.cb", "", "times.cb", "a-100-1~", "users.cb", "a-100-1~", "vijeh.cb", "", _
+            "kala.cb", "لواشک        -        500~ساندویچ       -       8200~اسنک گوشت      -      1000~", "temp\index.txt", "", "photos\index.txt", "", _
+            "customs.cb", "1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 1`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 2`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 3`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 4", _
+            "print.cb", "مرکز بازی های رایانه ای~0", "mailset.cb", "~~~10~0~0~False", "pw2.cb", "123", "dc.cb", "0", "dr.cb", "0", "dcstate.cb", "0", "rondset.cb", "0", "debp.cb", "0", _
+            "shconsoles.cb", "1,True,True,True,True,True,True,True,True,True,True,True,True", "mailcounter.cb", "0", "em.cb", "", "consoles.cb", "0~0~0~0~0~0~0~0~0~0~0~0~" & My.Computer.Clock.LocalTime.ToString}
+        For i = 0 To defaults.Length - 1 Step 2
+            If Not My.Computer.FileSystem.FileExists(gc & defaults(i)) Then My.Computer.FileSystem.WriteAllText(gc & defaults(i), defaults(i + 1), False)
+        Next
+
+        setting = My.Computer.FileSystem.ReadAllText(gc & "setting.cb").Split("~")
+        setting1 = My.Computer.FileSystem.ReadAllText(gc & "setting.cb")
+        setting2 = My.Computer.FileSystem.ReadAllText(gc & "setting2.cb")
+        setting3 = My.Computer.FileSystem.ReadAllText(gc & "setting3.cb")
+        setting4 = My.Computer.FileSystem.ReadAllText(gc & "setting4.cb")
+        setting5 = My.Computer.FileSystem.ReadAllText(gc & "setting5.cb")
+        setting6 = My.Computer.FileSystem.ReadAllText(gc & "setting6.cb")
+        setting7 = My.Computer.FileSystem.ReadAllText(gc & "setting7.cb")
+        setting8 = My.Computer.FileSystem.ReadAllText(gc & "setting8.cb")
+        customs = My.Computer.FileSystem.ReadAllText(gc & "customs.cb").Split("`")
+        prisetting = My.Computer.FileSystem.ReadAllText(gc & "print.cb").Split("~")
+        mailset = My.Computer.FileSystem.ReadAllText(gc & "mailset.cb").Split("~")
+        pw2 = My.Computer.FileSystem.ReadAllText(gc & "pw2.cb")
+        dc = Val(My.Computer.FileSystem.ReadAllText(gc & "dc.cb"))
+        dr = Val(My.Computer.FileSystem.ReadAllText(gc & "dr.cb"))
+        dcstate = My.Computer.FileSystem.ReadAllText(gc & "dcstate.cb")
+        rondset = My.Computer.FileSystem.ReadAllText(gc & "rondset.cb")
+        debp = My.Computer.FileSystem.ReadAllText(gc & "debp.cb")
+        shconsoles = My.Computer.FileSystem.ReadAllText(gc & "shconsoles.cb").Split(",")
+        ' Timer5 mails the report every ComboBox4 index + 1 hours, as Form4 sets it after a save;
+        ' index 10 is the once-a-day report that Timer1 sends.
+        If mailset(6) = "True" And Val(mailset(3)) < 10 Then
+            Timer5.Interval = 3600000 * (Val(mailset(3)) + 1)
+        Else
+            Timer5.Stop()
+        End If
+
+        scode1 = SystemSerialNumber()
+        scode2 = CpuId()
+        For i = 0 To scode1.Length - 1
+            scodenew1 = scodenew1 + Asc(scode1(i))
+        Next
+        For i = 0 To scode2.Length - 1
+            scodenew2 = scodenew2 + Asc(scode2(i))
+        Next
+        Dim ac1 As String = scode1.Length.ToString & scodenew1.ToString
+        Dim ac2 As String = scode2.Length.ToString & (Val(scodenew2) + Val(scodenew1)).ToString
+        Dim lc() As String = {""}
+        If My.Computer.FileSystem.FileExists(gc & "license.cb") Then lc = My.Computer.FileSystem.ReadAllText(gc & "license.cb").Split("-")
+        Dim days As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MicrosoftM", Nothing)
+        If lc.Length = 2 AndAlso lc(0) = ac1.Length.ToString & (Val(ac1) \ 2 + 35).ToString & ac1.Length.ToString AndAlso lc(1) = ac2.Length.ToString & (Val(ac2) \ 2 + 46).ToString & ac2.Length.ToString Then
+            lice = "basic"
+            GroupBox56.Visible = True
+            GroupBox57.Visible = True
+            GroupBox58.Visible = True
+            GroupBox59.Visible = True
+            GroupBox63.Visible = True
+            GroupBox64.Visible = True
+            Form13.GroupBox56.Visible = True
+            Form4.GroupBox4.Visible = True
+            Form4.GroupBox5.Visible = True
+            Form4.GroupBox6.Visible = True
+            Form4.GroupBox7.Visible = True
+            Form4.ComboBox3.Enabled = False
+            PictureBox148.Image = My.Resources.gamecllub_pw_basic
+            ToolStripMenuItem12.Text = "ارتقا به نسخه پیشرفته یا حرفه ای"
+        ElseIf lc.Length = 2 AndAlso lc(0) = ac1.Length.ToString & ((Val(ac1) \ 2 + 46) * 3).ToString & ac1.Length.ToString AndAlso lc(1) = ac2.Length.ToString & ((Val(ac2) \ 3 + 35) * 2).ToString & ac2.Length.ToString Then
+            lice = "pro"
+            GroupBox63.Visible = True
+            GroupBox64.Visible = True
+            PictureBox148.Image = My.Resources.gamecllub_pw_pro
+            ToolStripMenuItem12.Text = "ارتقا به نسخه حرفه ای"
+        ElseIf lc.Length = 5 AndAlso days IsNot Nothing AndAlso lc(1) = (ac1.Length + 5).ToString & ((Val(ac1) \ 2 + 59) * 2).ToString & (ac1.Length + 6).ToString AndAlso lc(3) = (ac2.Length + 7).ToString & ((Val(ac2) \ 3 + 23) * 3).ToString & (ac2.Length + 8).ToString _
+            AndAlso Val(days.ToString.Split("'")(1).Replace("%", "").Replace("$", "").Replace("&", "")) <= Val(days.ToString.Split("'")(0).Replace("%", "").Replace("$", "").Replace("&", "")) Then
+            lice = "ultim"
+            PictureBox148.Image = My.Resources.gamecllub_pw_ult
+            ToolStripMenuItem12.Visible = False
+        Else
+            Timer1.Stop()
+            Me.Opacity = 0
+            NotifyIcon1.Visible = False
+            Form6.Show()
+            Exit Sub
+        End If
+        وضعیتفعالسازیبرنامهToolStripMenuItem.Enabled = False
+        NotifyIcon1.Visible = True
+    End Sub
+
+    ''' <summary>
     ''' Handler for station 1; all 24 handlers share this shape and differ only in the button whose
     ''' caption they check and the station number they store.
     ''' </summary>

@@ -1,0 +1,26 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm (PowerPacks are not to be had
+' here), with only the members Form15 calls. It prints the form's image through
+' System.Drawing.Printing; when the setting CLUB6_PRINTFILE (an environment variable) names a file,
+' the page's image is saved there as PNG instead, for a machine with no printer.
+Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
+    Public Class PrintForm
+        Public Form As System.Windows.Forms.Form
+        Public PrinterSettings As New System.Drawing.Printing.PrinterSettings
+        Public PrintAction As System.Drawing.Printing.PrintAction
+
+        Public Sub Print()
+            Dim image As New System.Drawing.Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
+            Form.DrawToBitmap(image, New System.Drawing.Rectangle(0, 0, image.Width, image.Height))
+            Dim file As String = Environment.GetEnvironmentVariable("CLUB6_PRINTFILE")
+            If file <> "" Then
+                image.Save(file, System.Drawing.Imaging.ImageFormat.Png)
+                Return
+            End If
+            Dim document As New System.Drawing.Printing.PrintDocument
+            document.PrinterSettings = PrinterSettings
+            document.DefaultPageSettings = PrinterSettings.DefaultPageSettings
+            AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, 0, 0)
+            document.Print()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,66 @@
+''' <summary>
+''' Drives the program's forms from a test. Mono keeps one message queue per thread, so every
+''' test body runs on one thread that owns the forms. Mono shows MsgBox as a MessageBoxForm and
+''' InputBox as a plain Form with one TextBox: each message text is kept in Messages, queued
+''' answers are used in order, then OK (and an empty text for an InputBox).
+''' </summary>
+Friend Module Dialogs
+    Friend ReadOnly Messages As New List(Of String)
+    Friend ReadOnly Answers As New Queue(Of DialogResult)
+    Friend ReadOnly Inputs As New Queue(Of String)
+    Private WithEvents Clock As Timer
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Threading.Thread
+
+    ''' <summary>Runs a test's body on the forms' thread with fresh answers; throws what it threw.</summary>
+    Friend Sub Run(ByVal body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Threading.Thread(Sub()
+                                                For Each a In Work.GetConsumingEnumerable()
+                                                    a()
+                                                Next
+                                            End Sub) With {.IsBackground = True}
+            UiThread.SetApartmentState(Threading.ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New Threading.ManualResetEvent(False)
+        Work.Add(Sub()
+                     Try
+                         If Clock Is Nothing Then Clock = New Timer With {.Interval = 50}
+                         Messages.Clear()
+                         Answers.Clear()
+                         Inputs.Clear()
+                         Clock.Start()
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.WaitOne()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Or Not f.Modal Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            ElseIf f.GetType() Is GetType(Form) Then
+                f.Controls.OfType(Of TextBox)().First().Text = If(Inputs.Count > 0, Inputs.Dequeue(), "")
+                f.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the program's timers and queued events run for the given time.</summary>
+    Friend Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
