@@ -4,7 +4,7 @@ Partial Public Class Form3
     Private medit As Integer
     Public vijeh() As String
     Private bedehi(), consoles(), sett() As String
-    Private bedehkar As Integer
+    Friend bedehkar As Integer
     Private mablagh, hdas As Double
     Private code, daste, emrooz, info, khadamat, kolebedehkaran, times As String
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
