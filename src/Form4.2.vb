@@ -48,6 +48,142 @@ Partial Public Class Form4
     Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
     Friend WithEvents TextBox84 As System.Windows.Forms.TextBox
 
+    ''' <summary>
+    ''' Fills the page from the Game Club files that Button1 writes and Form1's Load reads, so that a
+    ''' save keeps the fields the page does not show (setting(1), fields 1 and 3 to 6 of the rates).
+    ''' backupsett.cb, which nothing else writes, starts as "False~" (no automatic backup, no folder).
+    ''' </summary>
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim gc As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\"
+        setting = My.Computer.FileSystem.ReadAllText(gc & "setting.cb").Split("~")
+        setting2 = My.Computer.FileSystem.ReadAllText(gc & "setting2.cb").Split("~")
+        setting3 = My.Computer.FileSystem.ReadAllText(gc & "setting3.cb").Split("~")
+        setting4 = My.Computer.FileSystem.ReadAllText(gc & "setting4.cb").Split("~")
+        setting5 = My.Computer.FileSystem.ReadAllText(gc & "setting5.cb").Split("~")
+        setting6 = My.Computer.FileSystem.ReadAllText(gc & "setting6.cb").Split("~")
+        setting7 = My.Computer.FileSystem.ReadAllText(gc & "setting7.cb").Split("~")
+        setting8 = My.Computer.FileSystem.ReadAllText(gc & "setting8.cb").Split("~")
+        Dim customs() As String = My.Computer.FileSystem.ReadAllText(gc & "customs.cb").Split("`")
+        setting9 = customs(0).Split("~")
+        setting10 = customs(1).Split("~")
+        setting11 = customs(2).Split("~")
+        setting12 = customs(3).Split("~")
+        If Not My.Computer.FileSystem.FileExists(gc & "backupsett.cb") Then My.Computer.FileSystem.WriteAllText(gc & "backupsett.cb", "False~", False)
+        backupsett = My.Computer.FileSystem.ReadAllText(gc & "backupsett.cb").Split("~")
+
+        TextBox1.Text = setting3(0)
+        TextBox8.Text = setting3(7)
+        TextBox9.Text = setting3(8)
+        TextBox10.Text = setting3(9)
+        TextBox11.Text = setting3(10)
+        TextBox3.Text = setting3(2)
+        TextBox16.Text = setting2(0)
+        TextBox15.Text = setting2(7)
+        TextBox14.Text = setting2(8)
+        TextBox13.Text = setting2(9)
+        TextBox12.Text = setting2(10)
+        TextBox17.Text = setting2(2)
+        TextBox22.Text = setting(0)
+        TextBox21.Text = setting(7)
+        TextBox20.Text = setting(8)
+        TextBox19.Text = setting(9)
+        TextBox18.Text = setting(10)
+        TextBox23.Text = setting(2)
+        TextBox4.Text = setting(3)
+        TextBox5.Text = setting(4)
+        TextBox7.Text = setting(5)
+        TextBox6.Text = setting(6)
+        TextBox27.Text = setting4(0)
+        TextBox29.Text = setting4(7)
+        TextBox28.Text = setting4(8)
+        TextBox26.Text = setting4(9)
+        TextBox24.Text = setting4(10)
+        TextBox25.Text = setting4(2)
+        TextBox48.Text = setting5(9)
+        TextBox49.Text = setting5(10)
+        TextBox50.Text = setting5(2)
+        TextBox33.Text = setting6(0)
+        TextBox34.Text = setting6(7)
+        TextBox35.Text = setting6(8)
+        TextBox30.Text = setting6(9)
+        TextBox32.Text = setting6(10)
+        TextBox31.Text = setting6(2)
+        TextBox39.Text = setting7(0)
+        TextBox40.Text = setting7(7)
+        TextBox41.Text = setting7(8)
+        TextBox36.Text = setting7(9)
+        TextBox38.Text = setting7(10)
+        TextBox37.Text = setting7(2)
+        TextBox45.Text = setting8(0)
+        TextBox46.Text = setting8(7)
+        TextBox47.Text = setting8(8)
+        TextBox42.Text = setting8(9)
+        TextBox44.Text = setting8(10)
+        TextBox43.Text = setting8(2)
+        TextBox54.Text = setting9(0)
+        TextBox56.Text = setting9(7)
+        TextBox55.Text = setting9(8)
+        TextBox53.Text = setting9(9)
+        TextBox51.Text = setting9(10)
+        TextBox52.Text = setting9(2)
+        TextBox75.Text = setting9(11)
+        TextBox60.Text = setting10(0)
+        TextBox62.Text = setting10(7)
+        TextBox61.Text = setting10(8)
+        TextBox59.Text = setting10(9)
+        TextBox57.Text = setting10(10)
+        TextBox58.Text = setting10(2)
+        TextBox76.Text = setting10(11)
+        TextBox66.Text = setting11(0)
+        TextBox68.Text = setting11(7)
+        TextBox67.Text = setting11(8)
+        TextBox65.Text = setting11(9)
+        TextBox63.Text = setting11(10)
+        TextBox64.Text = setting11(2)
+        TextBox77.Text = setting11(11)
+        TextBox72.Text = setting12(0)
+        TextBox74.Text = setting12(7)
+        TextBox73.Text = setting12(8)
+        TextBox71.Text = setting12(9)
+        TextBox69.Text = setting12(10)
+        TextBox70.Text = setting12(2)
+        TextBox78.Text = setting12(11)
+
+        ComboBox1.SelectedIndex = Val(My.Computer.FileSystem.ReadAllText(gc & "dc.cb"))
+        ComboBox2.SelectedIndex = Val(My.Computer.FileSystem.ReadAllText(gc & "dr.cb"))
+        TextBox83.Text = My.Computer.FileSystem.ReadAllText(gc & "pw2.cb")
+        Dim prisetting() As String = My.Computer.FileSystem.ReadAllText(gc & "print.cb").Split("~")
+        TextBox79.Text = prisetting(0)
+        ComboBox3.SelectedIndex = Val(prisetting(1))
+        ' The numbers go first: changing either one selects ComboBox4's last item.
+        Dim mailset() As String = My.Computer.FileSystem.ReadAllText(gc & "mailset.cb").Split("~")
+        TextBox80.Text = mailset(0)
+        TextBox81.Text = mailset(1)
+        TextBox82.Text = mailset(2)
+        NumericUpDown1.Value = Val(mailset(4))
+        NumericUpDown2.Value = Val(mailset(5))
+        ComboBox4.SelectedIndex = Val(mailset(3))
+        CheckBox1.Checked = (Trim(mailset(6)) = "True")
+        ComboBox5.SelectedIndex = Val(My.Computer.FileSystem.ReadAllText(gc & "dcstate.cb"))
+        Dim shconsoles() As String = My.Computer.FileSystem.ReadAllText(gc & "shconsoles.cb").Split(",")
+        CheckBox2.Checked = shconsoles(1)
+        CheckBox3.Checked = shconsoles(2)
+        CheckBox4.Checked = shconsoles(3)
+        CheckBox5.Checked = shconsoles(4)
+        CheckBox6.Checked = shconsoles(5)
+        CheckBox7.Checked = shconsoles(6)
+        CheckBox8.Checked = shconsoles(7)
+        CheckBox9.Checked = shconsoles(8)
+        CheckBox10.Checked = shconsoles(9)
+        CheckBox11.Checked = shconsoles(10)
+        CheckBox12.Checked = shconsoles(11)
+        CheckBox13.Checked = shconsoles(12)
+        ComboBox6.SelectedIndex = Val(My.Computer.FileSystem.ReadAllText(gc & "rondset.cb"))
+        ComboBox7.SelectedIndex = Val(My.Computer.FileSystem.ReadAllText(gc & "debp.cb"))
+        CheckBox14.Checked = backupsett(0)
+        TextBox84.Text = backupsett(1)
+    End Sub
+
     '모든 데이타 삭제
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The license text is read before anything is asked or deleted, because the folder wipe
@@ -240,7 +376,7 @@ Partial Public Class Form4
     End Sub
 
 
-    Private Sub Form4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape closes the window; every other key is ignored.
         If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
@@ -300,7 +436,7 @@ Partial Public Class Form4
         Me.TextBox83.PasswordChar = ""
     End Sub
 
-    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         ' backupsett.cb is rewritten as the checkbox state ("True" or "False"), then "~", then the
         ' folder already stored as the file's second field. The file must exist and hold at least
         ' one "~", or ReadAllText or the (1) index throws. The old text is fully read before the
@@ -309,7 +445,7 @@ Partial Public Class Form4
         My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\backupsett.cb", CheckBox14.Checked.ToString & "~" & My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\backupsett.cb").Split("~")(1), False)
     End Sub
 
-    Private Sub Label110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label110.Click
         ' ShowDialog's result is not checked. Cancel therefore still copies whatever SelectedPath
         ' holds, the previous choice if there was one, into TextBox84 and the file.
         Form1.FolderBrowserDialog1.ShowDialog()
