@@ -187,10 +187,10 @@ Partial Public Class Form4
     '모든 데이타 삭제
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The license text is read before anything is asked or deleted, because the folder wipe
-        ' below removes license.cb and this string is the only copy written back. If the file is
-        ' missing or unreadable, the exception is raised here, before either prompt, and nothing
-        ' is deleted.
-        Dim license As String = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\license.cb")
+        ' below removes license.cb and this string is the only copy written back. A demo copy has
+        ' no license.cb: then nothing is written back.
+        Dim license As String = Nothing
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\license.cb") Then license = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\license.cb")
         ' Two prompts in a row must both be answered Yes; a No at either one leaves every file
         ' untouched.
         If MessageBox.Show("حذف کلیه داده ها و اطلاعات حساب ها", "آیا اطمینان دارید ؟", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
@@ -209,7 +209,7 @@ Partial Public Class Form4
                 My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club")
                 ' The saved license text goes back first; the False argument means overwrite
                 ' rather than append.
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\license.cb", license, False)
+                If license IsNot Nothing Then My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\license.cb", license, False)
                 ' Each of the eight station setting files gets the same default string of eleven
                 ' "~"-separated values, so after a reset every station starts with identical
                 ' settings. Keeping the stations equal means editing all eight lines together.
