@@ -292,6 +292,406 @@ Partial Class Form1
         Me.PictureBox205.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox205.TabIndex = 2
         Me.PictureBox205.TabStop = False
+        '
+        'TabPage8
+        '
+        Me.TabPage8.BackColor = System.Drawing.Color.DarkGray
+        Me.TabPage8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage8.Controls.Add(Me.GroupBox59)
+        Me.TabPage8.Controls.Add(Me.TabControl2)
+        Me.TabPage8.Location = New System.Drawing.Point(4, 28)
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.Size = New System.Drawing.Size(1142, 508)
+        Me.TabPage8.TabIndex = 7
+        Me.TabPage8.Text = "بوفه و خدمات ویژه"
+        '
+        'GroupBox59
+        '
+        Me.GroupBox59.Controls.Add(Me.Label443)
+        Me.GroupBox59.Controls.Add(Me.Label444)
+        Me.GroupBox59.Controls.Add(Me.PictureBox294)
+        Me.GroupBox59.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.GroupBox59.Location = New System.Drawing.Point(6, 3)
+        Me.GroupBox59.Name = "GroupBox59"
+        Me.GroupBox59.Size = New System.Drawing.Size(1132, 495)
+        Me.GroupBox59.TabIndex = 84
+        Me.GroupBox59.TabStop = False
+        Me.GroupBox59.Visible = False
+        '
+        'Label443
+        '
+        Me.Label443.AutoSize = True
+        Me.Label443.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label443.Location = New System.Drawing.Point(644, 239)
+        Me.Label443.Name = "Label443"
+        Me.Label443.Size = New System.Drawing.Size(128, 25)
+        Me.Label443.TabIndex = 85
+        Me.Label443.Text = "کاربر گرامی :"
+        '
+        'Label444
+        '
+        Me.Label444.AutoSize = True
+        Me.Label444.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label444.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label444.Location = New System.Drawing.Point(311, 282)
+        Me.Label444.Name = "Label444"
+        Me.Label444.Size = New System.Drawing.Size(457, 19)
+        Me.Label444.TabIndex = 0
+        Me.Label444.Text = "امکان استفاده از این قسمت فقط در نسخه (پیشرفته)  موجود است"
+        '
+        'PictureBox294
+        '
+        Me.PictureBox294.Image = My.Resources.Resources._001_50
+        Me.PictureBox294.Location = New System.Drawing.Point(807, 235)
+        Me.PictureBox294.Name = "PictureBox294"
+        Me.PictureBox294.Size = New System.Drawing.Size(57, 60)
+        Me.PictureBox294.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox294.TabIndex = 84
+        Me.PictureBox294.TabStop = False
+        '
+        'TabControl2
+        '
+        Me.TabControl2.Controls.Add(Me.TabPage9)
+        Me.TabControl2.Controls.Add(Me.TabPage10)
+        Me.TabControl2.Controls.Add(Me.TabPage11)
+        Me.TabControl2.Location = New System.Drawing.Point(4, 4)
+        Me.TabControl2.Name = "TabControl2"
+        Me.TabControl2.RightToLeftLayout = True
+        Me.TabControl2.SelectedIndex = 0
+        Me.TabControl2.Size = New System.Drawing.Size(1130, 496)
+        Me.TabControl2.TabIndex = 0
+        '
+        'TabPage9
+        '
+        Me.TabPage9.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage9.Controls.Add(Me.GroupBox50)
+        Me.TabPage9.Controls.Add(Me.PictureBox206)
+        Me.TabPage9.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage9.Name = "TabPage9"
+        Me.TabPage9.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage9.Size = New System.Drawing.Size(1122, 467)
+        Me.TabPage9.TabIndex = 0
+        Me.TabPage9.Text = "فروش بوفه و خدمات ویژه"
+        '
+        'GroupBox50
+        '
+        Me.GroupBox50.Controls.Add(Me.PictureBox207)
+        Me.GroupBox50.Controls.Add(Me.PictureBox153)
+        Me.GroupBox50.Controls.Add(Me.GroupBox54)
+        Me.GroupBox50.Controls.Add(Me.Button46)
+        Me.GroupBox50.Controls.Add(Me.Button45)
+        Me.GroupBox50.Controls.Add(Me.Label427)
+        Me.GroupBox50.Controls.Add(Me.Label426)
+        Me.GroupBox50.Controls.Add(Me.ListBox10)
+        Me.GroupBox50.Controls.Add(Me.ListBox9)
+        Me.GroupBox50.Controls.Add(Me.TextBox11)
+        Me.GroupBox50.Controls.Add(Me.Button44)
+        Me.GroupBox50.Controls.Add(Me.Label416)
+        Me.GroupBox50.Controls.Add(Me.GroupBox51)
+        Me.GroupBox50.Controls.Add(Me.Label414)
+        Me.GroupBox50.Controls.Add(Me.TextBox9)
+        Me.GroupBox50.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.GroupBox50.Location = New System.Drawing.Point(216, 6)
+        Me.GroupBox50.Name = "GroupBox50"
+        Me.GroupBox50.Size = New System.Drawing.Size(900, 453)
+        Me.GroupBox50.TabIndex = 0
+        Me.GroupBox50.TabStop = False
+        Me.GroupBox50.Text = "فروش کالا و خدمات ویژه به مشتری"
+        '
+        'PictureBox207
+        '
+        Me.PictureBox207.Image = My.Resources.Resources.Coffee_icon
+        Me.PictureBox207.Location = New System.Drawing.Point(790, 395)
+        Me.PictureBox207.Name = "PictureBox207"
+        Me.PictureBox207.Size = New System.Drawing.Size(50, 50)
+        Me.PictureBox207.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox207.TabIndex = 14
+        Me.PictureBox207.TabStop = False
+        '
+        'PictureBox153
+        '
+        Me.PictureBox153.Image = My.Resources.Resources.US_dollar
+        Me.PictureBox153.Location = New System.Drawing.Point(845, 395)
+        Me.PictureBox153.Name = "PictureBox153"
+        Me.PictureBox153.Size = New System.Drawing.Size(50, 50)
+        Me.PictureBox153.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox153.TabIndex = 13
+        Me.PictureBox153.TabStop = False
+        '
+        'GroupBox54
+        '
+        Me.GroupBox54.Controls.Add(Me.RadioButton1)
+        Me.GroupBox54.Controls.Add(Me.RadioButton2)
+        Me.GroupBox54.Controls.Add(Me.RadioButton3)
+        Me.GroupBox54.Controls.Add(Me.TextBox10)
+        Me.GroupBox54.Controls.Add(Me.Label415)
+        Me.GroupBox54.Location = New System.Drawing.Point(10, 22)
+        Me.GroupBox54.Name = "GroupBox54"
+        Me.GroupBox54.Size = New System.Drawing.Size(230, 170)
+        Me.GroupBox54.TabIndex = 1
+        Me.GroupBox54.TabStop = False
+        Me.GroupBox54.Text = "نحوه پرداخت"
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Checked = True
+        Me.RadioButton1.ForeColor = System.Drawing.Color.Green
+        Me.RadioButton1.Location = New System.Drawing.Point(120, 28)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(94, 20)
+        Me.RadioButton1.TabIndex = 0
+        Me.RadioButton1.TabStop = True
+        Me.RadioButton1.Text = "پرداخت نقدی"
+        Me.RadioButton1.UseVisualStyleBackColor = True
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.ForeColor = System.Drawing.Color.Red
+        Me.RadioButton2.Location = New System.Drawing.Point(76, 56)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Size = New System.Drawing.Size(138, 20)
+        Me.RadioButton2.TabIndex = 1
+        Me.RadioButton2.Text = "اضافه به حساب مشتری"
+        Me.RadioButton2.UseVisualStyleBackColor = True
+        '
+        'RadioButton3
+        '
+        Me.RadioButton3.AutoSize = True
+        Me.RadioButton3.ForeColor = System.Drawing.Color.Blue
+        Me.RadioButton3.Location = New System.Drawing.Point(62, 84)
+        Me.RadioButton3.Name = "RadioButton3"
+        Me.RadioButton3.Size = New System.Drawing.Size(152, 20)
+        Me.RadioButton3.TabIndex = 2
+        Me.RadioButton3.Text = "بخشی نقدی، باقی حساب"
+        Me.RadioButton3.UseVisualStyleBackColor = True
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox10.ForeColor = System.Drawing.Color.Blue
+        Me.TextBox10.Location = New System.Drawing.Point(10, 125)
+        Me.TextBox10.MaxLength = 7
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox10.Size = New System.Drawing.Size(120, 26)
+        Me.TextBox10.TabIndex = 3
+        Me.TextBox10.Text = "0"
+        '
+        'Label415
+        '
+        Me.Label415.AutoSize = True
+        Me.Label415.Location = New System.Drawing.Point(136, 129)
+        Me.Label415.Name = "Label415"
+        Me.Label415.Size = New System.Drawing.Size(78, 16)
+        Me.Label415.TabIndex = 4
+        Me.Label415.Text = "مبلغ نقدی"
+        '
+        'Button46
+        '
+        Me.Button46.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button46.Image = My.Resources.Resources._Erase
+        Me.Button46.Location = New System.Drawing.Point(501, 300)
+        Me.Button46.Name = "Button46"
+        Me.Button46.Size = New System.Drawing.Size(29, 26)
+        Me.Button46.TabIndex = 6
+        Me.Button46.UseVisualStyleBackColor = True
+        '
+        'Button45
+        '
+        Me.Button45.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button45.ForeColor = System.Drawing.Color.Green
+        Me.Button45.Image = My.Resources.Resources._001_27
+        Me.Button45.Location = New System.Drawing.Point(490, 230)
+        Me.Button45.Name = "Button45"
+        Me.Button45.Size = New System.Drawing.Size(51, 33)
+        Me.Button45.TabIndex = 5
+        Me.Button45.UseVisualStyleBackColor = True
+        '
+        'Label427
+        '
+        Me.Label427.AutoSize = True
+        Me.Label427.ForeColor = System.Drawing.Color.Black
+        Me.Label427.Location = New System.Drawing.Point(700, 170)
+        Me.Label427.Name = "Label427"
+        Me.Label427.Size = New System.Drawing.Size(185, 16)
+        Me.Label427.TabIndex = 15
+        Me.Label427.Text = "خدمات و کالاهای موجود بوفه"
+        '
+        'Label426
+        '
+        Me.Label426.AutoSize = True
+        Me.Label426.ForeColor = System.Drawing.Color.Black
+        Me.Label426.Location = New System.Drawing.Point(405, 170)
+        Me.Label426.Name = "Label426"
+        Me.Label426.Size = New System.Drawing.Size(70, 16)
+        Me.Label426.TabIndex = 16
+        Me.Label426.Text = "سبد  خرید"
+        '
+        'ListBox10
+        '
+        Me.ListBox10.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ListBox10.ForeColor = System.Drawing.Color.Red
+        Me.ListBox10.FormattingEnabled = True
+        Me.ListBox10.ItemHeight = 18
+        Me.ListBox10.Location = New System.Drawing.Point(250, 195)
+        Me.ListBox10.Name = "ListBox10"
+        Me.ListBox10.Size = New System.Drawing.Size(235, 166)
+        Me.ListBox10.TabIndex = 7
+        '
+        'ListBox9
+        '
+        Me.ListBox9.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ListBox9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ListBox9.FormattingEnabled = True
+        Me.ListBox9.ItemHeight = 18
+        Me.ListBox9.Location = New System.Drawing.Point(546, 195)
+        Me.ListBox9.Name = "ListBox9"
+        Me.ListBox9.Size = New System.Drawing.Size(340, 166)
+        Me.ListBox9.TabIndex = 4
+        '
+        'TextBox11
+        '
+        Me.TextBox11.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.TextBox11.Location = New System.Drawing.Point(10, 210)
+        Me.TextBox11.MaxLength = 100
+        Me.TextBox11.Multiline = True
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Size = New System.Drawing.Size(230, 80)
+        Me.TextBox11.TabIndex = 8
+        Me.ToolTip1.SetToolTip(Me.TextBox11, "توضیحات خرید (در گزارش خدمات ویژه ثبت می شود)")
+        '
+        'Button44
+        '
+        Me.Button44.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button44.ForeColor = System.Drawing.Color.Blue
+        Me.Button44.Image = My.Resources.Resources._001_481
+        Me.Button44.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button44.Location = New System.Drawing.Point(10, 390)
+        Me.Button44.Name = "Button44"
+        Me.Button44.Size = New System.Drawing.Size(230, 53)
+        Me.Button44.TabIndex = 11
+        Me.Button44.Text = "ثبت فروش و دریافت مبلغ   "
+        Me.Button44.UseVisualStyleBackColor = True
+        '
+        'Label416
+        '
+        Me.Label416.AutoSize = True
+        Me.Label416.Location = New System.Drawing.Point(250, 407)
+        Me.Label416.Name = "Label416"
+        Me.Label416.Size = New System.Drawing.Size(41, 16)
+        Me.Label416.TabIndex = 12
+        Me.Label416.Text = "تومان"
+        '
+        'GroupBox51
+        '
+        Me.GroupBox51.Controls.Add(Me.PictureBox345)
+        Me.GroupBox51.Controls.Add(Me.PictureBox284)
+        Me.GroupBox51.Controls.Add(Me.Label412)
+        Me.GroupBox51.Controls.Add(Me.Label413)
+        Me.GroupBox51.Controls.Add(Me.ComboBox2)
+        Me.GroupBox51.Controls.Add(Me.TextBox8)
+        Me.GroupBox51.Location = New System.Drawing.Point(546, 22)
+        Me.GroupBox51.Name = "GroupBox51"
+        Me.GroupBox51.Size = New System.Drawing.Size(340, 130)
+        Me.GroupBox51.TabIndex = 0
+        Me.GroupBox51.TabStop = False
+        Me.GroupBox51.Text = "مشتری"
+        '
+        'PictureBox345
+        '
+        Me.PictureBox345.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox345.Image = My.Resources.Resources.search__v2
+        Me.PictureBox345.Location = New System.Drawing.Point(12, 30)
+        Me.PictureBox345.Name = "PictureBox345"
+        Me.PictureBox345.Size = New System.Drawing.Size(26, 26)
+        Me.PictureBox345.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox345.TabIndex = 5
+        Me.PictureBox345.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PictureBox345, "جستجوی مشتری بر اساس نام")
+        '
+        'PictureBox284
+        '
+        Me.PictureBox284.Image = My.Resources.Resources.user
+        Me.PictureBox284.Location = New System.Drawing.Point(12, 66)
+        Me.PictureBox284.Name = "PictureBox284"
+        Me.PictureBox284.Size = New System.Drawing.Size(55, 55)
+        Me.PictureBox284.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox284.TabIndex = 4
+        Me.PictureBox284.TabStop = False
+        '
+        'Label412
+        '
+        Me.Label412.AutoSize = True
+        Me.Label412.Location = New System.Drawing.Point(260, 34)
+        Me.Label412.Name = "Label412"
+        Me.Label412.Size = New System.Drawing.Size(70, 16)
+        Me.Label412.TabIndex = 0
+        Me.Label412.Text = "نام مشتری"
+        '
+        'Label413
+        '
+        Me.Label413.AutoSize = True
+        Me.Label413.Location = New System.Drawing.Point(265, 75)
+        Me.Label413.Name = "Label413"
+        Me.Label413.Size = New System.Drawing.Size(65, 16)
+        Me.Label413.TabIndex = 2
+        Me.Label413.Text = "کد مشتری"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Location = New System.Drawing.Point(44, 30)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(210, 24)
+        Me.ComboBox2.TabIndex = 1
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox8.ForeColor = System.Drawing.Color.Blue
+        Me.TextBox8.Location = New System.Drawing.Point(134, 71)
+        Me.TextBox8.MaxLength = 6
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox8.Size = New System.Drawing.Size(120, 26)
+        Me.TextBox8.TabIndex = 3
+        Me.ToolTip1.SetToolTip(Me.TextBox8, "کد مشتری را وارد کرده و کلید Enter را بزنید")
+        '
+        'Label414
+        '
+        Me.Label414.AutoSize = True
+        Me.Label414.ForeColor = System.Drawing.Color.Black
+        Me.Label414.Location = New System.Drawing.Point(446, 407)
+        Me.Label414.Name = "Label414"
+        Me.Label414.Size = New System.Drawing.Size(57, 16)
+        Me.Label414.TabIndex = 10
+        Me.Label414.Text = "مبلغ کل"
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox9.ForeColor = System.Drawing.Color.Red
+        Me.TextBox9.Location = New System.Drawing.Point(296, 403)
+        Me.TextBox9.MaxLength = 7
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox9.Size = New System.Drawing.Size(144, 26)
+        Me.TextBox9.TabIndex = 9
+        Me.TextBox9.Text = "0"
+        '
+        'PictureBox206
+        '
+        Me.PictureBox206.Image = My.Resources.Resources.food2
+        Me.PictureBox206.Location = New System.Drawing.Point(10, 130)
+        Me.PictureBox206.Name = "PictureBox206"
+        Me.PictureBox206.Size = New System.Drawing.Size(195, 195)
+        Me.PictureBox206.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox206.TabIndex = 1
+        Me.PictureBox206.TabStop = False
 
     End Sub
 End Class
