@@ -692,6 +692,196 @@ Partial Class Form1
         Me.PictureBox206.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox206.TabIndex = 1
         Me.PictureBox206.TabStop = False
+        '
+        'TabPage10
+        '
+        Me.TabPage10.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage10.Controls.Add(Me.GroupBox55)
+        Me.TabPage10.Controls.Add(Me.Label428)
+        Me.TabPage10.Controls.Add(Me.ListBox11)
+        Me.TabPage10.Controls.Add(Me.PictureBox286)
+        Me.TabPage10.Controls.Add(Me.Button48)
+        Me.TabPage10.Controls.Add(Me.Button49)
+        Me.TabPage10.Controls.Add(Me.Button47)
+        Me.TabPage10.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage10.Name = "TabPage10"
+        Me.TabPage10.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage10.Size = New System.Drawing.Size(1122, 467)
+        Me.TabPage10.TabIndex = 1
+        Me.TabPage10.Text = "تعریف کالاهای بوفه"
+        '
+        'GroupBox55
+        '
+        Me.GroupBox55.Controls.Add(Me.Label429)
+        Me.GroupBox55.Controls.Add(Me.Label430)
+        Me.GroupBox55.Controls.Add(Me.TextBox24)
+        Me.GroupBox55.Controls.Add(Me.TextBox25)
+        Me.GroupBox55.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.GroupBox55.Location = New System.Drawing.Point(700, 20)
+        Me.GroupBox55.Name = "GroupBox55"
+        Me.GroupBox55.Size = New System.Drawing.Size(400, 130)
+        Me.GroupBox55.TabIndex = 0
+        Me.GroupBox55.TabStop = False
+        Me.GroupBox55.Text = "کالای جدید"
+        '
+        'Label429
+        '
+        Me.Label429.AutoSize = True
+        Me.Label429.Location = New System.Drawing.Point(320, 38)
+        Me.Label429.Name = "Label429"
+        Me.Label429.Size = New System.Drawing.Size(61, 16)
+        Me.Label429.TabIndex = 0
+        Me.Label429.Text = "نام کالا"
+        '
+        'Label430
+        '
+        Me.Label430.AutoSize = True
+        Me.Label430.Location = New System.Drawing.Point(300, 80)
+        Me.Label430.Name = "Label430"
+        Me.Label430.Size = New System.Drawing.Size(81, 16)
+        Me.Label430.TabIndex = 2
+        Me.Label430.Text = "قیمت (تومان)"
+        '
+        'TextBox24
+        '
+        Me.TextBox24.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.TextBox24.ForeColor = System.Drawing.Color.Blue
+        Me.TextBox24.Location = New System.Drawing.Point(20, 35)
+        Me.TextBox24.MaxLength = 40
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New System.Drawing.Size(270, 23)
+        Me.TextBox24.TabIndex = 1
+        '
+        'TextBox25
+        '
+        Me.TextBox25.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox25.ForeColor = System.Drawing.Color.Red
+        Me.TextBox25.Location = New System.Drawing.Point(140, 76)
+        Me.TextBox25.MaxLength = 7
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox25.Size = New System.Drawing.Size(150, 26)
+        Me.TextBox25.TabIndex = 3
+        Me.TextBox25.Text = "0"
+        '
+        'Label428
+        '
+        Me.Label428.AutoSize = True
+        Me.Label428.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label428.Location = New System.Drawing.Point(520, 20)
+        Me.Label428.Name = "Label428"
+        Me.Label428.Size = New System.Drawing.Size(162, 16)
+        Me.Label428.TabIndex = 4
+        Me.Label428.Text = "کالاها و خدمات موجود بوفه"
+        '
+        'ListBox11
+        '
+        Me.ListBox11.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ListBox11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ListBox11.FormattingEnabled = True
+        Me.ListBox11.ItemHeight = 18
+        Me.ListBox11.Location = New System.Drawing.Point(340, 45)
+        Me.ListBox11.Name = "ListBox11"
+        Me.ListBox11.Size = New System.Drawing.Size(340, 400)
+        Me.ListBox11.TabIndex = 5
+        '
+        'PictureBox286
+        '
+        Me.PictureBox286.Image = My.Resources.Resources.fast_food
+        Me.PictureBox286.Location = New System.Drawing.Point(60, 60)
+        Me.PictureBox286.Name = "PictureBox286"
+        Me.PictureBox286.Size = New System.Drawing.Size(220, 220)
+        Me.PictureBox286.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox286.TabIndex = 9
+        Me.PictureBox286.TabStop = False
+        '
+        'Button48
+        '
+        Me.Button48.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button48.ForeColor = System.Drawing.Color.Red
+        Me.Button48.Image = My.Resources.Resources._Erase
+        Me.Button48.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button48.Location = New System.Drawing.Point(860, 215)
+        Me.Button48.Name = "Button48"
+        Me.Button48.Size = New System.Drawing.Size(240, 40)
+        Me.Button48.TabIndex = 7
+        Me.Button48.Text = "حذف کالای انتخاب شده"
+        Me.Button48.UseVisualStyleBackColor = True
+        '
+        'Button49
+        '
+        Me.Button49.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button49.ForeColor = System.Drawing.Color.Blue
+        Me.Button49.Image = My.Resources.Resources.old_edit_undo
+        Me.Button49.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button49.Location = New System.Drawing.Point(860, 265)
+        Me.Button49.Name = "Button49"
+        Me.Button49.Size = New System.Drawing.Size(240, 40)
+        Me.Button49.TabIndex = 8
+        Me.Button49.Text = "ویرایش کالای انتخاب شده"
+        Me.Button49.UseVisualStyleBackColor = True
+        '
+        'Button47
+        '
+        Me.Button47.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button47.ForeColor = System.Drawing.Color.Green
+        Me.Button47.Image = My.Resources.Resources._001_27
+        Me.Button47.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Button47.Location = New System.Drawing.Point(860, 160)
+        Me.Button47.Name = "Button47"
+        Me.Button47.Size = New System.Drawing.Size(240, 40)
+        Me.Button47.TabIndex = 6
+        Me.Button47.Text = "افزودن کالا به لیست"
+        Me.Button47.UseVisualStyleBackColor = True
+        '
+        'TabPage11
+        '
+        Me.TabPage11.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage11.Controls.Add(Me.TabControl3)
+        Me.TabPage11.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage11.Name = "TabPage11"
+        Me.TabPage11.Size = New System.Drawing.Size(1122, 467)
+        Me.TabPage11.TabIndex = 2
+        Me.TabPage11.Text = "گزارش فروش"
+        '
+        'TabControl3
+        '
+        Me.TabControl3.Controls.Add(Me.TabPage13)
+        Me.TabControl3.Controls.Add(Me.TabPage12)
+        Me.TabControl3.Location = New System.Drawing.Point(4, 4)
+        Me.TabControl3.Name = "TabControl3"
+        Me.TabControl3.RightToLeftLayout = True
+        Me.TabControl3.SelectedIndex = 0
+        Me.TabControl3.Size = New System.Drawing.Size(1114, 459)
+        Me.TabControl3.TabIndex = 0
+        '
+        'TabPage13
+        '
+        Me.TabPage13.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage13.Controls.Add(Me.Label475)
+        Me.TabPage13.Controls.Add(Me.Label474)
+        Me.TabPage13.Controls.Add(Me.PictureBox333)
+        Me.TabPage13.Controls.Add(Me.PictureBox334)
+        Me.TabPage13.Controls.Add(Me.PictureBox332)
+        Me.TabPage13.Controls.Add(Me.Label472)
+        Me.TabPage13.Controls.Add(Me.Label473)
+        Me.TabPage13.Controls.Add(Me.Label470)
+        Me.TabPage13.Controls.Add(Me.Label471)
+        Me.TabPage13.Controls.Add(Me.Label469)
+        Me.TabPage13.Controls.Add(Me.Label468)
+        Me.TabPage13.Controls.Add(Me.Label467)
+        Me.TabPage13.Controls.Add(Me.DateTimePicker3)
+        Me.TabPage13.Controls.Add(Me.Label466)
+        Me.TabPage13.Controls.Add(Me.Label465)
+        Me.TabPage13.Controls.Add(Me.Button52)
+        Me.TabPage13.Controls.Add(Me.Label464)
+        Me.TabPage13.Controls.Add(Me.ListBox12)
+        Me.TabPage13.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage13.Name = "TabPage13"
+        Me.TabPage13.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage13.Size = New System.Drawing.Size(1106, 430)
+        Me.TabPage13.TabIndex = 0
+        Me.TabPage13.Text = "فروش روزانه و تفکیکی"
 
     End Sub
 End Class
