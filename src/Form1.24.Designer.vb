@@ -882,6 +882,192 @@ Partial Class Form1
         Me.TabPage13.Size = New System.Drawing.Size(1106, 430)
         Me.TabPage13.TabIndex = 0
         Me.TabPage13.Text = "فروش روزانه و تفکیکی"
+        '
+        'Label475
+        '
+        Me.Label475.AutoSize = True
+        Me.Label475.Location = New System.Drawing.Point(912, 265)
+        Me.Label475.Name = "Label475"
+        Me.Label475.Size = New System.Drawing.Size(180, 16)
+        Me.Label475.TabIndex = 13
+        Me.Label475.Text = "شروع گزارش فروش تفکیکی از :"
+        '
+        'Label474
+        '
+        Me.Label474.AutoSize = True
+        Me.Label474.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label474.ForeColor = System.Drawing.Color.Blue
+        Me.Label474.Location = New System.Drawing.Point(720, 265)
+        Me.Label474.Name = "Label474"
+        Me.Label474.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label474.Size = New System.Drawing.Size(14, 18)
+        Me.Label474.TabIndex = 14
+        Me.Label474.Text = "-"
+        '
+        'PictureBox333
+        '
+        Me.PictureBox333.Image = My.Resources.Resources._1666_2565_128_calendar_today_icon
+        Me.PictureBox333.Location = New System.Drawing.Point(1055, 125)
+        Me.PictureBox333.Name = "PictureBox333"
+        Me.PictureBox333.Size = New System.Drawing.Size(36, 36)
+        Me.PictureBox333.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox333.TabIndex = 17
+        Me.PictureBox333.TabStop = False
+        '
+        'PictureBox334
+        '
+        Me.PictureBox334.Image = My.Resources.Resources.yesterday
+        Me.PictureBox334.Location = New System.Drawing.Point(1055, 75)
+        Me.PictureBox334.Name = "PictureBox334"
+        Me.PictureBox334.Size = New System.Drawing.Size(36, 36)
+        Me.PictureBox334.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox334.TabIndex = 16
+        Me.PictureBox334.TabStop = False
+        '
+        'PictureBox332
+        '
+        Me.PictureBox332.Image = CType(resources.GetObject("PictureBox332.Image"), System.Drawing.Image)
+        Me.PictureBox332.Location = New System.Drawing.Point(1055, 25)
+        Me.PictureBox332.Name = "PictureBox332"
+        Me.PictureBox332.Size = New System.Drawing.Size(36, 36)
+        Me.PictureBox332.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox332.TabIndex = 15
+        Me.PictureBox332.TabStop = False
+        '
+        'Label472
+        '
+        Me.Label472.AutoSize = True
+        Me.Label472.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label472.Location = New System.Drawing.Point(955, 35)
+        Me.Label472.Name = "Label472"
+        Me.Label472.Size = New System.Drawing.Size(92, 16)
+        Me.Label472.TabIndex = 0
+        Me.Label472.Text = "فروش امروز"
+        '
+        'Label473
+        '
+        Me.Label473.AutoSize = True
+        Me.Label473.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label473.ForeColor = System.Drawing.Color.Green
+        Me.Label473.Location = New System.Drawing.Point(800, 34)
+        Me.Label473.Name = "Label473"
+        Me.Label473.Size = New System.Drawing.Size(18, 19)
+        Me.Label473.TabIndex = 1
+        Me.Label473.Text = "0"
+        '
+        'Label470
+        '
+        Me.Label470.AutoSize = True
+        Me.Label470.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label470.Location = New System.Drawing.Point(955, 85)
+        Me.Label470.Name = "Label470"
+        Me.Label470.Size = New System.Drawing.Size(92, 16)
+        Me.Label470.TabIndex = 3
+        Me.Label470.Text = "فروش دیروز"
+        '
+        'Label471
+        '
+        Me.Label471.AutoSize = True
+        Me.Label471.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label471.ForeColor = System.Drawing.Color.Green
+        Me.Label471.Location = New System.Drawing.Point(800, 84)
+        Me.Label471.Name = "Label471"
+        Me.Label471.Size = New System.Drawing.Size(18, 19)
+        Me.Label471.TabIndex = 4
+        Me.Label471.Text = "0"
+        '
+        'Label469
+        '
+        Me.Label469.AutoSize = True
+        Me.Label469.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label469.Location = New System.Drawing.Point(955, 135)
+        Me.Label469.Name = "Label469"
+        Me.Label469.Size = New System.Drawing.Size(96, 16)
+        Me.Label469.TabIndex = 6
+        Me.Label469.Text = "فروش در تاریخ"
+        '
+        'Label468
+        '
+        Me.Label468.AutoSize = True
+        Me.Label468.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label468.ForeColor = System.Drawing.Color.Green
+        Me.Label468.Location = New System.Drawing.Point(800, 180)
+        Me.Label468.Name = "Label468"
+        Me.Label468.Size = New System.Drawing.Size(18, 19)
+        Me.Label468.TabIndex = 8
+        Me.Label468.Text = "0"
+        '
+        'Label467
+        '
+        Me.Label467.AutoSize = True
+        Me.Label467.Location = New System.Drawing.Point(740, 182)
+        Me.Label467.Name = "Label467"
+        Me.Label467.Size = New System.Drawing.Size(41, 16)
+        Me.Label467.TabIndex = 9
+        Me.Label467.Text = "تومان"
+        '
+        'DateTimePicker3
+        '
+        Me.DateTimePicker3.CalendarForeColor = System.Drawing.Color.Blue
+        Me.DateTimePicker3.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateTimePicker3.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DateTimePicker3.Location = New System.Drawing.Point(800, 131)
+        Me.DateTimePicker3.Name = "DateTimePicker3"
+        Me.DateTimePicker3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.DateTimePicker3.Size = New System.Drawing.Size(140, 26)
+        Me.DateTimePicker3.TabIndex = 7
+        '
+        'Label466
+        '
+        Me.Label466.AutoSize = True
+        Me.Label466.Location = New System.Drawing.Point(740, 86)
+        Me.Label466.Name = "Label466"
+        Me.Label466.Size = New System.Drawing.Size(41, 16)
+        Me.Label466.TabIndex = 5
+        Me.Label466.Text = "تومان"
+        '
+        'Label465
+        '
+        Me.Label465.AutoSize = True
+        Me.Label465.Location = New System.Drawing.Point(740, 36)
+        Me.Label465.Name = "Label465"
+        Me.Label465.Size = New System.Drawing.Size(41, 16)
+        Me.Label465.TabIndex = 2
+        Me.Label465.Text = "تومان"
+        '
+        'Button52
+        '
+        Me.Button52.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button52.ForeColor = System.Drawing.Color.Red
+        Me.Button52.Image = My.Resources.Resources.reset
+        Me.Button52.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button52.Location = New System.Drawing.Point(740, 370)
+        Me.Button52.Name = "Button52"
+        Me.Button52.Size = New System.Drawing.Size(350, 36)
+        Me.Button52.TabIndex = 12
+        Me.Button52.Text = "پاک کردن گزارش فروش تفکیکی کالاها"
+        Me.Button52.UseVisualStyleBackColor = True
+        '
+        'Label464
+        '
+        Me.Label464.AutoSize = True
+        Me.Label464.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label464.Location = New System.Drawing.Point(440, 15)
+        Me.Label464.Name = "Label464"
+        Me.Label464.Size = New System.Drawing.Size(190, 16)
+        Me.Label464.TabIndex = 10
+        Me.Label464.Text = "تعداد فروش هر کالا (تفکیکی)"
+        '
+        'ListBox12
+        '
+        Me.ListBox12.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ListBox12.ForeColor = System.Drawing.Color.Blue
+        Me.ListBox12.FormattingEnabled = True
+        Me.ListBox12.ItemHeight = 18
+        Me.ListBox12.Location = New System.Drawing.Point(15, 40)
+        Me.ListBox12.Name = "ListBox12"
+        Me.ListBox12.Size = New System.Drawing.Size(620, 364)
+        Me.ListBox12.TabIndex = 11
 
     End Sub
 End Class
