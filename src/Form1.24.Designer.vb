@@ -1068,6 +1068,293 @@ Partial Class Form1
         Me.ListBox12.Name = "ListBox12"
         Me.ListBox12.Size = New System.Drawing.Size(620, 364)
         Me.ListBox12.TabIndex = 11
+        '
+        'TabPage12
+        '
+        Me.TabPage12.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage12.Controls.Add(Me.Label432)
+        Me.TabPage12.Controls.Add(Me.ListBox7)
+        Me.TabPage12.Controls.Add(Me.Label418)
+        Me.TabPage12.Controls.Add(Me.Label417)
+        Me.TabPage12.Controls.Add(Me.TextBox26)
+        Me.TabPage12.Controls.Add(Me.PictureBox287)
+        Me.TabPage12.Controls.Add(Me.PictureBox288)
+        Me.TabPage12.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage12.Name = "TabPage12"
+        Me.TabPage12.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage12.Size = New System.Drawing.Size(1106, 430)
+        Me.TabPage12.TabIndex = 1
+        Me.TabPage12.Text = "ریز فروش خدمات ویژه"
+        '
+        'Label432
+        '
+        Me.Label432.AutoSize = True
+        Me.Label432.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label432.Location = New System.Drawing.Point(880, 12)
+        Me.Label432.Name = "Label432"
+        Me.Label432.Size = New System.Drawing.Size(210, 16)
+        Me.Label432.TabIndex = 0
+        Me.Label432.Text = "مبلغ، زمان، اقلام و توضیحات هر فروش"
+        '
+        'ListBox7
+        '
+        Me.ListBox7.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ListBox7.ForeColor = System.Drawing.Color.Blue
+        Me.ListBox7.FormattingEnabled = True
+        Me.ListBox7.HorizontalScrollbar = True
+        Me.ListBox7.ItemHeight = 16
+        Me.ListBox7.Location = New System.Drawing.Point(15, 35)
+        Me.ListBox7.Name = "ListBox7"
+        Me.ListBox7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ListBox7.Size = New System.Drawing.Size(1075, 324)
+        Me.ListBox7.TabIndex = 1
+        '
+        'Label418
+        '
+        Me.Label418.AutoSize = True
+        Me.Label418.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label418.ForeColor = System.Drawing.Color.Green
+        Me.Label418.Location = New System.Drawing.Point(760, 382)
+        Me.Label418.Name = "Label418"
+        Me.Label418.Size = New System.Drawing.Size(18, 19)
+        Me.Label418.TabIndex = 3
+        Me.Label418.Text = "0"
+        '
+        'Label417
+        '
+        Me.Label417.AutoSize = True
+        Me.Label417.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label417.Location = New System.Drawing.Point(870, 383)
+        Me.Label417.Name = "Label417"
+        Me.Label417.Size = New System.Drawing.Size(176, 16)
+        Me.Label417.TabIndex = 2
+        Me.Label417.Text = "جمع کل فروش خدمات ویژه"
+        '
+        'TextBox26
+        '
+        Me.TextBox26.Location = New System.Drawing.Point(15, 380)
+        Me.TextBox26.Name = "TextBox26"
+        Me.TextBox26.Size = New System.Drawing.Size(100, 23)
+        Me.TextBox26.TabIndex = 4
+        Me.TextBox26.Visible = False
+        '
+        'PictureBox287
+        '
+        Me.PictureBox287.Image = My.Resources.Resources.US_dollar1
+        Me.PictureBox287.Location = New System.Drawing.Point(1055, 372)
+        Me.PictureBox287.Name = "PictureBox287"
+        Me.PictureBox287.Size = New System.Drawing.Size(36, 36)
+        Me.PictureBox287.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox287.TabIndex = 5
+        Me.PictureBox287.TabStop = False
+        '
+        'PictureBox288
+        '
+        Me.PictureBox288.Image = CType(resources.GetObject("PictureBox288.Image"), System.Drawing.Image)
+        Me.PictureBox288.Location = New System.Drawing.Point(560, 368)
+        Me.PictureBox288.Name = "PictureBox288"
+        Me.PictureBox288.Size = New System.Drawing.Size(150, 45)
+        Me.PictureBox288.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox288.TabIndex = 6
+        Me.PictureBox288.TabStop = False
+        '
+        'TabPage14
+        '
+        Me.TabPage14.BackColor = System.Drawing.Color.DarkGray
+        Me.TabPage14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TabPage14.Controls.Add(Me.GroupBox64)
+        Me.TabPage14.Controls.Add(Me.TabControl4)
+        Me.TabPage14.Location = New System.Drawing.Point(4, 28)
+        Me.TabPage14.Name = "TabPage14"
+        Me.TabPage14.Size = New System.Drawing.Size(1142, 508)
+        Me.TabPage14.TabIndex = 8
+        Me.TabPage14.Text = "اجاره کنسول و تجهیزات"
+        '
+        'GroupBox64
+        '
+        Me.GroupBox64.Controls.Add(Me.Label523)
+        Me.GroupBox64.Controls.Add(Me.Label524)
+        Me.GroupBox64.Controls.Add(Me.PictureBox356)
+        Me.GroupBox64.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.GroupBox64.Location = New System.Drawing.Point(6, 3)
+        Me.GroupBox64.Name = "GroupBox64"
+        Me.GroupBox64.Size = New System.Drawing.Size(1132, 495)
+        Me.GroupBox64.TabIndex = 84
+        Me.GroupBox64.TabStop = False
+        Me.GroupBox64.Visible = False
+        '
+        'Label523
+        '
+        Me.Label523.AutoSize = True
+        Me.Label523.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label523.Location = New System.Drawing.Point(644, 239)
+        Me.Label523.Name = "Label523"
+        Me.Label523.Size = New System.Drawing.Size(128, 25)
+        Me.Label523.TabIndex = 85
+        Me.Label523.Text = "کاربر گرامی :"
+        '
+        'Label524
+        '
+        Me.Label524.AutoSize = True
+        Me.Label524.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label524.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label524.Location = New System.Drawing.Point(311, 282)
+        Me.Label524.Name = "Label524"
+        Me.Label524.Size = New System.Drawing.Size(457, 19)
+        Me.Label524.TabIndex = 0
+        Me.Label524.Text = "امکان استفاده از این قسمت فقط در نسخه (حرفه ای)  موجود است"
+        '
+        'PictureBox356
+        '
+        Me.PictureBox356.Image = My.Resources.Resources._001_50
+        Me.PictureBox356.Location = New System.Drawing.Point(807, 235)
+        Me.PictureBox356.Name = "PictureBox356"
+        Me.PictureBox356.Size = New System.Drawing.Size(57, 60)
+        Me.PictureBox356.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox356.TabIndex = 84
+        Me.PictureBox356.TabStop = False
+        '
+        'TabControl4
+        '
+        Me.TabControl4.Controls.Add(Me.TabPage15)
+        Me.TabControl4.Controls.Add(Me.TabPage16)
+        Me.TabControl4.Location = New System.Drawing.Point(10, 10)
+        Me.TabControl4.Name = "TabControl4"
+        Me.TabControl4.RightToLeftLayout = True
+        Me.TabControl4.SelectedIndex = 0
+        Me.TabControl4.Size = New System.Drawing.Size(1119, 488)
+        Me.TabControl4.TabIndex = 0
+        '
+        'TabPage15
+        '
+        Me.TabPage15.BackColor = System.Drawing.Color.LightGray
+        Me.TabPage15.Controls.Add(Me.PictureBox350)
+        Me.TabPage15.Controls.Add(Me.PictureBox349)
+        Me.TabPage15.Controls.Add(Me.PictureBox348)
+        Me.TabPage15.Controls.Add(Me.PictureBox347)
+        Me.TabPage15.Controls.Add(Me.PictureBox346)
+        Me.TabPage15.Controls.Add(Me.PictureBox343)
+        Me.TabPage15.Controls.Add(Me.PictureBox341)
+        Me.TabPage15.Controls.Add(Me.PictureBox342)
+        Me.TabPage15.Controls.Add(Me.TextBox28)
+        Me.TabPage15.Controls.Add(Me.Button53)
+        Me.TabPage15.Controls.Add(Me.Label478)
+        Me.TabPage15.Controls.Add(Me.Label482)
+        Me.TabPage15.Controls.Add(Me.Label476)
+        Me.TabPage15.Controls.Add(Me.TextBox34)
+        Me.TabPage15.Controls.Add(Me.Label480)
+        Me.TabPage15.Controls.Add(Me.TextBox30)
+        Me.TabPage15.Controls.Add(Me.CheckBox74)
+        Me.TabPage15.Controls.Add(Me.TextBox31)
+        Me.TabPage15.Controls.Add(Me.TextBox32)
+        Me.TabPage15.Controls.Add(Me.TextBox35)
+        Me.TabPage15.Controls.Add(Me.TextBox29)
+        Me.TabPage15.Controls.Add(Me.Label481)
+        Me.TabPage15.Controls.Add(Me.TextBox33)
+        Me.TabPage15.Controls.Add(Me.Label477)
+        Me.TabPage15.Controls.Add(Me.Label483)
+        Me.TabPage15.Controls.Add(Me.Label479)
+        Me.TabPage15.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage15.Name = "TabPage15"
+        Me.TabPage15.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage15.Size = New System.Drawing.Size(1111, 459)
+        Me.TabPage15.TabIndex = 0
+        Me.TabPage15.Text = "ثبت اجاره"
+        '
+        'PictureBox350
+        '
+        Me.PictureBox350.Image = My.Resources.Resources.user
+        Me.PictureBox350.Location = New System.Drawing.Point(1068, 29)
+        Me.PictureBox350.Name = "PictureBox350"
+        Me.PictureBox350.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox350.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox350.TabIndex = 83
+        Me.PictureBox350.TabStop = False
+        '
+        'PictureBox349
+        '
+        Me.PictureBox349.Image = CType(resources.GetObject("PictureBox349.Image"), System.Drawing.Image)
+        Me.PictureBox349.Location = New System.Drawing.Point(1068, 70)
+        Me.PictureBox349.Name = "PictureBox349"
+        Me.PictureBox349.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox349.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox349.TabIndex = 84
+        Me.PictureBox349.TabStop = False
+        '
+        'PictureBox348
+        '
+        Me.PictureBox348.Image = CType(resources.GetObject("PictureBox348.Image"), System.Drawing.Image)
+        Me.PictureBox348.Location = New System.Drawing.Point(1068, 109)
+        Me.PictureBox348.Name = "PictureBox348"
+        Me.PictureBox348.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox348.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox348.TabIndex = 85
+        Me.PictureBox348.TabStop = False
+        '
+        'PictureBox347
+        '
+        Me.PictureBox347.Image = CType(resources.GetObject("PictureBox347.Image"), System.Drawing.Image)
+        Me.PictureBox347.Location = New System.Drawing.Point(1068, 156)
+        Me.PictureBox347.Name = "PictureBox347"
+        Me.PictureBox347.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox347.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox347.TabIndex = 86
+        Me.PictureBox347.TabStop = False
+        '
+        'PictureBox346
+        '
+        Me.PictureBox346.Image = My.Resources.Resources.joystick
+        Me.PictureBox346.Location = New System.Drawing.Point(1068, 233)
+        Me.PictureBox346.Name = "PictureBox346"
+        Me.PictureBox346.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox346.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox346.TabIndex = 87
+        Me.PictureBox346.TabStop = False
+        '
+        'PictureBox343
+        '
+        Me.PictureBox343.Image = My.Resources.Resources.time
+        Me.PictureBox343.Location = New System.Drawing.Point(1068, 324)
+        Me.PictureBox343.Name = "PictureBox343"
+        Me.PictureBox343.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox343.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox343.TabIndex = 88
+        Me.PictureBox343.TabStop = False
+        '
+        'PictureBox341
+        '
+        Me.PictureBox341.Image = My.Resources.Resources.time
+        Me.PictureBox341.Location = New System.Drawing.Point(1068, 362)
+        Me.PictureBox341.Name = "PictureBox341"
+        Me.PictureBox341.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox341.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox341.TabIndex = 89
+        Me.PictureBox341.TabStop = False
+        '
+        'PictureBox342
+        '
+        Me.PictureBox342.Image = My.Resources.Resources.US_dollar1
+        Me.PictureBox342.Location = New System.Drawing.Point(1068, 411)
+        Me.PictureBox342.Name = "PictureBox342"
+        Me.PictureBox342.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox342.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox342.TabIndex = 90
+        Me.PictureBox342.TabStop = False
+        '
+        'TextBox28
+        '
+        Me.TextBox28.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.TextBox28.ForeColor = System.Drawing.Color.Blue
+        Me.TextBox28.Location = New System.Drawing.Point(803, 31)
+        Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Size = New System.Drawing.Size(170, 23)
+        Me.TextBox28.TabIndex = 62
+        '
+        'Button53
+        '
+        Me.Button53.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Button53.ForeColor = System.Drawing.Color.Blue
+        Me.Button53.Image = My.Resources.Resources._001_481
 
     End Sub
 End Class
