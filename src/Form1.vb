@@ -134,6 +134,8 @@ Partial Public Class Form1
         rondset = My.Computer.FileSystem.ReadAllText(gc & "rondset.cb")
         debp = My.Computer.FileSystem.ReadAllText(gc & "debp.cb")
         shconsoles = My.Computer.FileSystem.ReadAllText(gc & "shconsoles.cb").Split(",")
+        ' Timer3 counts the extra controllers' time (Form1.7.vb); nothing else starts it.
+        Timer3.Start()
         ' Timer5 mails the report every ComboBox4 index + 1 hours, as Form4 sets it after a save;
         ' index 10 is the once-a-day report that Timer1 sends.
         If mailset(6) = "True" And Val(mailset(3)) < 10 Then

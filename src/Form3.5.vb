@@ -609,7 +609,7 @@ Partial Public Class Form3
                 Case 34
                     Form1.Label177.Text = "کد مشتری "
                     Form1.Label175.Text = "نام"
-                    Form1.Label217.Text = "0"
+                    Form1.Label127.Text = "0"
                     Form1.PictureBox27.Image = My.Resources.khamoosh
                     Form1.Button27.Text = "شروع"
                     Form1.Label165.Text = "00:00:00"
