@@ -121,7 +121,8 @@ Partial Class Form3
         Me.Label1.Location = New System.Drawing.Point(300, 20)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 6
-        Me.Label1.Text = "مبلغ کل"
+        Me.Label1.Text = "0"
+        Me.Label1.Visible = False
         '
         'Label3
         '
@@ -146,6 +147,7 @@ Partial Class Form3
         Me.Label6.Name = "Label6"
         Me.Label6.TabIndex = 9
         Me.Label6.Text = "بدهی"
+        Me.Label6.Visible = False
         '
         'Label7
         '

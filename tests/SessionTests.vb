@@ -146,4 +146,165 @@ Public Class SessionTests
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Form3ClosesAWalkInForCash()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Dim cash = Number(Day("naghd"))
+                        Dim ps4 = CInt(Val(File.ReadAllText(Path.Combine(Gc, "consoles.cb")).Split("~"c)(1)))
+                        Start(main.Button3, "0", 1, 30, "1000")
+                        Dim f = Close(main.Button3)
+                        ' 90 minutes at setting2's mode-2 rate of 2000 an hour, less the prepayment.
+                        Assert.Equal({"3000", "2", "PS 4", "2000"}, {f.Label401.Text, f.Label24.Text, f.Label18.Text, f.Label13.Text})
+                        f.TextBox2.Text = "500"
+                        Assert.Equal("2500", f.Label13.Text)
+                        f.Button1.PerformClick()
+                        Pump()
+                        Assert.Contains("با موفقیت انجام شد", Messages)
+                        Assert.Equal(cash + 3500, Number(Day("naghd")))
+                        Assert.Equal((cash + 3500).ToString, main.Label397.Text)
+                        Assert.Equal(ps4 + 3000, CInt(Val(File.ReadAllText(Path.Combine(Gc, "consoles.cb")).Split("~"c)(1))))
+                        Dim invoice = File.ReadAllText(Day("factor")).Split("`"c).Last().Split("~"c)
+                        Assert.Equal({"PS 4", "2", "3000", "500", "0", "2500", "نقدی", "", " 1 : 30"}, invoice.Take(9).ToArray())
+                        Assert.Equal("نام :  - کد مشتری 0", invoice(10))
+                        Assert.Equal({"شروع", "0"}, {main.Button3.Text, main.Label25.Text})
+                        Assert.Equal(0, main.onof(3))
+                        Assert.False(File.Exists(Path.Combine(Gc, "temp", "3.tmp")))
+                        Assert.True(main.Enabled)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form3ChargesACustomersAccountOrSplitsThePayment()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Dim code = NewCustomer(main)
+                        Dim account = Number(Day("hesab"))
+                        Start(main.Button4, code, 1, 0)
+                        Dim f = Close(main.Button4)
+                        Assert.True(f.RadioButton2.Checked)
+                        f.Button1.PerformClick()
+                        Assert.EndsWith("~" & code & "`2000", File.ReadAllText(Path.Combine(Gc, "bedehkar.cb")))
+                        Assert.Equal(account + 2000, Number(Day("hesab")))
+                        Assert.Equal((account + 2000).ToString, main.Label398.Text)
+                        Assert.EndsWith(" -- Station 4 -- Mablagh 2000 Toman`~", File.ReadAllText(Path.Combine(Gc, "times.cb")))
+                        Dim cash = Number(Day("naghd"))
+                        Start(main.Button12, code, 1, 0)
+                        f = Close(main.Button12)
+                        Assert.Equal("2000", f.Label7.Text)
+                        f.RadioButton3.Checked = True
+                        f.TextBox3.Text = "x"
+                        Assert.Equal("", f.TextBox3.Text)
+                        f.TextBox3.Text = "1500"
+                        f.Button1.PerformClick()
+                        Assert.Equal(cash + 1500, Number(Day("naghd")))
+                        Assert.EndsWith("~" & code & "`2500", File.ReadAllText(Path.Combine(Gc, "bedehkar.cb")))
+                        Assert.Equal(account + 2500, Number(Day("hesab")))
+                        Assert.Equal("شروع", main.Button12.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form3PrintsTheReceiptWhenPrintCbAsks()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Dim png = Path.Combine(Path.GetTempPath(), "jobsA-receipt.png")
+                        File.Delete(png)
+                        Environment.SetEnvironmentVariable("CLUB6_PRINTFILE", png)
+                        ' print.cb's second field as Form4 saves it (1: always print); the receipt is an "ultim" feature.
+                        main.prisetting(1) = "1"
+                        main.lice = "ultim"
+                        Try
+                            Start(main.Button9, "0", 0, 30)
+                            Dim f = Close(main.Button9)
+                            f.TextBox1.Text = "note"
+                            f.Button1.PerformClick()
+                            Dim receipt = My.MyProject.Forms.Form15
+                            Assert.Equal({"PS 4", "1000", "نقدی", "note"}, {receipt.Label511.Text, receipt.Label514.Text, receipt.Label520.Text, receipt.TextBox39.Text})
+                            Pump(1500)
+                            Assert.True(File.Exists(png))
+                            Assert.False(receipt.Visible)
+                        Finally
+                            main.lice = Nothing
+                            main.prisetting(1) = "0"
+                            Environment.SetEnvironmentVariable("CLUB6_PRINTFILE", Nothing)
+                        End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form3Button4ClosesUnpaid()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Dim cash = Number(Day("naghd"))
+                        Start(main.Button5, "0", 2, 0)
+                        Dim f = Close(main.Button5)
+                        Answers.Enqueue(DialogResult.Yes)
+                        f.Button4.PerformClick()
+                        Pump()
+                        Assert.Contains("~4000~0~0~4000~بدون پرداخت~", File.ReadAllText(Day("factor")).Split("`"c).Last())
+                        Assert.Equal(cash, Number(Day("naghd")))
+                        Assert.Equal({"شروع", "کد مشتری "}, {main.Button5.Text, main.Label60.Text})
+                        Assert.Equal(0, main.hour(5))
+                        Assert.False(File.Exists(Path.Combine(Gc, "temp", "5.tmp")))
+                        Assert.True(main.Enabled)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form3Button5MovesTheSessionToAnotherStation()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Start(main.Button11, "0", 1, 0)
+                        Dim f = Close(main.Button11)
+                        Answers.Enqueue(DialogResult.Yes)
+                        Inputs.Enqueue("9")
+                        f.Button5.PerformClick()
+                        Pump()
+                        Assert.Equal("شروع", main.Button11.Text)
+                        Assert.Equal(2000, main.jabeja(9))
+                        Dim target = My.MyProject.Forms.Form2
+                        Assert.Equal("دستگاه شماره 9", target.Label1.Text)
+                        target.RadioButton2.Checked = True
+                        target.Button1.PerformClick()
+                        Assert.Equal("پایان", main.Button10.Text)
+                        f = Close(main.Button10)
+                        Assert.True(f.Label1.Visible)
+                        Assert.Equal({"2000", "2000"}, {f.Label1.Text, f.Label13.Text})
+                        Answers.Enqueue(DialogResult.Yes)
+                        f.Button4.PerformClick()
+                        Assert.Equal(0, main.jabeja(9))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form10ChargesTheBasketToTheStation()
+        Dialogs.Run(Sub()
+                        Dim main = SessionTests.Main()
+                        Start(main.Button6, "0", 0, 0)
+                        Click(main.PictureBox214)
+                        Pump()
+                        Dim f = My.MyProject.Forms.Form10
+                        Assert.Equal(3, f.ListBox9.Items.Count)
+                        f.Button45.PerformClick()
+                        Assert.Equal(0, f.ListBox10.Items.Count)
+                        f.ListBox9.SelectedIndex = 0
+                        f.Button45.PerformClick()
+                        f.ListBox9.SelectedIndex = 1
+                        f.Button45.PerformClick()
+                        Assert.Equal("8700", f.TextBox9.Text)
+                        f.ListBox10.SelectedIndex = 0
+                        f.Button46.PerformClick()
+                        Assert.Equal("8200", f.TextBox9.Text)
+                        f.Button1.PerformClick()
+                        Assert.False(f.Visible)
+                        Dim bill = Close(main.Button6)
+                        Assert.Equal({"8200", "8200"}, {bill.TextBox2.Text, bill.Label13.Text})
+                        Assert.StartsWith(" * ساندویچ", bill.TextBox1.Text)
+                        Key(bill, Keys.Escape)
+                        Assert.Equal(1, main.onof(6))
+                        Assert.True(main.Enabled)
+                    End Sub)
+    End Sub
+
 End Class
