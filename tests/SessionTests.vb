@@ -69,6 +69,7 @@ Public Class SessionTests
         Dialogs.Run(Sub()
                         Dim main = SessionTests.Main()
                         Dim code = NewCustomer(main)
+                        Dim running = Val(main.Label421.Text)
                         main.Button2.PerformClick()
                         Pump()
                         Assert.False(main.Enabled)
@@ -93,6 +94,7 @@ Public Class SessionTests
                         Assert.Equal("نام : Ali Test", main.Label23.Text)
                         Assert.Equal("3", main.Label13.Text)
                         Assert.Equal("PS 4", main.Label537.Text)
+                        Assert.Equal(running + 1, Val(main.Label421.Text))
                         Assert.Equal({1, 1, 30, 2000}, {main.onof(2), main.hour(2), main.minute(2), main.pishpardakht(2)})
                         Assert.StartsWith("PS 4~3~", File.ReadAllText(Path.Combine(Gc, "temp", "2.tmp")))
                         Assert.EndsWith("~Ali Test", File.ReadAllText(Path.Combine(Gc, "temp", "2.tmp")))
@@ -156,6 +158,8 @@ Public Class SessionTests
                         Dim f = Close(main.Button3)
                         ' 90 minutes at setting2's mode-2 rate of 2000 an hour, less the prepayment.
                         Assert.Equal({"3000", "2", "PS 4", "2000"}, {f.Label401.Text, f.Label24.Text, f.Label18.Text, f.Label13.Text})
+                        f.TextBox2.Text = "x"
+                        Assert.Equal("0", f.TextBox2.Text)
                         f.TextBox2.Text = "500"
                         Assert.Equal("2500", f.Label13.Text)
                         f.Button1.PerformClick()
