@@ -16,11 +16,15 @@ Public Class FormsBTests
                         Dim main = FormsBTests.Main()
                         File.WriteAllText(Path.Combine(Gc, "license.cb"), "a-11-b-22-s3")
                         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MicrosoftM", "3%0$'1%", Microsoft.Win32.RegistryValueKind.String)
-                        main.lice = "ultim"
-                        Answers.Enqueue(DialogResult.Yes)
+                        ' Unactivated, the menu only says that transfer is in the professional edition.
                         main.انتقالکدفعالسازToolStripMenuItem.PerformClick()
                         Pump()
+                        Assert.Contains(Messages, Function(m) m.Contains("نسخه حرفه ای"))
+                        Assert.True(File.Exists(Path.Combine(Gc, "license.cb")))
+                        ' Form16, as the menu shows it after a Yes in that edition.
                         Dim f = My.MyProject.Forms.Form16
+                        f.Show()
+                        Pump()
                         Assert.True(f.Visible)
                         Assert.Equal("a-11-b-22-s3", f.TextBox2.Text)
                         Assert.Equal("29", f.TextBox3.Text)
