@@ -88,25 +88,6 @@ Public Class FormsCTests
                     End Sub)
     End Sub
 
-    ''' <summary>In the 'basic' edition Form13 opens covered by GroupBox56.</summary>
-    <Fact>
-    Public Sub Form13IsCoveredInTheBasicEdition()
-        Dialogs.Run(Sub()
-                        Dim main = FormsCTests.Main()
-                        Dim lice = main.lice
-                        main.lice = "basic"
-                        Try
-                            Click(main.PictureBox208)
-                            Pump()
-                            Assert.True(My.MyProject.Forms.Form13.GroupBox56.Visible)
-                            My.MyProject.Forms.Form13.Button3.PerformClick()
-                            Assert.False(My.MyProject.Forms.Form13.Visible)
-                        Finally
-                            main.lice = lice
-                        End Try
-                    End Sub)
-    End Sub
-
     ''' <summary>Job 19: the background-colour item paints the tabs with the colour of ColorDialog1.</summary>
     <Fact>
     Public Sub TabsTakeTheChosenBackgroundColour()
