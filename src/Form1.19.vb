@@ -706,4 +706,110 @@ Partial Public Class Form1
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Takes the selected line out of the cart ListBox10 and totals the rest again, as Form10's
+    ''' Button46 does for a station's basket.
+    ''' </summary>
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        kolsabad = 0
+        ListBox10.Items.Remove(ListBox10.SelectedItem)
+        For i = 0 To ListBox10.Items.Count - 1
+            sabad = ListBox10.Items.Item(i).ToString.Split("-")
+            kolsabad = kolsabad + Val(sabad(1))
+        Next
+        TextBox9.Text = kolsabad
+    End Sub
+
+    ''' <summary>
+    ''' Adds the new item (name TextBox24, price TextBox25) to kala.cb as "name - price~", the
+    ''' record the snack lists, Form10 and the sales reports split on "~" and "-".
+    ''' </summary>
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        If TextBox24.Text = "" Then
+            MessageBox.Show("نام کالا را وارد نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\kala.cb", TextBox24.Text & " - " & TextBox25.Text & "~", True)
+            TextBox24.Text = ""
+            TextBox25.Text = "0"
+            Kalalist()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the item selected in ListBox11 from kala.cb; list index i is record i.
+    ''' </summary>
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        If ListBox11.SelectedIndex = -1 Then
+            MessageBox.Show("کالای مورد نظر را انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf MessageBox.Show("آیا مطمئنید ؟", "حذف کالا", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
+            Kalaset(ListBox11.SelectedIndex, "")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the item selected in ListBox11 by the name and price typed in TextBox24 and
+    ''' TextBox25.
+    ''' </summary>
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        If ListBox11.SelectedIndex = -1 Or TextBox24.Text = "" Then
+            MessageBox.Show("کالا را انتخاب و نام و قیمت جدید را وارد نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            Kalaset(ListBox11.SelectedIndex, TextBox24.Text & " - " & TextBox25.Text & "~")
+            TextBox24.Text = ""
+            TextBox25.Text = "0"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Rewrites kala.cb with record n replaced by the given text ("" deletes it), then refills
+    ''' the lists.
+    ''' </summary>
+    Private Sub Kalaset(ByVal n As Integer, ByVal record As String)
+        kvl = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\kala.cb").Split("~")
+        Dim kala As String = ""
+        For i = 0 To kvl.Length - 2
+            If i = n Then kala &= record Else kala &= kvl(i) & "~"
+        Next
+        My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\kala.cb", kala, False)
+        Kalalist()
+    End Sub
+
+    ''' <summary>
+    ''' Fills ListBox9 and ListBox11 from kala.cb as the snack-bar tab does when it is opened.
+    ''' </summary>
+    Private Sub Kalalist()
+        ListBox9.Items.Clear()
+        ListBox11.Items.Clear()
+        kvl = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\kala.cb").Split("~")
+        For i = 0 To kvl.Length - 2
+            ListBox9.Items.Add(kvl(i).Split("-")(0) & " - " & kvl(i).Split("-")(1))
+            ListBox11.Items.Add(kvl(i).Split("-")(0) & " - " & kvl(i).Split("-")(1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The item name may not hold the "-" and "~" that separate kala.cb's fields and records.
+    ''' </summary>
+    Private Sub TextBox24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox24.TextChanged
+        TextBox24.Text = TextBox24.Text.Replace("-", "").Replace("~", "")
+    End Sub
+
+    Private Sub TextBox25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox25.TextChanged
+        If IsNumeric(TextBox25.Text) = False Then
+            TextBox25.Text = "0"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A reminder for station 2 (station 3 below), which Form3 shows when that station's session
+    ''' is closed.
+    ''' </summary>
+    Private Sub PictureBox297_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox297.Click
+        note(2) = InputBox("یادآوری برای دستگاه 2", "یادآوری", note(2))
+    End Sub
+
+    Private Sub PictureBox298_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox298.Click
+        note(3) = InputBox("یادآوری برای دستگاه 3", "یادآوری", note(3))
+    End Sub
 End Class

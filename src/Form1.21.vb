@@ -253,7 +253,7 @@ Partial Public Class Form1
         Form12.Show()
     End Sub
 
-    Private Sub بروزرسانیToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles بروزرسانیToolStripMenuItem.Click
+    Private Sub بروزرسانیToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles بروزرسانیToolStripMenuItem.Click, ToolStripMenuItem1.Click, PictureBox290.Click
         Form12.Show()
     End Sub
     'khadamat vijeh

@@ -358,6 +358,53 @@ ta:
         End If
     End Sub
 
+    ''' <summary>
+    ''' Charges the selected customer's wallet: the amount in TextBox27 is taken off the balance in
+    ''' bedehkar.cb (a negative balance is credit, shown in Label435), logged in pardakht.cb and
+    ''' added to the day's cash, as Button38 does for a payment.
+    ''' </summary>
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        If ComboBox1.SelectedIndex = -1 Then
+            MessageBox.Show("ابتدا مشتری را انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Val(TextBox27.Text) <= 0 Then
+            MessageBox.Show("مبلغ شارژ را وارد نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            bedehi2 = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\bedehkar.cb").Split("~")
+            kolebedehkaran2 = ""
+            bedehkar3 = -1
+            For j = 0 To bedehi2.Length - 1
+                If bedehi2(j).Split("`")(0) = TextBox1.Text Then bedehkar3 = j
+            Next
+            For i = 0 To bedehi2.Length - 1
+                If i <> bedehkar3 Then kolebedehkaran2 &= bedehi2(i) & "~"
+            Next
+            If bedehkar3 <> -1 Then
+                kolebedehkaran2 &= TextBox1.Text & "`" & (Val(bedehi2(bedehkar3).Split("`")(1)) - Val(TextBox27.Text)).ToString
+            Else
+                kolebedehkaran2 &= TextBox1.Text & "`" & (-Val(TextBox27.Text)).ToString
+            End If
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\bedehkar.cb", kolebedehkaran2, False)
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\pardakht.cb", "~" & TextBox1.Text & "`" & My.Computer.Clock.LocalTime.ToString & " -- Mablagh " & TextBox27.Text & " Toman", True)
+            emrooz2 = My.Computer.Clock.LocalTime.Year.ToString & "-" & My.Computer.Clock.LocalTime.Month.ToString & "-" & My.Computer.Clock.LocalTime.Day.ToString & "-naghd.cb"
+            If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & emrooz2) = False Then My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & emrooz2, "0", False)
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & emrooz2, (Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & emrooz2)) + Val(TextBox27.Text)).ToString, False)
+            Label397.Text = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & emrooz2)
+            MessageBox.Show("کیف پول مشتری به مبلغ " & TextBox27.Text & " تومان شارژ شد", "شارژ کیف پول", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            TextBox27.Text = "0"
+            ' Reloads the caches and shows the customer again, with the new credit in Label435.
+            bedehkar2 = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\bedehkar.cb").Split("~")
+            pardakht = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\pardakht.cb").Split("~")
+            pard = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\pardakht.cb")
+            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub TextBox27_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
+        If IsNumeric(TextBox27.Text) = False Then
+            TextBox27.Text = "0"
+        End If
+    End Sub
+
     Private Sub دربارهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دربارهToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub

@@ -405,7 +405,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Both website items pass the same address to Process.Start, which lets the shell open it.
     ''' </summary>
-    Private Sub وبسایتToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles وبسایتToolStripMenuItem1.Click
+    Private Sub وبسایتToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles وبسایتToolStripMenuItem1.Click, Label409.Click, PictureBox289.Click
         Process.Start("www.vendor.example")
     End Sub
 
