@@ -149,23 +149,18 @@ Partial Public Class Form1
             If cnames(i) = "" Then cnames(i) = "`" & dc
         Next
 
-        ' The system code is worked out only when a code was bought: after an activation in this
-        ' run, the status and transfer menus ask for one restart (scode1 is still Nothing).
-        Dim ac1 As String = "", ac2 As String = ""
+        scode1 = SystemSerialNumber()
+        scode2 = CpuId()
+        For i = 0 To scode1.Length - 1
+            scodenew1 = scodenew1 + Asc(scode1(i))
+        Next
+        For i = 0 To scode2.Length - 1
+            scodenew2 = scodenew2 + Asc(scode2(i))
+        Next
+        Dim ac1 As String = scode1.Length.ToString & scodenew1.ToString
+        Dim ac2 As String = scode2.Length.ToString & (Val(scodenew2) + Val(scodenew1)).ToString
         Dim lc() As String = {""}
-        If My.Computer.FileSystem.FileExists(gc & "license.cb") Then
-            lc = My.Computer.FileSystem.ReadAllText(gc & "license.cb").Split("-")
-            scode1 = SystemSerialNumber()
-            scode2 = CpuId()
-            For i = 0 To scode1.Length - 1
-                scodenew1 = scodenew1 + Asc(scode1(i))
-            Next
-            For i = 0 To scode2.Length - 1
-                scodenew2 = scodenew2 + Asc(scode2(i))
-            Next
-            ac1 = scode1.Length.ToString & scodenew1.ToString
-            ac2 = scode2.Length.ToString & (Val(scodenew2) + Val(scodenew1)).ToString
-        End If
+        If My.Computer.FileSystem.FileExists(gc & "license.cb") Then lc = My.Computer.FileSystem.ReadAllText(gc & "license.cb").Split("-")
         Dim days As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MicrosoftM", Nothing)
         If lc.Length = 2 AndAlso lc(0) = ac1.Length.ToString & (Val(ac1) \ 2 + 35).ToString & ac1.Length.ToString AndAlso lc(1) = ac2.Length.ToString & (Val(ac2) \ 2 + 46).ToString & ac2.Length.ToString Then
             lice = "basic"
