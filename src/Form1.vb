@@ -148,6 +148,12 @@ Partial Public Class Form1
         For i = 1 To 36
             If cnames(i) = "" Then cnames(i) = "`" & dc
         Next
+        ' The window's summary: customers, as Button37 counts them, and today's cash and account
+        ' totals, as the payment handlers show them.
+        Label396.Text = My.Computer.FileSystem.ReadAllText(gc & "users.cb").Split("~").Length - 2
+        Dim today As String = gc & My.Computer.Clock.LocalTime.Year.ToString & "-" & My.Computer.Clock.LocalTime.Month.ToString & "-" & My.Computer.Clock.LocalTime.Day.ToString
+        If My.Computer.FileSystem.FileExists(today & "-naghd.cb") Then Label397.Text = My.Computer.FileSystem.ReadAllText(today & "-naghd.cb")
+        If My.Computer.FileSystem.FileExists(today & "-hesab.cb") Then Label398.Text = My.Computer.FileSystem.ReadAllText(today & "-hesab.cb")
 
         scode1 = SystemSerialNumber()
         scode2 = CpuId()

@@ -180,6 +180,14 @@ Public Class LoadTests
                         Assert.Equal(cash + 5000, Val(File.ReadAllText(day)))
                         Assert.Equal("0", main.TextBox27.Text)
                         main.TabControl1.SelectedIndex = 0
+                        ' Started again, the program shows the day's cash and the customer count.
+                        Dim again As New Form1()
+                        again.Show()
+                        Pump()
+                        Assert.Equal(File.ReadAllText(day), again.Label397.Text)
+                        Assert.Equal((File.ReadAllText(Path.Combine(Gc, "users.cb")).Split("~"c).Length - 2).ToString, again.Label396.Text)
+                        Assert.Contains("Wallet Owner-" & code, File.ReadAllText(Path.Combine(Gc, "users.cb")))
+                        again.Dispose()
                     End Sub)
     End Sub
 
