@@ -27,7 +27,9 @@ Public Class LoadTests
     <Fact>
     Public Sub FirstStartWritesTheDefaultsAndAsksForActivation()
         Dialogs.Run(Sub()
-                        If Directory.Exists(Gc) Then Directory.Delete(Gc, True)
+                        ' An empty home: the folder other tests wrote is put back at the end.
+                        If Directory.Exists(Gc & ".kept") Then Directory.Delete(Gc & ".kept", True)
+                        If Directory.Exists(Gc) Then Directory.Move(Gc, Gc & ".kept")
                         Dim f As New Form1()
                         f.Show()
                         Pump()
@@ -46,6 +48,10 @@ Public Class LoadTests
                         Next
                         My.MyProject.Forms.Form6.Close()
                         f.Dispose()
+                        If Directory.Exists(Gc & ".kept") Then
+                            Directory.Delete(Gc, True)
+                            Directory.Move(Gc & ".kept", Gc)
+                        End If
                     End Sub)
     End Sub
 
@@ -116,6 +122,9 @@ Public Class LoadTests
                         f.Button2.PerformClick()
                         Assert.False(f.Visible)
                         main.upgrade = 0
+                        main.ToolStripMenuItem1.PerformClick()
+                        Assert.True(My.MyProject.Forms.Form12.Visible)
+                        My.MyProject.Forms.Form12.Close()
                     End Sub)
     End Sub
 
