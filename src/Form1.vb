@@ -138,8 +138,6 @@ Partial Public Class Form1
         For i = 0 To 40 : alert(i) = -1 : Next
         ' Timer3 counts the extra controllers' time (Form1.7.vb); nothing else starts it.
         Timer3.Start()
-        ' Form2 preselects from cnames when dcstate is not "0"; Form18 saves it to cnames.cb.
-        If My.Computer.FileSystem.FileExists(gc & "cnames.cb") Then My.Computer.FileSystem.ReadAllText(gc & "cnames.cb").Split("~").CopyTo(cnames, 0)
         ' Timer5 mails the report every ComboBox4 index + 1 hours, as Form4 sets it after a save;
         ' index 10 is the once-a-day report that Timer1 sends.
         If mailset(6) = "True" And Val(mailset(3)) < 10 Then

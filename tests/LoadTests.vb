@@ -14,16 +14,6 @@ Public Class LoadTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>The snack-bar tabs as the Part11 designer places them, while it is not in the build.</summary>
-    Private Shared Sub SnackTabs(ByVal main As Form1)
-        If main.TabControl2.Parent Is Nothing Then
-            main.TabPage8.Controls.Add(main.TabControl2)
-            main.TabControl2.TabPages.AddRange({main.TabPage9, main.TabPage10, main.TabPage11})
-            main.TabPage11.Controls.Add(main.TabControl3)
-            main.TabControl3.TabPages.AddRange({main.TabPage13, main.TabPage12})
-        End If
-    End Sub
-
     <Fact>
     Public Sub FirstStartWritesTheDefaultsAndAsksForActivation()
         Dialogs.Run(Sub()
@@ -59,7 +49,6 @@ Public Class LoadTests
     Public Sub DemoCodeOpensTheDemoEdition()
         Dialogs.Run(Sub()
                         Dim main = LoadTests.Main()
-                        SnackTabs(main)
                         Dim f = My.MyProject.Forms.Form6
                         f.Show()
                         f.TextBox2.Text = "demo"
@@ -132,6 +121,8 @@ Public Class LoadTests
     Public Sub SnackItemsAreAddedEditedAndRemoved()
         Dialogs.Run(Sub()
                         Dim main = LoadTests.Main()
+                        main.TabControl1.SelectedTab = main.TabPage8
+                        main.TabControl2.SelectedTab = main.TabPage10
                         main.TextBox24.Text = "چای-~"
                         main.TextBox25.Text = "x"
                         Assert.Equal("چای", main.TextBox24.Text)
@@ -139,6 +130,7 @@ Public Class LoadTests
                         main.TextBox25.Text = "3000"
                         main.Button47.PerformClick()
                         Assert.EndsWith("~چای - 3000~", File.ReadAllText(Path.Combine(Gc, "kala.cb")))
+                        main.TabControl2.SelectedTab = main.TabPage9
                         main.ListBox9.SelectedIndex = main.ListBox9.Items.Count - 1
                         main.Button45.PerformClick()
                         main.Button45.PerformClick()
@@ -146,6 +138,7 @@ Public Class LoadTests
                         main.ListBox10.SelectedIndex = 0
                         main.Button46.PerformClick()
                         Assert.Equal("3000", main.TextBox9.Text)
+                        main.TabControl2.SelectedTab = main.TabPage10
                         main.ListBox11.SelectedIndex = main.ListBox11.Items.Count - 1
                         main.TextBox24.Text = "قهوه"
                         main.TextBox25.Text = "4000"
@@ -158,6 +151,7 @@ Public Class LoadTests
                         main.ListBox11.SelectedIndex = -1
                         main.Button48.PerformClick()
                         Assert.Contains("کالای مورد نظر را انتخاب نمایید", Messages)
+                        main.TabControl1.SelectedIndex = 0
                     End Sub)
     End Sub
 
@@ -225,11 +219,11 @@ Public Class LoadTests
     Public Sub SalesReportTabsAndStationReminders()
         Dialogs.Run(Sub()
                         Dim main = LoadTests.Main()
+                        main.TabControl1.SelectedTab = main.TabPage8
+                        main.TabControl2.SelectedTab = main.TabPage9
                         main.TextBox9.Text = "2500"
                         main.RadioButton1.Checked = True
                         main.Button44.PerformClick()
-                        SnackTabs(main)
-                        main.TabControl1.SelectedIndex = 7
                         main.TabControl2.SelectedTab = main.TabPage11
                         main.ListBox7.Items.Clear()
                         main.TabControl3.SelectedTab = main.TabPage13
