@@ -148,7 +148,7 @@ Partial Public Class Form1
         myEncoderParameters.Param(0) = myEncoderParameter
         ' The file is named by TextBox1's text plus ".jpg" in the photos folder, overwriting any
         ' earlier photo for that code. The photos folder must already exist.
-        img.Save(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Game Club\photos\" + TextBox1.Text + ".jpg", jgpEncoder, myEncoderParameters)
+        img.Save((My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Game Club\photos\" + TextBox1.Text + ".jpg").Replace("\", System.IO.Path.DirectorySeparatorChar), jgpEncoder, myEncoderParameters)
         ' Points the preview at the saved copy, so clicking it opens the compressed file rather
         ' than the original.
         PictureBox152.ImageLocation = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Game Club\photos\" + TextBox1.Text + ".jpg"

@@ -48,7 +48,7 @@ Partial Public Class Form1
                 myEncoderParameter = New EncoderParameter(myEncoder, 30)
                 myEncoderParameter = New EncoderParameter(myEncoder, 30)
                 myEncoderParameters.Param(0) = myEncoderParameter
-                img.Save(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\photos\" & Label365.Text & ".jpg", _myImageCodecInfo, myEncoderParameters)
+                img.Save((My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\photos\" & Label365.Text & ".jpg").Replace("\", System.IO.Path.DirectorySeparatorChar), _myImageCodecInfo, myEncoderParameters)
             End If
             MessageBox.Show("کاربر جدید ثبت شد", "کابر جدید", MessageBoxButtons.OK, MessageBoxIcon.Information)
             luser = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\users.cb").Split("~")

@@ -8,9 +8,12 @@ Friend Module Dialogs
     Friend ReadOnly Messages As New List(Of String)
     Friend ReadOnly Answers As New Queue(Of DialogResult)
     Friend ReadOnly Inputs As New Queue(Of String)
+    ''' <summary>Paths typed into the open/save and folder dialogs, in order; with none queued a dialog is cancelled.</summary>
+    Friend ReadOnly Paths As New Queue(Of String)
     Private WithEvents Clock As Timer
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private UiThread As Threading.Thread
+    Private Pressing As Form
 
     ''' <summary>Runs a test's body on the forms' thread with fresh answers; throws what it threw.</summary>
     Friend Sub Run(ByVal body As Action)
@@ -31,6 +34,7 @@ Friend Module Dialogs
                          Messages.Clear()
                          Answers.Clear()
                          Inputs.Clear()
+                         Paths.Clear()
                          Clock.Start()
                          body()
                      Catch ex As Exception
@@ -51,8 +55,36 @@ Friend Module Dialogs
             ElseIf f.GetType() Is GetType(Form) Then
                 f.Controls.OfType(Of TextBox)().First().Text = If(Inputs.Count > 0, Inputs.Dequeue(), "")
                 f.DialogResult = DialogResult.OK
+            ElseIf f.GetType().Name = "DialogForm" And f IsNot Pressing Then
+                AnswerFileDialog(f)
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono's open/save dialog takes the queued path as if typed into its file name box and presses
+    ''' its Open/Save button (so FileOk is raised as for a user); the folder dialog takes it as the
+    ''' selected folder and presses OK. The press is posted, as Mono does not tick this Clock again
+    ''' while it is in Clock_Tick, and FileOk may show a message box.
+    ''' </summary>
+    Private Sub AnswerFileDialog(ByVal f As Form)
+        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim owner = f.GetType().GetField("owner", Hidden).GetValue(f), press As Button
+        If Paths.Count = 0 Then
+            f.DialogResult = DialogResult.Cancel
+            Return
+        ElseIf TypeOf owner Is FolderBrowserDialog Then
+            GetType(FolderBrowserDialog).GetField("selectedPath", Hidden).SetValue(owner, Paths.Dequeue())
+            press = GetType(FolderBrowserDialog).GetField("okButton", Hidden).GetValue(owner)
+        Else
+            CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(owner), ComboBox).Text = Paths.Dequeue()
+            press = GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(owner)
+        End If
+        Pressing = f
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Pressing = Nothing
+                                            press.PerformClick()
+                                        End Sub))
     End Sub
 
     ''' <summary>Lets the program's timers and queued events run for the given time.</summary>
