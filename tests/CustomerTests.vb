@@ -44,6 +44,15 @@ Public Class CustomerTests
         Return code
     End Function
 
+    ''' <summary>Sets the referrals that make a referrer special (setting 6 months) on the settings page.</summary>
+    Private Shared Sub Referrals(ByVal main As Form1, ByVal count As String)
+        Inputs.Enqueue(main.pw2)
+        main.ToolStripMenuItem7.PerformClick()
+        Pump()
+        My.MyProject.Forms.Form4.TextBox7.Text = count
+        My.MyProject.Forms.Form4.Button1.PerformClick()
+    End Sub
+
     ''' <summary>Opens the accounts tab with the password and selects the code by typing it and pressing Enter.</summary>
     Private Shared Sub Account(ByVal main As Form1, ByVal code As String)
         Inputs.Enqueue(main.setting(3))
@@ -67,8 +76,14 @@ Public Class CustomerTests
                         Assert.True(File.Exists(Path.Combine(Gc, "photos", code & ".jpg")))
                         Assert.Contains(referrer & " Test`1`0", Read("moaref.cb"))
                         Assert.Equal(CStr(Val(code) + 1), main.Label365.Text)
+                        Assert.DoesNotContain("~`", Read("moaref.cb"))
+                        ' With two referrals needed (Form4), the second makes the referrer special.
+                        Referrals(main, "2")
                         Register(main, "Reza", "0936", referrer & " Test")
-                        Assert.Contains(referrer & " Test`2`0", Read("moaref.cb"))
+                        Referrals(main, "1")
+                        Assert.Contains(" کاربر شماره " & first & " در لیست ویژه قرار گرفت ", Messages)
+                        Assert.EndsWith("~" & first, Read("vijeh.cb"))
+                        Assert.Contains(referrer & " Test`0`" & (Date.Now.Month Mod 12 + 1) & "/" & Date.Now.Day, Read("moaref.cb"))
                     End Sub)
     End Sub
 
@@ -119,6 +134,9 @@ Public Class CustomerTests
                         main.TextBox6.Text = "700"
                         main.Button40.PerformClick()
                         Assert.Contains("مشتری انتخاب نشده است", Messages)
+                        main.TabControl1.SelectedIndex = 3
+                        main.TextBox4.Text = "09a"
+                        Assert.Equal("0", main.TextBox4.Text)
                         main.TabControl1.SelectedIndex = 0
                         Dim code = Register(main, "Nodebt", "0913")
                         Account(main, code)
