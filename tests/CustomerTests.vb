@@ -18,7 +18,7 @@ Public Class CustomerTests
 
     ''' <summary>A picture of the user's own, as the photo dialogs would pick it.</summary>
     Private Shared Function Picture() As String
-        Dim p = Path.Combine(Path.GetTempPath(), "jobsB-face.bmp")
+        Dim p = Path.Combine(Path.GetTempPath(), "club6-photo.bmp")
         Using b As New System.Drawing.Bitmap(16, 16)
             b.Save(p, System.Drawing.Imaging.ImageFormat.Bmp)
         End Using
@@ -44,7 +44,7 @@ Public Class CustomerTests
         Return code
     End Function
 
-    ''' <summary>Sets the referrals that make a referrer special (setting 6 months) on the settings page.</summary>
+    ''' <summary>Sets, on the settings page, how many referrals make a referrer special.</summary>
     Private Shared Sub Referrals(ByVal main As Form1, ByVal count As String)
         Inputs.Enqueue(main.pw2)
         main.ToolStripMenuItem7.PerformClick()
@@ -161,7 +161,7 @@ Public Class CustomerTests
                         Assert.EndsWith("~" & code, Read("vijeh.cb"))
                         main.Button39.PerformClick()
                         Assert.False(main.Label8.Visible)
-                        Assert.DoesNotContain("~" & code, Read("vijeh.cb").Split("~"c).Select(Function(c) "~" & c))
+                        Assert.DoesNotContain(code, Read("vijeh.cb").Split("~"c))
                         Inputs.Enqueue("Renamed Person")
                         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PictureBox336, {EventArgs.Empty})
                         Assert.Contains("~Renamed Person-" & code & "-0914~", Read("users.cb"))
@@ -190,7 +190,7 @@ Public Class CustomerTests
         Dialogs.Run(Sub()
                         Dim main = CustomerTests.Main()
                         Dim code = Register(main, "Saved", "0915", photo:=Picture())
-                        Dim target = Path.Combine(Path.GetTempPath(), "jobsB-backup-" & Date.Now.Ticks)
+                        Dim target = Path.Combine(Path.GetTempPath(), "club6-backup-" & Date.Now.Ticks)
                         Directory.CreateDirectory(target)
                         Paths.Enqueue(target)
                         main.پشتیبانگیریازToolStripMenuItem.PerformClick()
@@ -217,6 +217,8 @@ Public Class CustomerTests
                         Pump()
                         Assert.Contains("اطلاعات با موفقیت بازیابی شد", Messages)
                         Assert.Equal(users, Read("users.cb"))
+                        Assert.True(main.IsDisposed)
+                        Directory.Delete(target, True)
                     End Sub)
     End Sub
 

@@ -70,7 +70,9 @@ Friend Module Dialogs
     Private Sub AnswerFileDialog(ByVal f As Form)
         Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim owner = f.GetType().GetField("owner", Hidden).GetValue(f), press As Button
-        If Paths.Count = 0 Then
+        If Not TypeOf owner Is FileDialog And Not TypeOf owner Is FolderBrowserDialog Then
+            Return
+        ElseIf Paths.Count = 0 Then
             f.DialogResult = DialogResult.Cancel
             Return
         ElseIf TypeOf owner Is FolderBrowserDialog Then
