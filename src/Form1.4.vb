@@ -48,7 +48,7 @@ Partial Public Class Form1
                 myEncoderParameter = New EncoderParameter(myEncoder, 30)
                 myEncoderParameter = New EncoderParameter(myEncoder, 30)
                 myEncoderParameters.Param(0) = myEncoderParameter
-                img.Save(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\photos\" & Label365.Text & ".jpg", _myImageCodecInfo, myEncoderParameters)
+                img.Save((My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\photos\" & Label365.Text & ".jpg").Replace("\", System.IO.Path.DirectorySeparatorChar), _myImageCodecInfo, myEncoderParameters)
             End If
             MessageBox.Show("کاربر جدید ثبت شد", "کابر جدید", MessageBoxButtons.OK, MessageBoxIcon.Information)
             luser = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\users.cb").Split("~")
@@ -64,6 +64,8 @@ Partial Public Class Form1
             ' The displayed customer count is the split length minus two.
             Label396.Text = unumber.Length - 2
             PictureBox201.ImageLocation = ""
+            ' Without a chosen referrer there is no referral to count.
+            If ComboBox3.SelectedIndex = -1 Then Exit Sub
             '=================== Set moaref ================'
             kolemoaref = ""
             ' A value of -1 means the selected referrer has no record in the referral file yet.
