@@ -442,10 +442,10 @@ Partial Public Class Form1
                     ' without a time part. Val reads the amount before the first "T", so
                     ' "1500T..." adds 1500.
                     If klog(i).Contains(System.DateTime.Today) Then kve += Val(klog(i).Split("T")(0))
-                    ' Str adds a leading space to the day number, which Replace removes so that
-                    ' the text can match the month/day/year pattern in the log.
-                    If klog(i).Contains(My.Computer.Clock.LocalTime.Month.ToString & "/" & Str(My.Computer.Clock.LocalTime.Day - 1).Replace(" ", "") & "/" & My.Computer.Clock.LocalTime.Year.ToString) Then kvd += Val(klog(i).Split("T")(0))
-                    If klog(i).Contains(DateTimePicker3.Value.Month.ToString & "/" & DateTimePicker3.Value.Day.ToString & "/" & DateTimePicker3.Value.Year.ToString) Then kvs += Val(klog(i).Split("T")(0))
+                    ' Yesterday and the picked date are matched in the short date form the log's
+                    ' time stamps are written in.
+                    If klog(i).Contains(My.Computer.Clock.LocalTime.AddDays(-1).ToShortDateString) Then kvd += Val(klog(i).Split("T")(0))
+                    If klog(i).Contains(DateTimePicker3.Value.ToShortDateString) Then kvs += Val(klog(i).Split("T")(0))
                 Next
                 ' The three sums are shown and then reset to 0, so the next visit to this tab
                 ' totals from scratch instead of adding to these values.
