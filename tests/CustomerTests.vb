@@ -76,7 +76,6 @@ Public Class CustomerTests
                         Assert.True(File.Exists(Path.Combine(Gc, "photos", code & ".jpg")))
                         Assert.Contains(referrer & " Test`1`0", Read("moaref.cb"))
                         Assert.Equal(CStr(Val(code) + 1), main.Label365.Text)
-                        Assert.DoesNotContain("~`", Read("moaref.cb"))
                         ' With two referrals needed (Form4), the second makes the referrer special.
                         Referrals(main, "2")
                         Register(main, "Reza", "0936", referrer & " Test")

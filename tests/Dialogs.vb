@@ -98,3 +98,19 @@ Friend Module Dialogs
         Loop
     End Sub
 End Module
+
+''' <summary>
+''' The tests share the program's one Form1 and its data folder, as a user's day does: they run in
+''' a fixed order (classes, then tests, by name), so that each run meets the same state.
+''' </summary>
+Public Class ByName
+    Implements ITestCollectionOrderer, Xunit.Sdk.ITestCaseOrderer
+
+    Public Function OrderTestCollections(ByVal testCollections As IEnumerable(Of Xunit.Abstractions.ITestCollection)) As IEnumerable(Of Xunit.Abstractions.ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return testCollections.OrderBy(Function(c) c.DisplayName, StringComparer.Ordinal)
+    End Function
+
+    Public Function OrderTestCases(Of TTestCase As Xunit.Abstractions.ITestCase)(ByVal testCases As IEnumerable(Of TTestCase)) As IEnumerable(Of TTestCase) Implements Xunit.Sdk.ITestCaseOrderer.OrderTestCases
+        Return testCases.OrderBy(Function(t) t.TestMethod.Method.Name, StringComparer.Ordinal)
+    End Function
+End Class

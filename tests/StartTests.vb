@@ -1,4 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("club6.ByName", "club6.Tests")>
+<Assembly: TestCaseOrderer("club6.ByName", "club6.Tests")>
 
 ''' <summary>Job 1: the program's start.</summary>
 Public Class StartTests
