@@ -1,0 +1,61 @@
+''' <summary>The jobs that run through the stand-ins under stubs/: the alert sound (job 3) and the mail reports (job 16).</summary>
+Public Class StubsTests
+
+    Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
+
+    Private Shared Function Main() As Form1
+        Dim f = My.MyProject.Forms.Form1
+        f.Show()
+        Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub StationAlertPlaysItsSound()
+        Dialogs.Run(Sub()
+                        Dim main = StubsTests.Main()
+                        Dim errors As New List(Of Exception)
+                        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
+                        AddHandler Application.ThreadException, handler
+                        Try
+                            Dim activation = My.MyProject.Forms.Form6
+                            activation.Show()
+                            activation.TextBox2.Text = "demo"
+                            activation.Button1.PerformClick()
+                            ' The demo path starts the station clocks (already running once Part11's tabs are in).
+                            main.Timer1.Start()
+                            main.dr = 3
+                            main.alert(1) = "0"
+                            main.onof(1) = 1
+                            Pump(1500)
+                            main.onof(1) = 0
+                        Finally
+                            RemoveHandler Application.ThreadException, handler
+                        End Try
+                        Assert.Empty(errors)
+                        Assert.Contains("دستگاه شماره 1 ---- 0 دقیقه  ", My.MyProject.Forms.Form9.ListBox1.Items.Cast(Of String)())
+                        My.MyProject.Forms.Form9.Close()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingReportMailIsRefusedOutsideTheProEdition()
+        Dialogs.Run(Sub()
+                        Dim main = StubsTests.Main()
+                        File.Delete(Path.Combine(Gc, "mailtext.cb"))
+                        main.ارسالگزارشپایانیصندوقدرروزجاریبهمدیرمرکزToolStripMenuItem.PerformClick()
+                        Pump()
+                        Assert.Contains("امکان استفاده از این قابلیت فقط در نسخه حرفه ای موجود میباشد", Messages)
+                        ' Timer5 and the daily report in Timer1 mail only in the "ultim" edition too.
+                        Dim interval = main.Timer5.Interval
+                        main.Timer5.Interval = 20
+                        main.Timer5.Start()
+                        Pump()
+                        main.Timer5.Stop()
+                        main.Timer5.Interval = interval
+                        Assert.False(File.Exists(Path.Combine(Gc, "mailtext.cb")))
+                        Assert.Empty(Process.GetProcessesByName("GameClub SendMail"))
+                    End Sub)
+    End Sub
+
+End Class
