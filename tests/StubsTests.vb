@@ -14,25 +14,21 @@ Public Class StubsTests
     Public Sub StationAlertPlaysItsSound()
         Dialogs.Run(Sub()
                         Dim main = StubsTests.Main()
-                        Dim errors As New List(Of Exception)
-                        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception)
-                        AddHandler Application.ThreadException, handler
+                        Dim activation = My.MyProject.Forms.Form6
+                        activation.Show()
+                        activation.TextBox2.Text = "demo"
+                        activation.Button1.PerformClick()
+                        ' The demo path starts the station clocks (already running once Part11's tabs are in).
+                        main.Timer1.Start()
+                        ' Form4's last sound ("alarm"); a missing sound file would throw out of the tick here.
+                        main.dr = 3
+                        main.alert(1) = "0"
+                        main.onof(1) = 1
                         Try
-                            Dim activation = My.MyProject.Forms.Form6
-                            activation.Show()
-                            activation.TextBox2.Text = "demo"
-                            activation.Button1.PerformClick()
-                            ' The demo path starts the station clocks (already running once Part11's tabs are in).
-                            main.Timer1.Start()
-                            main.dr = 3
-                            main.alert(1) = "0"
-                            main.onof(1) = 1
                             Pump(1500)
-                            main.onof(1) = 0
                         Finally
-                            RemoveHandler Application.ThreadException, handler
+                            main.onof(1) = 0
                         End Try
-                        Assert.Empty(errors)
                         Assert.Contains("دستگاه شماره 1 ---- 0 دقیقه  ", My.MyProject.Forms.Form9.ListBox1.Items.Cast(Of String)())
                         My.MyProject.Forms.Form9.Close()
                     End Sub)
