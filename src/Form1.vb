@@ -110,7 +110,7 @@ Partial Public Class Form1
             "kala.cb", "لواشک        -        500~ساندویچ       -       8200~اسنک گوشت      -      1000~", "temp\index.txt", "", "photos\index.txt", "", _
             "customs.cb", "1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 1`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 2`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 3`1000~500~800~123~123~1~1~1000~2000~3000~4000~تعریف نشده 4", _
             "print.cb", "مرکز بازی های رایانه ای~0", "mailset.cb", "~~~10~0~0~False", "pw2.cb", "123", "dc.cb", "0", "dr.cb", "0", "dcstate.cb", "0", "rondset.cb", "0", "debp.cb", "0", _
-            "shconsoles.cb", "1,True,True,True,True,True,True,True,True,True,True,True,True", "mailcounter.cb", "0", "em.cb", "", "consoles.cb", "0~0~0~0~0~0~0~0~0~0~0~0~" & My.Computer.Clock.LocalTime.ToString}
+            "shconsoles.cb", "1,True,True,True,True,True,True,True,True,True,True,True,True", "mailcounter.cb", "0", "em.cb", "", "backupsett.cb", "False~", "consoles.cb", "0~0~0~0~0~0~0~0~0~0~0~0~" & My.Computer.Clock.LocalTime.ToString}
         For i = 0 To defaults.Length - 1 Step 2
             If Not My.Computer.FileSystem.FileExists(gc & defaults(i)) Then My.Computer.FileSystem.WriteAllText(gc & defaults(i), defaults(i + 1), False)
         Next

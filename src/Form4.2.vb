@@ -51,7 +51,6 @@ Partial Public Class Form4
     ''' <summary>
     ''' Fills the page from the Game Club files that Button1 writes and Form1's Load reads, so that a
     ''' save keeps the fields the page does not show (setting(1), fields 1 and 3 to 6 of the rates).
-    ''' backupsett.cb, which nothing else writes, starts as "False~" (no automatic backup, no folder).
     ''' </summary>
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim gc As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\"
@@ -68,7 +67,6 @@ Partial Public Class Form4
         setting10 = customs(1).Split("~")
         setting11 = customs(2).Split("~")
         setting12 = customs(3).Split("~")
-        If Not My.Computer.FileSystem.FileExists(gc & "backupsett.cb") Then My.Computer.FileSystem.WriteAllText(gc & "backupsett.cb", "False~", False)
         backupsett = My.Computer.FileSystem.ReadAllText(gc & "backupsett.cb").Split("~")
 
         TextBox1.Text = setting3(0)
