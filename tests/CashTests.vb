@@ -4,9 +4,7 @@ Public Class CashTests
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
     Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
+        Dim f = ShowMain()
         f.TabControl1.SelectedIndex = 0
         Return f
     End Function

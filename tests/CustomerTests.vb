@@ -5,9 +5,7 @@ Public Class CustomerTests
     Private Shared ReadOnly Today As String = Path.Combine(Gc, Date.Now.Year & "-" & Date.Now.Month & "-" & Date.Now.Day)
 
     Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
+        Dim f = ShowMain()
         f.TabControl1.SelectedIndex = 0
         Return f
     End Function

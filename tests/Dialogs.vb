@@ -89,6 +89,19 @@ Friend Module Dialogs
                                         End Sub))
     End Sub
 
+    ''' <summary>The program's main window, shown as My.Application shows it at start.</summary>
+    Friend Function ShowMain() As Form1
+        Dim f = My.MyProject.Forms.Form1
+        f.Show()
+        Pump()
+        Return f
+    End Function
+
+    ''' <summary>A click on a picture box or label, which have no PerformClick.</summary>
+    Friend Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Lets the program's timers and queued events run for the given time.</summary>
     Friend Sub Pump(Optional ByVal milliseconds As Integer = 200)
         Dim until = Date.Now.AddMilliseconds(milliseconds)

@@ -18,10 +18,6 @@ Public Class FormsATests
         GetType(Form1).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main.Timer1, EventArgs.Empty})
     End Sub
 
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub Form11AlertIsListedInForm9WhenTheStationReachesIt()
         Dialogs.Run(Sub()

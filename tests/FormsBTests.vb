@@ -3,17 +3,10 @@ Public Class FormsBTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     <Fact>
     Public Sub Form16TransferDisablesTheActivation()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         File.WriteAllText(Path.Combine(Gc, "license.cb"), "a-11-b-22-s3")
                         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "MicrosoftM", "3%0$'1%", Microsoft.Win32.RegistryValueKind.String)
                         ' Unactivated, the menu only says that transfer is in the professional edition.
@@ -37,7 +30,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub Form17ListsTheMailedReports()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         File.WriteAllText(Path.Combine(Gc, "mailcounter.cb"), "2")
                         File.WriteAllText(Path.Combine(Gc, "maillog.cb"), "1/1/2026 10:00~report 0~boss@club.test" & vbCrLf & "1/1/2026 11:00~report 1~boss@club.test" & vbCrLf)
                         main.گزارشایمیلهایارسالیبهمدیرToolStripMenuItem.PerformClick()
@@ -53,7 +46,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub Form18SetsAStationsDefaultDevice()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         Dim settings = My.MyProject.Forms.Form4
                         settings.Show()
                         settings.ComboBox5.SelectedIndex = 1
@@ -73,7 +66,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub Form20ListsNamePhoneAndDebt()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         File.WriteAllText(Path.Combine(Gc, "users.cb"), "a-100-1~Ali Rezaei-101-0912~Sara Ahmadi-102-0935~")
                         File.WriteAllText(Path.Combine(Gc, "bedehkar.cb"), "0`0~101`7000~102`0")
                         main.گزارشگیریناموتلفنوبدهیمشتریانToolStripMenuItem.PerformClick()
@@ -88,7 +81,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub LoginForm1RightPasswordUnlocks()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         main.LockToolStripMenuItem.PerformClick()
                         main.OpenToolStripMenuItem.PerformClick()
                         Pump()
@@ -104,7 +97,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub LoginForm1WrongPasswordIsRefused()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         main.LockToolStripMenuItem.PerformClick()
                         main.OpenToolStripMenuItem.PerformClick()
                         Pump()
@@ -122,7 +115,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub AboutBox1ShowsTheAssemblyInfo()
         Dialogs.Run(Sub()
-                        Dim main = FormsBTests.Main()
+                        Dim main = ShowMain()
                         main.AboutToolStripMenuItem.PerformClick()
                         Pump()
                         Dim f = My.MyProject.Forms.AboutBox1

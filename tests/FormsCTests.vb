@@ -3,24 +3,13 @@ Public Class FormsCTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     ''' <summary>Clicks a label or picture box as the user would.</summary>
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Job 20: the tray's Exit starts GC-Backup, which writes its backup, and shows Form8;
     ''' its No keeps the program running (its Yes ends the process with End, so it is not pressed here).</summary>
     <Fact>
     Public Sub Form8ExitStartsTheBackupAndAsks()
         Dialogs.Run(Sub()
-                        Dim main = FormsCTests.Main()
+                        Dim main = ShowMain()
                         Dim target = Path.Combine(Path.GetTempPath(), "formsC-backup")
                         If Directory.Exists(target) Then Directory.Delete(target, True)
                         Directory.CreateDirectory(target)
@@ -45,7 +34,7 @@ Public Class FormsCTests
     <Fact>
     Public Sub Form12ShowsTheInstalledVersion()
         Dialogs.Run(Sub()
-                        Dim main = FormsCTests.Main()
+                        Dim main = ShowMain()
                         Click(main.PictureBox335)
                         Pump()
                         Dim f = My.MyProject.Forms.Form12
@@ -64,7 +53,7 @@ Public Class FormsCTests
     <Fact>
     Public Sub Form13QueuesACustomer()
         Dialogs.Run(Sub()
-                        Dim main = FormsCTests.Main()
+                        Dim main = ShowMain()
                         File.Delete(Path.Combine(Gc, "saf.cb"))
                         Click(main.Label419)
                         Pump()
@@ -92,7 +81,7 @@ Public Class FormsCTests
     <Fact>
     Public Sub TabsTakeTheChosenBackgroundColour()
         Dialogs.Run(Sub()
-                        Dim main = FormsCTests.Main()
+                        Dim main = ShowMain()
                         main.ColorDialog1.Color = Drawing.Color.Red
                         Dim closer As New Timer With {.Interval = 100}
                         AddHandler closer.Tick, Sub()

@@ -3,17 +3,6 @@ Public Class LoadTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub FirstStartWritesTheDefaultsAndAsksForActivation()
         Dialogs.Run(Sub()
@@ -48,7 +37,7 @@ Public Class LoadTests
     <Fact>
     Public Sub DemoCodeOpensTheDemoEdition()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         Dim f = My.MyProject.Forms.Form6
                         f.Show()
                         f.TextBox2.Text = "demo"
@@ -71,7 +60,7 @@ Public Class LoadTests
     <Fact>
     Public Sub WrongActivationCodeIsRefused()
         Dialogs.Run(Sub()
-                        LoadTests.Main()
+                        ShowMain()
                         If File.Exists(Path.Combine(Gc, "license.cb")) Then File.Delete(Path.Combine(Gc, "license.cb"))
                         Dim f = My.MyProject.Forms.Form6
                         f.Show()
@@ -91,7 +80,7 @@ Public Class LoadTests
     <Fact>
     Public Sub LicenceMenusWithoutABoughtCode()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         main.lice = "demo"
                         If File.Exists(Path.Combine(Gc, "license.cb")) Then File.Delete(Path.Combine(Gc, "license.cb"))
                         main.ToolStripMenuItem8.PerformClick()
@@ -125,7 +114,7 @@ Public Class LoadTests
     <Fact>
     Public Sub SnackItemsAreAddedEditedAndRemoved()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         main.TabControl1.SelectedTab = main.TabPage8
                         main.TabControl2.SelectedTab = main.TabPage10
                         main.TextBox24.Text = "چای-~"
@@ -163,7 +152,7 @@ Public Class LoadTests
     <Fact>
     Public Sub WalletChargeBecomesTheCustomersCredit()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         main.TabControl1.SelectedIndex = 0
                         main.TabControl1.SelectedIndex = 3
                         Dim code = main.Label365.Text
@@ -202,7 +191,7 @@ Public Class LoadTests
     <Fact>
     Public Sub ConsoleReportResetNeedsThePassword()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         Inputs.Enqueue(main.setting(3))
                         main.TabControl1.SelectedIndex = 5
                         Answers.Enqueue(DialogResult.Yes)
@@ -223,7 +212,7 @@ Public Class LoadTests
     <Fact>
     Public Sub SalesReportTabsAndStationReminders()
         Dialogs.Run(Sub()
-                        Dim main = LoadTests.Main()
+                        Dim main = ShowMain()
                         main.TabControl1.SelectedTab = main.TabPage8
                         main.TabControl2.SelectedTab = main.TabPage9
                         main.TextBox9.Text = "2500"

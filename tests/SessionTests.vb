@@ -3,13 +3,6 @@ Public Class SessionTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     ''' <summary>The day's file the program names year-month-day-kind.cb.</summary>
     Private Shared Function Day(ByVal kind As String) As String
         Return Path.Combine(Gc, Date.Now.Year & "-" & Date.Now.Month & "-" & Date.Now.Day & "-" & kind & ".cb")
@@ -56,10 +49,6 @@ Public Class SessionTests
         Return My.MyProject.Forms.Form3
     End Function
 
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Key(ByVal f As Form, ByVal k As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
     End Sub
@@ -67,7 +56,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form2StartsASessionForACustomer()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim code = NewCustomer(main)
                         Dim running = Val(main.Label421.Text)
                         main.Button2.PerformClick()
@@ -104,7 +93,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form2RefusesAnUnknownCodeAndGivesBackForm1()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         main.Button5.PerformClick()
                         Pump()
                         Dim f = My.MyProject.Forms.Form2
@@ -130,7 +119,7 @@ Public Class SessionTests
     <Fact>
     Public Sub ExtraControllerIsChargedIntoTheDaysCash()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim before = Number(Day("naghd"))
                         main.CheckBox2.Checked = True
                         Pump(1300)
@@ -151,7 +140,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form3ClosesAWalkInForCash()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim cash = Number(Day("naghd"))
                         Dim ps4 = CInt(Val(File.ReadAllText(Path.Combine(Gc, "consoles.cb")).Split("~"c)(1)))
                         Start(main.Button3, "0", 1, 30, "1000")
@@ -181,7 +170,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form3ChargesACustomersAccountOrSplitsThePayment()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim code = NewCustomer(main)
                         Dim account = Number(Day("hesab"))
                         Start(main.Button4, code, 1, 0)
@@ -211,7 +200,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form3PrintsNoReceiptWithoutActivation()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim png = Path.Combine(Path.GetTempPath(), "jobsA-receipt.png")
                         File.Delete(png)
                         Environment.SetEnvironmentVariable("CLUB6_PRINTFILE", png)
@@ -241,7 +230,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form3Button4ClosesUnpaid()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Dim cash = Number(Day("naghd"))
                         Start(main.Button5, "0", 2, 0)
                         Dim f = Close(main.Button5)
@@ -260,7 +249,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form3Button5MovesTheSessionToAnotherStation()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Start(main.Button11, "0", 1, 0)
                         Dim f = Close(main.Button11)
                         Answers.Enqueue(DialogResult.Yes)
@@ -286,7 +275,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Form10ChargesTheBasketToTheStation()
         Dialogs.Run(Sub()
-                        Dim main = SessionTests.Main()
+                        Dim main = ShowMain()
                         Start(main.Button6, "0", 0, 0)
                         Click(main.PictureBox214)
                         Pump()

@@ -3,13 +3,6 @@ Public Class SettingsTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     ''' <summary>The settings menu item, behind the password pw2.</summary>
     Private Shared Function OpenSettings(ByVal main As Form1) As Form4
         Inputs.Enqueue(main.pw2)
@@ -21,7 +14,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsAreSavedAndReadBack()
         Dialogs.Run(Sub()
-                        Dim main = SettingsTests.Main()
+                        Dim main = ShowMain()
                         Dim f = OpenSettings(main)
                         Assert.True(f.Visible)
                         Assert.Equal(main.setting(0), f.TextBox22.Text)
@@ -65,7 +58,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsRefuseAWrongPasswordAndNonNumericRates()
         Dialogs.Run(Sub()
-                        Dim main = SettingsTests.Main()
+                        Dim main = ShowMain()
                         Inputs.Enqueue(main.pw2 & "x")
                         main.ToolStripMenuItem7.PerformClick()
                         Pump()
@@ -81,7 +74,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub ResetAsksTwiceThenRewritesTheDefaults()
         Dialogs.Run(Sub()
-                        Dim main = SettingsTests.Main()
+                        Dim main = ShowMain()
                         Dim f = OpenSettings(main)
                         f.TextBox22.Text = "9000"
                         f.Button1.PerformClick()
@@ -104,7 +97,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub CustomersReportListsANewCustomer()
         Dialogs.Run(Sub()
-                        Dim main = SettingsTests.Main()
+                        Dim main = ShowMain()
                         main.TabControl1.SelectedIndex = 3
                         main.TextBox2.Text = "Reza"
                         main.TextBox3.Text = "Karimi"
@@ -123,7 +116,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub HiddenWindowComesBackThroughTheLogin()
         Dialogs.Run(Sub()
-                        Dim main = SettingsTests.Main()
+                        Dim main = ShowMain()
                         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PictureBox37, {EventArgs.Empty})
                         Assert.False(main.Visible)
                         main.LockToolStripMenuItem.PerformClick()

@@ -3,17 +3,10 @@ Public Class StubsTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    Private Shared Function Main() As Form1
-        Dim f = My.MyProject.Forms.Form1
-        f.Show()
-        Pump()
-        Return f
-    End Function
-
     <Fact>
     Public Sub StationAlertPlaysItsSound()
         Dialogs.Run(Sub()
-                        Dim main = StubsTests.Main()
+                        Dim main = ShowMain()
                         Dim activation = My.MyProject.Forms.Form6
                         activation.Show()
                         activation.TextBox2.Text = "demo"
@@ -37,7 +30,7 @@ Public Class StubsTests
     <Fact>
     Public Sub ClosingReportMailIsRefusedOutsideTheProEdition()
         Dialogs.Run(Sub()
-                        Dim main = StubsTests.Main()
+                        Dim main = ShowMain()
                         File.Delete(Path.Combine(Gc, "mailtext.cb"))
                         main.ارسالگزارشپایانیصندوقدرروزجاریبهمدیرمرکزToolStripMenuItem.PerformClick()
                         Pump()
