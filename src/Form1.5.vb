@@ -14,8 +14,8 @@ Partial Public Class Form1
     ''' In the code shown, these four fields are used only to build the System code text in the
     ''' licence-status message, and scode1 and scode2 contribute only their lengths.
     ''' </summary>
-    Private scode1 As String
-    Private scode2 As String
+    Friend scode1 As String
+    Friend scode2 As String
     ''' <summary>
     ''' The lock menu item sets this to 1; it is Public, so it can be read outside this form.
     ''' </summary>

@@ -28,8 +28,8 @@ Partial Public Class Form1
     ''' kept per instance.
     ''' </summary>
     Private Shared random As New Random()
-    Private scodenew1 As Integer = 0
-    Private scodenew2 As Integer = 0
+    Friend scodenew1 As Integer = 0
+    Friend scodenew2 As Integer = 0
     Public khadamatv(0 To 36) As String
     Public khadamatvinf(0 To 36) As String
     Public jabeja(0 To 36) As Integer
