@@ -40,6 +40,7 @@ Public Class FormsCTests
                         Dim f = My.MyProject.Forms.Form12
                         Assert.True(f.Visible)
                         Assert.Equal(GetType(Form1).Assembly.GetName().Version.ToString, f.Label2.Text)
+                        Assert.StartsWith("7.9", f.Label2.Text)
                         f.Button2.PerformClick()
                         main.بروزرسانیToolStripMenuItem.PerformClick()
                         Pump()
