@@ -64,6 +64,7 @@ Partial Public Class Form1
             ' The displayed customer count is the split length minus two.
             Label396.Text = unumber.Length - 2
             PictureBox201.ImageLocation = ""
+            If ComboBox3.SelectedIndex = -1 Then Exit Sub
             '=================== Set moaref ================'
             kolemoaref = ""
             ' A value of -1 means the selected referrer has no record in the referral file yet.

@@ -3,8 +3,10 @@
 ' elapsed minutes (hours * 60 + minutes) to list the station in Form9 and play the alert sound.
 Public Class Form11
 
-    Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>Every station's alert icon shows this one form, so the heading follows alertn at each Show.</summary>
+    Public Shadows Sub Show()
         Label1.Text = "دستگاه شماره " & Form1.alertn.ToString
+        MyBase.Show()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

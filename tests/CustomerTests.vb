@@ -63,6 +63,7 @@ Public Class CustomerTests
     Public Sub NewCustomerIsRegisteredWithSpecialStatusPhotoAndReferrer()
         Dialogs.Run(Sub()
                         Dim main = CustomerTests.Main()
+                        File.WriteAllText(Path.Combine(Gc, "moaref.cb"), "0`0")
                         Dim referrer = "Ref" & Date.Now.Ticks
                         Dim first = Register(main, referrer, "0911")
                         Dim code = Register(main, "Sara", "0935", referrer & " Test", True, Picture())
@@ -77,6 +78,7 @@ Public Class CustomerTests
                         ' With two referrals needed (Form4), the second makes the referrer special.
                         Referrals(main, "2")
                         Register(main, "Reza", "0936", referrer & " Test")
+                        Register(main, "Nima", "0937")
                         Referrals(main, "1")
                         Assert.Contains(" کاربر شماره " & first & " در لیست ویژه قرار گرفت ", Messages)
                         Assert.EndsWith("~" & first, Read("vijeh.cb"))

@@ -59,6 +59,8 @@ Public Class FormsATests
                         Assert.Contains("زمان هشدار را به دقیقه وارد نمایید", Messages)
                         Assert.Equal("-1", main.alert(1))
                         Assert.True(f11.Visible)
+                        Click(main.PictureBox248)
+                        Assert.Equal("دستگاه شماره 2", f11.Label1.Text)
                         f11.Close()
                     End Sub)
     End Sub

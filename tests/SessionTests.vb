@@ -216,9 +216,13 @@ Public Class SessionTests
                             ' The receipt form itself, filled as Form3 fills it, prints its image to the file.
                             Dim receipt = My.MyProject.Forms.Form15
                             receipt.Label514.Text = "1000"
+                            Dim place = receipt.Label514.Bounds
                             receipt.Show()
                             Pump(1500)
                             Assert.True(File.Exists(png))
+                            Using page As New System.Drawing.Bitmap(png)
+                                Assert.True(Enumerable.Range(place.Left, place.Width).Any(Function(x) Enumerable.Range(place.Top, place.Height).Any(Function(y) page.GetPixel(x, y).GetBrightness() < 0.5)))
+                            End Using
                             Assert.False(receipt.Visible)
                         Finally
                             main.prisetting(1) = "0"
@@ -266,6 +270,8 @@ Public Class SessionTests
                         f = Close(main.Button10)
                         Assert.True(f.Label1.Visible)
                         Assert.Equal({"2000", "2000"}, {f.Label1.Text, f.Label13.Text})
+                        f.TextBox2.Text = "200"
+                        Assert.Equal("2200", f.Label13.Text)
                         Answers.Enqueue(DialogResult.Yes)
                         f.Button4.PerformClick()
                         Assert.Equal(0, main.jabeja(9))
