@@ -18,11 +18,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox16_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox16.CheckedChanged
         If CheckBox16.Checked = False Then
-            ' Label111 must hold "h:m" with a colon, because the second field of the split is
-            ' read; a third field is ignored. The total minutes times the per-minute rate gives
+            ' Label111 holds "h:m"; a text with no colon, such as "0", reads as zero minutes,
+            ' and a third field is ignored. The total minutes times the per-minute rate gives
             ' the charge. For example, "0:47" at rate 5000 gives 47 * 83.33 = 3916.67, which is
             ' stored as 3917.
-            md = (((Val(Label111.Text.Split(":")(0)) * 60) + (Val(Label111.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label111.Text.Split(":")(0)) * 60) + (Val((Label111.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             ' The left side isolates the tens part: 10 * Int(3917 / 10) - 100 * Int(3917 / 100) =
             ' 3910 - 3900 = 10. Any nonzero tens digit takes the round-up branch.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
