@@ -213,18 +213,16 @@ Partial Public Class Form1
             End If
 
             ' The running total counts TextBox9's full amount whatever the payment mode. When the
-            ' file is missing it is only created holding 0, and this sale's amount, log line and
-            ' ListBox7 entry are not recorded. From the next sale on, each sale is added, logged
+            ' file is missing it is first created holding 0. Each sale is then added, logged
             ' with "~" after it and shown in ListBox7.
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb") = False Then
                 My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb", "0", False)
-            Else
-                khadamat2 = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb")
-                khadamat2 = khadamat2 + Val(TextBox9.Text)
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb", khadamat2, False)
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh-log.cb", TextBox9.Text + " Toman --- " + My.Computer.Clock.LocalTime.ToString + " ==> " + listkharid + " ==> " + TextBox11.Text + "~", True)
-                ListBox7.Items.Add(TextBox9.Text + " Toman --- " + My.Computer.Clock.LocalTime.ToString + " ==> " + listkharid + " ==> " + TextBox11.Text)
             End If
+            khadamat2 = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb")
+            khadamat2 = khadamat2 + Val(TextBox9.Text)
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh.cb", khadamat2, False)
+            My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\khadamatvijeh-log.cb", TextBox9.Text + " Toman --- " + My.Computer.Clock.LocalTime.ToString + " ==> " + listkharid + " ==> " + TextBox11.Text + "~", True)
+            ListBox7.Items.Add(TextBox9.Text + " Toman --- " + My.Computer.Clock.LocalTime.ToString + " ==> " + listkharid + " ==> " + TextBox11.Text)
 
             ' The three labels are refreshed from the files after the writes, so they show the
             ' stored totals; a label whose file does not exist keeps its old text.
