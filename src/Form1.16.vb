@@ -16,8 +16,9 @@ Partial Public Class Form1
         If CheckBox50.Checked = False Then
             ' The label text is split on ':'. The first field counts as 60 of the second, and that
             ' total is scaled by setting(1)/60. For "1:30" at a rate of 2000, 90 * 2000 / 60 =
-            ' 3000. Split(":")(1) needs at least one colon in the text.
-            md = ((Val(Label279.Text.Split(":")(0)) * 60) + Val(Label279.Text.Split(":")(1))) * (setting(1) / 60)
+            ' 3000. A colon is appended before taking the second field, so text with no colon
+            ' reads that field as 0.
+            md = ((Val(Label279.Text.Split(":")(0)) * 60) + Val((Label279.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' The left side isolates the tens part of md: for 417 it is 410 - 400 = 10. A nonzero
             ' result means the tens digit is not zero.
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
@@ -62,7 +63,7 @@ Partial Public Class Form1
     Private Sub CheckBox53_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox53.CheckedChanged
         If CheckBox53.Checked = False Then
             ' For "0:25" at a rate of 1000: 25 * 1000 / 60 = 416.67, which is stored in md as 417.
-            md = ((Val(Label295.Text.Split(":")(0)) * 60) + Val(Label295.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label295.Text.Split(":")(0)) * 60) + Val((Label295.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -94,7 +95,7 @@ Partial Public Class Form1
     Private Sub CheckBox55_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox55.CheckedChanged
         If CheckBox55.Checked = False Then
             ' For "0:59" at a rate of 3000: 59 * 3000 / 60 = 2950.
-            md = ((Val(Label305.Text.Split(":")(0)) * 60) + Val(Label305.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label305.Text.Split(":")(0)) * 60) + Val((Label305.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 2950 the tens part is 2950 - 2900 = 50, so the round-up branch runs.
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 ' 2950 + 100 - 50 = 3000.
@@ -126,7 +127,7 @@ Partial Public Class Form1
         If CheckBox54.Checked = False Then
             ' A reading of "0:00" gives md = 0. The tens part is then 0, the else branch keeps 0,
             ' and the file total is rewritten unchanged.
-            md = ((Val(Label303.Text.Split(":")(0)) * 60) + Val(Label303.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label303.Text.Split(":")(0)) * 60) + Val((Label303.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -157,7 +158,7 @@ Partial Public Class Form1
         If CheckBox57.Checked = False Then
             ' Val reads only the leading numeric part of each field, so "2h" yields 2 and text
             ' with no leading digits yields 0.
-            md = ((Val(Label323.Text.Split(":")(0)) * 60) + Val(Label323.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label323.Text.Split(":")(0)) * 60) + Val((Label323.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -189,7 +190,7 @@ Partial Public Class Form1
         If CheckBox56.Checked = False Then
             ' setting(1) / 60 is floating-point division, so rates not divisible by 60 still scale
             ' before md rounds. One minute at 1000 gives 16.67, which is stored as 17.
-            md = ((Val(Label313.Text.Split(":")(0)) * 60) + Val(Label313.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label313.Text.Split(":")(0)) * 60) + Val((Label313.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 17 the tens part is 10 - 0 = 10, so one minute is charged 100.
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
@@ -220,7 +221,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox59_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox59.CheckedChanged
         If CheckBox59.Checked = False Then
-            md = ((Val(Label333.Text.Split(":")(0)) * 60) + Val(Label333.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label333.Text.Split(":")(0)) * 60) + Val((Label333.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
