@@ -30,11 +30,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox67_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox67.CheckedChanged
         If CheckBox67.Checked = False Then
-            ' The label must hold two colon-separated fields. The first field times 60 plus the
+            ' The label holds two colon-separated fields, and a missing second field counts as
+            ' zero. The first field times 60 plus the
             ' second gives minutes, priced at setting(1)/60 per minute. For example, "1:30" at a
             ' rate of 6000 gives 90 × 100 = 9000, and "0:25" at 5000 gives 2083.33, which is
             ' stored as 2083.
-            md = (Val(Label401.Text.Split(":")(0)) * 60 + Val(Label401.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label401.Text.Split(":")(0)) * 60 + Val((Label401.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' The left side isolates the tens digit times ten. For 2083 it is 10 × 208 − 100 × 20
             ' = 80. Any nonzero tens digit sends the fee up to the next hundred.
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
