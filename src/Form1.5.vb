@@ -75,27 +75,29 @@ Partial Public Class Form1
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Label393.Text = "0"
         Label394.Text = "0"
-        ' Only month and day are compared, and every file name is built with DateTimePicker1's
-        ' year, so the whole range is read within that single year.
-        If DateTimePicker1.Value.Month = DateTimePicker2.Value.Month And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
+        ' Months are counted as year * 12 + month, so a range may cross a year end, and each
+        ' file name is built with the year of the month being read.
+        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month
+        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month
+        If mah1 = mah2 And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ElseIf DateTimePicker2.Value.Month < DateTimePicker1.Value.Month Then
+        ElseIf mah2 < mah1 Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ' Example: a range from 28 March to 2 May reads month 3 days 28..31, month 4 days
             ' 0..31, and month 5 days 0..2.
-            For j = DateTimePicker1.Value.Month To DateTimePicker2.Value.Month
-                If DateTimePicker1.Value.Month = DateTimePicker2.Value.Month Then
+            For j = mah1 To mah2
+                If mah1 = mah2 Then
                     ro1 = DateTimePicker1.Value.Day
                     ro2 = DateTimePicker2.Value.Day
                 Else
-                    If j = DateTimePicker1.Value.Month Then
+                    If j = mah1 Then
                         ro1 = DateTimePicker1.Value.Day
                         ro2 = 31
-                    ElseIf j > DateTimePicker1.Value.Month And j < DateTimePicker2.Value.Month Then
+                    ElseIf j > mah1 And j < mah2 Then
                         ro1 = 0
                         ro2 = 31
-                    ElseIf j = DateTimePicker2.Value.Month And j > DateTimePicker1.Value.Month Then
+                    ElseIf j = mah2 And j > mah1 Then
                         ro1 = 0
                         ro2 = DateTimePicker2.Value.Day
                     End If
@@ -105,13 +107,13 @@ Partial Public Class Form1
                 For i = ro1 To ro2
                     ' Month and day are written without leading zeros, for example
                     ' Year-3-5-naghd.cb, which matches the names Button40 creates.
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-naghd.cb") Then
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb") Then
                         ' The label text is the running total, and Val reads the leading number,
                         ' so a file holding "1500" adds 1500 and non-numeric content adds 0.
-                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-naghd.cb"))
+                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb"))
                     End If
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-hesab.cb") Then
-                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-hesab.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb") Then
+                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb"))
                     End If
                 Next
             Next
@@ -124,33 +126,35 @@ Partial Public Class Form1
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         Label393.Text = "0"
         Label394.Text = "0"
-        If DateTimePicker1.Value.Month = DateTimePicker2.Value.Month And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
+        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month
+        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month
+        If mah1 = mah2 And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ElseIf DateTimePicker2.Value.Month < DateTimePicker1.Value.Month Then
+        ElseIf mah2 < mah1 Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            For j = DateTimePicker1.Value.Month To DateTimePicker2.Value.Month
-                If DateTimePicker1.Value.Month = DateTimePicker2.Value.Month Then
+            For j = mah1 To mah2
+                If mah1 = mah2 Then
                     ro1 = DateTimePicker1.Value.Day
                     ro2 = DateTimePicker2.Value.Day
                 Else
-                    If j = DateTimePicker1.Value.Month Then
+                    If j = mah1 Then
                         ro1 = DateTimePicker1.Value.Day
                         ro2 = 31
-                    ElseIf j > DateTimePicker1.Value.Month And j < DateTimePicker2.Value.Month Then
+                    ElseIf j > mah1 And j < mah2 Then
                         ro1 = 0
                         ro2 = 31
-                    ElseIf j = DateTimePicker2.Value.Month And j > DateTimePicker1.Value.Month Then
+                    ElseIf j = mah2 And j > mah1 Then
                         ro1 = 0
                         ro2 = DateTimePicker2.Value.Day
                     End If
                 End If
                 For i = ro1 To ro2
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-naghd.cb") Then
-                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-naghd.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb") Then
+                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb"))
                     End If
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-hesab.cb") Then
-                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & DateTimePicker1.Value.Year.ToString & "-" & j.ToString & "-" & i.ToString & "-hesab.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb") Then
+                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb"))
                     End If
                 Next
             Next
@@ -471,7 +475,7 @@ Partial Public Class Form1
                 ' Rewrites times.cb as the old text plus one record: code`timestamp and
                 ' amount`note~. The note comes from InputBox, which returns an empty string when
                 ' cancelled.
-                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\times.cb", times & TextBox1.Text & "`" & My.Computer.Clock.LocalTime.ToString & " -- Ezafe shode " & " -- Mablagh " & TextBox6.Text.ToString & " Toman" & "`" & InputBox("", "توضیح مربوط به مبلغ افزوده شده به حساب مشتری") & "~", False)
+                My.Computer.FileSystem.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\times.cb", times & TextBox1.Text & "`" & My.Computer.Clock.LocalTime.ToString & " -- Ezafe shode " & " -- Mablagh " & TextBox6.Text.ToString & " Toman" & "`" & InputBox("", "توضیح مربوط به مبلغ افزوده شده به حساب مشتری").Replace("`", "").Replace("~", "") & "~", False)
 
                 ' Label371 keeps a running on-screen sum of the amounts added.
                 Label371.Text = Val(Label371.Text) + Val(TextBox6.Text)
