@@ -17,7 +17,7 @@ Partial Public Class Form1
             ' Label12 is read as hours:minutes, so total minutes times setting(1)/60 gives the
             ' charge, and storing the Double in the Integer md rounds it. Example: "1:30" at 5000
             ' gives 90 * 83.33 = 7500.
-            md = (Val(Label12.Text.Split(":")(0)) * 60 + Val(Label12.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label12.Text.Split(":")(0)) * 60 + Val((Label12.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' This tests the tens digit. For 7550 it gives 7550 - 7500 = 50, so md becomes 7550 +
             ' 100 - 50 = 7600. For 7500 or 7505 it gives 0, and the else branch keeps 7500.
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
