@@ -19,10 +19,13 @@ Public Class Form15
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Stopping first means the slip prints only once.
         Timer1.Stop()
-        ' Any print error is skipped, so the form still closes.
-        On Error Resume Next
-        Label2.Focus()
-        pf.Print()
+        ' Any print error is reported, and the form still closes.
+        Try
+            Label2.Focus()
+            pf.Print()
+        Catch ex As Exception
+            MsgBox("چاپ انجام نشد : " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
         Me.Close()
     End Sub
 End Class
