@@ -303,11 +303,11 @@ L0:   End Sub
     End Sub
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         On Error GoTo L0
-        medit = InputBox("چند درصد تخفیف اعمال گردد ؟", "تخفیف", "10")
-        If medit = "0" Then
+        Dim percent As Double = CDbl(InputBox("چند درصد تخفیف اعمال گردد ؟", "تخفیف", "10"))
+        If percent = 0 Then
             Exit Sub
         Else
-            Label13.Text = Val(Label13.Text) - Val(Label13.Text) * medit / 100
+            Label13.Text = Val(Label13.Text) - Val(Label13.Text) * percent / 100
             medit = Val(Label13.Text)
         End If
 L0:   End Sub
