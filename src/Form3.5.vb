@@ -22,6 +22,10 @@ Partial Public Class Form3
             ' "12abc" both give 12, and accepting the default "0" gives 0. Val's Double result is
             ' narrowed to Integer on assignment.
             Dim number As Integer = Val(InputBox("شماره کنسولی که حساب به آن منتقل میشود را وارد نمایید", "جا به جایی کاربر", "0"))
+            ' A number that names no station, or a station in use other than this one, leaves
+            ' every station as it was.
+            If number < 1 OrElse number > UBound(Form1.jabeja) Then Exit Sub
+            If number <> Form1.stationnumber AndAlso Form1.onof(number) <> 0 Then Exit Sub
 
             ' Me.Label13 here is this form's own label, not the Form1.Label13 reset under Case 2.
             ' Its numeric value is written into Form1.jabeja at the target index before any source
@@ -684,8 +688,7 @@ Partial Public Class Form3
             Form1.khadamatvinf(Form1.stationnumber) = ""
 
             ' This reads the target's flag. A value of 0 also holds when the target is the source
-            ' itself, since the matching case just set that flag to 0. When the flag is not 0,
-            ' stationnumber keeps the source value and nothing further opens.
+            ' itself, since the matching case just set that flag to 0.
             If Form1.onof(number) = 0 Then
                 ' The switch happens only after every source-side reset, so anything that reads
                 ' Form1.stationnumber from this point on works on the target station.
