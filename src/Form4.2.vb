@@ -444,9 +444,9 @@ Partial Public Class Form4
     End Sub
 
     Private Sub Label110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label110.Click
-        ' ShowDialog's result is not checked. Cancel therefore still copies whatever SelectedPath
-        ' holds, the previous choice if there was one, into TextBox84 and the file.
-        Form1.FolderBrowserDialog1.ShowDialog()
+        ' Only an OK result copies SelectedPath into TextBox84 and the file; Cancel leaves both
+        ' as they are.
+        If Form1.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TextBox84.Text = Form1.FolderBrowserDialog1.SelectedPath
         ' The flag-first, folder-second order matches what the checkbox handler reads back with
         ' Split("~")(1). The dialog is Form1's instance, so its SelectedPath carries over between
