@@ -163,6 +163,7 @@ Partial Public Class Form4
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If Not IsNumeric(TextBox1.Text) Then
             TextBox1.Text = "0"
+            TextBox1.SelectionStart = TextBox1.Text.Length
         End If
     End Sub
 
