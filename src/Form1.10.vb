@@ -74,7 +74,7 @@ Partial Public Class Form1
         If CheckBox19.Checked = False Then
             ' For example, "2:00" at rate 6000 gives 120 * 100 = 12000. Its tens part is 0, so the
             ' charge stays 12000.
-            md = (((Val(Label125.Text.Split(":")(0)) * 60) + (Val(Label125.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label125.Text.Split(":")(0)) * 60) + (Val((Label125.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -111,7 +111,7 @@ Partial Public Class Form1
         If CheckBox18.Checked = False Then
             ' For example, "1:05" at rate 3000 gives 65 * 50 = 3250. The tens part is 3250 - 3200
             ' = 50, so the charge becomes 3250 + 100 - 50 = 3300.
-            md = (((Val(Label123.Text.Split(":")(0)) * 60) + (Val(Label123.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label123.Text.Split(":")(0)) * 60) + (Val((Label123.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -145,7 +145,7 @@ Partial Public Class Form1
         If CheckBox21.Checked = False Then
             ' For example, one minute at rate 3000 costs 50. Its tens part is 50 - 0 = 50, so it
             ' is billed as 50 + 100 - 50 = 100.
-            md = (((Val(Label137.Text.Split(":")(0)) * 60) + (Val(Label137.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label137.Text.Split(":")(0)) * 60) + (Val((Label137.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -179,7 +179,7 @@ Partial Public Class Form1
         If CheckBox20.Checked = False Then
             ' An elapsed time of "0:00" gives 0 and takes the else branch, yet the message, the
             ' file write and the reset still run.
-            md = (((Val(Label135.Text.Split(":")(0)) * 60) + (Val(Label135.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label135.Text.Split(":")(0)) * 60) + (Val((Label135.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -213,7 +213,7 @@ Partial Public Class Form1
         If CheckBox23.Checked = False Then
             ' Val reads leading digits and returns 0 for text that does not start with a number,
             ' so a field such as "ab" counts as 0 rather than raising an error.
-            md = (((Val(Label147.Text.Split(":")(0)) * 60) + (Val(Label147.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label147.Text.Split(":")(0)) * 60) + (Val((Label147.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -246,7 +246,7 @@ Partial Public Class Form1
         If CheckBox22.Checked = False Then
             ' For example, "3:15" at rate 5000 gives 195 * 83.33 = 16250. The tens part is 16250 -
             ' 16200 = 50, so the charge becomes 16300.
-            md = (((Val(Label139.Text.Split(":")(0)) * 60) + (Val(Label139.Text.Split(":")(1)))) * (setting(1) / 60))
+            md = (((Val(Label139.Text.Split(":")(0)) * 60) + (Val((Label139.Text & ":").Split(":")(1)))) * (setting(1) / 60))
             If ((10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1) Then
                 md = ((10 * (Int(md / 10))) + 100) - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else

@@ -15,12 +15,12 @@ Partial Public Class Form1
     Dim users(), un(), bardasht() As String
 
     Private Sub CheckBox25_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox25.CheckedChanged
-        ' Runs only when the box is cleared, so checking it again does not bill. Label151 must
-        ' hold two colon-separated numeric fields.
+        ' Runs only when the box is cleared, so checking it again does not bill. Label151
+        ' holds two colon-separated numeric fields; a missing second field counts as 0.
         If CheckBox25.Checked = False Then
             ' The first field times 60 plus the second gives one combined count, which is scaled
             ' by setting(1)/60. With "1:30" and setting(1) = 6000, that is 90 * 100 = 9000.
-            md = (Val(Label151.Text.Split(":")(0)) * 60 + Val(Label151.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label151.Text.Split(":")(0)) * 60 + Val((Label151.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' The left side is the tens digit times ten (floor to tens minus floor to hundreds).
             ' Any nonzero tens digit rounds the charge up to the next hundred; otherwise it drops
             ' to the hundred below. For example, 1234 gives 1230 - 1200 = 30, so the charge
@@ -61,7 +61,7 @@ Partial Public Class Form1
     Private Sub CheckBox24_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
         ' Same billing steps as CheckBox25, but for Label149 and counter slot 24.
         If CheckBox24.Checked = False Then
-            md = (Val(Label149.Text.Split(":")(0)) * 60 + Val(Label149.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label149.Text.Split(":")(0)) * 60 + Val((Label149.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' Same tens-digit rounding as above: 870 has tens part 70, so it becomes 900, while
             ' 900 stays 900.
             If (10 * Int(md / 10) - (100 * Int(md / 100))) >= 1 Then
@@ -93,7 +93,7 @@ Partial Public Class Form1
         ' Same billing steps as CheckBox25, but for Label161 and counter slot 25.
         If CheckBox27.Checked = False Then
 
-            md = (Val(Label161.Text.Split(":")(0)) * 60 + Val(Label161.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label161.Text.Split(":")(0)) * 60 + Val((Label161.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' Rounds to hundreds by the tens digit, e.g. 2010 becomes 2100 and 2009 becomes 2000.
             If (10 * Int(md / 10) - (100 * Int(md / 100))) >= 1 Then
                 md = (10 * Int(md / 10) + 100) - (10 * Int(md / 10) - (100 * Int(md / 100)))

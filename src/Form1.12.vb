@@ -273,13 +273,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Unchecking charges the extra-controller time in Label211 to today's cash, then zeroes slot
-    ''' 35 of the timer arrays and the label. The label must hold two numbers separated by ":". The
+    ''' 35 of the timer arrays and the label. The label holds two numbers separated by ":". The
     ''' first is weighted by 60 and added to the second, and the sum is priced at setting(1) per 60.
     ''' </summary>
     Private Sub CheckBox37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox37.CheckedChanged
         If CheckBox37.Checked = False Then
             ' The Double product is stored in an Integer, which rounds it to a whole number.
-            md = ((Val(Label211.Text.Split(":")(0)) * 60) + Val(Label211.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label211.Text.Split(":")(0)) * 60) + Val((Label211.Text & ":").Split(":")(1))) * (setting(1) / 60)
 
             ' The condition is the tens part of md (md minus its hundreds, with the units
             ' dropped). A nonzero tens digit rounds md up to the next hundred; otherwise the units
@@ -319,7 +319,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox29.CheckedChanged
         If CheckBox29.Checked = False Then
-            md = ((Val(Label173.Text.Split(":")(0)) * 60) + Val(Label173.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label173.Text.Split(":")(0)) * 60) + Val((Label173.Text & ":").Split(":")(1))) * (setting(1) / 60)
 
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))

@@ -23,11 +23,11 @@ Partial Public Class Form1
         ' Ticking the box does nothing here, and any change to Unchecked bills the seat, including
         ' a change made from code.
         If CheckBox26.Checked = False Then
-            ' Val reads the leading number of each field and gives 0 for text it cannot parse. The
-            ' text must contain a colon, because otherwise Split returns one element and index 1
-            ' throws IndexOutOfRangeException. For example, "0:50" with a rate of "1000" gives 50
+            ' Val reads the leading number of each field and gives 0 for text it cannot parse. A
+            ' colon is appended before the second field is taken, so text without one reads that
+            ' field as 0. For example, "0:50" with a rate of "1000" gives 50
             ' × 16.67 ≈ 833.3, which is stored as 833.
-            md = (Val(Label159.Text.Split(":")(0)) * 60 + Val(Label159.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label159.Text.Split(":")(0)) * 60 + Val((Label159.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' The left side is the tens digit times 10: 10·Int(md/10) removes the units and
             ' 100·Int(md/100) removes the tens as well. For 833 that is 830 − 800 = 30.
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
@@ -60,8 +60,8 @@ Partial Public Class Form1
             hour2(26) = 0
             minute2(26) = 0
             second2(26) = 0
-            ' "0" contains no colon, so this label must hold "x:y" text again before the box is
-            ' next unticked.
+            ' "0" contains no colon, so unticking the box again before the timer rewrites this
+            ' label bills nothing.
             Label159.Text = "0"
             ' The file was just written, so this check normally passes, and the label then shows
             ' the total that now sits on disk.
@@ -79,7 +79,7 @@ Partial Public Class Form1
         If CheckBox28.Checked = False Then
             ' Example: "2:05" with a rate of "1500" gives 125 × 25 = 3125. The tens digit is 2, so
             ' the rounding below gives 3120 + 100 − 20 = 3200.
-            md = (Val(Label171.Text.Split(":")(0)) * 60 + Val(Label171.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label171.Text.Split(":")(0)) * 60 + Val((Label171.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -110,7 +110,7 @@ Partial Public Class Form1
         If CheckBox31.Checked = False Then
             ' A label such as "1:30" with a rate of "2000" gives 90 × 33.33 = 3000. That has a
             ' zero tens digit, so the charge stays at 3000.
-            md = (Val(Label185.Text.Split(":")(0)) * 60 + Val(Label185.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label185.Text.Split(":")(0)) * 60 + Val((Label185.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -141,7 +141,7 @@ Partial Public Class Form1
         If CheckBox30.Checked = False Then
             ' Empty fields read as 0 through Val, so ":" gives a charge of 0, which the rounding
             ' keeps at 0 and which still gets added to the file.
-            md = (Val(Label183.Text.Split(":")(0)) * 60 + Val(Label183.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label183.Text.Split(":")(0)) * 60 + Val((Label183.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -172,7 +172,7 @@ Partial Public Class Form1
         If CheckBox33.Checked = False Then
             ' A charge below 10, for example 7, has a tens term of 0 and becomes 100·Int(0.07) =
             ' 0.
-            md = (Val(Label197.Text.Split(":")(0)) * 60 + Val(Label197.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label197.Text.Split(":")(0)) * 60 + Val((Label197.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -202,7 +202,7 @@ Partial Public Class Form1
         If CheckBox32.Checked = False Then
             ' An exact multiple of 100, for example 2400, has no tens or units, so it passes
             ' through unchanged.
-            md = (Val(Label195.Text.Split(":")(0)) * 60 + Val(Label195.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label195.Text.Split(":")(0)) * 60 + Val((Label195.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -233,7 +233,7 @@ Partial Public Class Form1
     Private Sub CheckBox35_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox35.CheckedChanged
         If CheckBox35.Checked = False Then
             ' A charge such as 95 rounds up to 100: 90 − 0 = 90, and 90 + 100 − 90 = 100.
-            md = (Val(Label207.Text.Split(":")(0)) * 60 + Val(Label207.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label207.Text.Split(":")(0)) * 60 + Val((Label207.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If 10 * Int(md / 10) - 100 * Int(md / 100) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else

@@ -28,7 +28,7 @@ Partial Public Class Form1
         ' the box does nothing in this handler.
         If CheckBox34.Checked = False Then
             '----------------
-            md = CInt((Val(Label199.Text.Split(":")(0)) * 60 + Val(Label199.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label199.Text.Split(":")(0)) * 60 + Val((Label199.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' md was priced just above as (first field × 60 + second field) × setting(1) / 60,
             ' with CInt rounding halves to even: "1:30" at "6000" gives 90 × 100 = 9000. This test
             ' isolates the tens digit: Int(md/10)*10 keeps tens and up, Int(md/100)*100 keeps
@@ -79,7 +79,7 @@ Partial Public Class Form1
     Private Sub CheckBox36_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
         If CheckBox36.Checked = False Then
             '----------------
-            md = CInt((Val(Label209.Text.Split(":")(0)) * 60 + Val(Label209.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label209.Text.Split(":")(0)) * 60 + Val((Label209.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' Worked case: "0:45" at a rate of "5000" prices 45 × 5000 / 60 = 3750; its tens part
             ' is 3750 - 3700 = 50, which is at least 1, so it rounds up.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -115,7 +115,7 @@ Partial Public Class Form1
     Private Sub CheckBox39_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox39.CheckedChanged
         If CheckBox39.Checked = False Then
             '---------------------
-            md = CInt((Val(Label221.Text.Split(":")(0)) * 60 + Val(Label221.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label221.Text.Split(":")(0)) * 60 + Val((Label221.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' Example where units are dropped: a raw 4208 has tens part 4200 - 4200 = 0, so it
             ' goes to the else branch and becomes 4200.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -146,7 +146,7 @@ Partial Public Class Form1
     Private Sub CheckBox38_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox38.CheckedChanged
         If CheckBox38.Checked = False Then
             '-----------------------
-            md = CInt((Val(Label219.Text.Split(":")(0)) * 60 + Val(Label219.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label219.Text.Split(":")(0)) * 60 + Val((Label219.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' Example with a rate that does not divide by 60: "0:03" at "250" prices 3 × 250 / 60
             ' = 12.5, which CInt rounds to 12; the tens part is 10, so it rounds up to 100.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -179,7 +179,7 @@ Partial Public Class Form1
     Private Sub CheckBox41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox41.CheckedChanged
         If CheckBox41.Checked = False Then
             '-----------------------
-            md = CInt((Val(Label233.Text.Split(":")(0)) * 60 + Val(Label233.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label233.Text.Split(":")(0)) * 60 + Val((Label233.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' Charges under 10 have a tens part of 0 and fall to the else branch, so a raw 7
             ' becomes 0 and nothing is added to the total.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -214,7 +214,7 @@ Partial Public Class Form1
     Private Sub CheckBox40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox40.CheckedChanged
         If CheckBox40.Checked = False Then
             '----------------------
-            md = CInt((Val(Label231.Text.Split(":")(0)) * 60 + Val(Label231.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label231.Text.Split(":")(0)) * 60 + Val((Label231.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' Charges in whole hundreds pass through unchanged: a raw 2500 has tens part 2500 -
             ' 2500 = 0 and stays 2500.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -248,7 +248,7 @@ Partial Public Class Form1
     Private Sub CheckBox43_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox43.CheckedChanged
         If CheckBox43.Checked = False Then
             '-----------------
-            md = CInt((Val(Label245.Text.Split(":")(0)) * 60 + Val(Label245.Text.Split(":")(1))) * (setting(1) / 60))
+            md = CInt((Val(Label245.Text.Split(":")(0)) * 60 + Val((Label245.Text & ":").Split(":")(1))) * (setting(1) / 60))
             ' The label's first field is weighted by 60 and the second by 1, so "2:00" at "4500"
             ' prices 120 × 75 = 9000, a whole hundred that needs no rounding.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then

@@ -20,9 +20,9 @@ Partial Public Class Form1
             ' The first colon-separated field is multiplied by 60 and the second is added, which
             ' gives minutes when the label reads hours:minutes; any further fields are ignored.
             ' The result times setting(1)/60 is the charge, so "1:30" at a rate of 12000 gives 90
-            ' * 200 = 18000. The text must contain a colon, because without one Split returns a
-            ' single element and index 1 is out of range. Val turns non-numeric fields into 0.
-            md = ((Val(Label257.Text.Split(":")(0)) * 60) + Val(Label257.Text.Split(":")(1))) * (setting(1) / 60)
+            ' * 200 = 18000. Text without a colon reads its second field as 0, and Val turns
+            ' non-numeric fields into 0.
+            md = ((Val(Label257.Text.Split(":")(0)) * 60) + Val((Label257.Text & ":").Split(":")(1))) * (setting(1) / 60)
 
             ' Subtracting 100*Int(md/100) from 10*Int(md/10) isolates the tens digit times ten:
             ' for 18050 it is 18050 - 18000 = 50. A nonzero tens digit sends the charge up to the
@@ -56,8 +56,8 @@ Partial Public Class Form1
             hour2(42) = 0
             minute2(42) = 0
             second2(42) = 0
-            ' "0" contains no colon, so the label must be back in the timer's colon format before
-            ' this station is billed again.
+            ' "0" contains no colon, so billing this station again before the timer rewrites the
+            ' label charges nothing.
             Label257.Text = "0"
 
             ' Label397 is refreshed by rereading the file just written, so it shows the stored
@@ -72,8 +72,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox44.CheckedChanged
         If CheckBox44.Checked = False Then
-            ' Label255 must also contain a colon, or index 1 of the split is out of range.
-            md = ((Val(Label255.Text.Split(":")(0)) * 60) + Val(Label255.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label255.Text.Split(":")(0)) * 60) + Val((Label255.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -105,7 +104,7 @@ Partial Public Class Form1
     Private Sub CheckBox47_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox47.CheckedChanged
         If CheckBox47.Checked = False Then
             ' Label267's time is billed at the same setting(1) rate as the other stations here.
-            md = ((Val(Label267.Text.Split(":")(0)) * 60) + Val(Label267.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label267.Text.Split(":")(0)) * 60) + Val((Label267.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -135,7 +134,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox46.CheckedChanged
         If CheckBox46.Checked = False Then
-            md = ((Val(Label259.Text.Split(":")(0)) * 60) + Val(Label259.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label259.Text.Split(":")(0)) * 60) + Val((Label259.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -164,7 +163,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox49_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox49.CheckedChanged
         If CheckBox49.Checked = False Then
-            md = ((Val(Label271.Text.Split(":")(0)) * 60) + Val(Label271.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label271.Text.Split(":")(0)) * 60) + Val((Label271.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -194,7 +193,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox48_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox48.CheckedChanged
         If CheckBox48.Checked = False Then
-            md = ((Val(Label269.Text.Split(":")(0)) * 60) + Val(Label269.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label269.Text.Split(":")(0)) * 60) + Val((Label269.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -224,7 +223,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox51_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox51.CheckedChanged
         If CheckBox51.Checked = False Then
-            md = ((Val(Label281.Text.Split(":")(0)) * 60) + Val(Label281.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label281.Text.Split(":")(0)) * 60) + Val((Label281.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10)) - (100 * Int(md / 100)) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else

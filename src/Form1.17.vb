@@ -40,7 +40,7 @@ Partial Public Class Form1
             ' per-minute rate. For example, "1:30" with setting(1) "5000" gives 90 × 83.33 = 7500.
             ' Only the first two colon-separated fields are read, so a seconds field is ignored,
             ' and Val turns a non-numeric field into 0.
-            md = ((Val((Label325.Text.Split(":"))(0)) * 60) + Val((Label325.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label325.Text.Split(":"))(0)) * 60) + Val((Label325.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' Here 10*Int(md/10) is md cut to tens and 100*Int(md/100) is md cut to hundreds, so
             ' their difference is the tens digit times ten. For example, 2083 gives 2080 − 2000 =
             ' 80, so it takes the round-up branch.
@@ -90,7 +90,7 @@ Partial Public Class Form1
     Private Sub CheckBox61_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox61.CheckedChanged
         If Not CheckBox61.Checked Then
             ' For example, "0:45" at rate "6000" gives 45 × 100 = 4500, whose tens digit is zero.
-            md = ((Val((Label343.Text.Split(":"))(0)) * 60) + Val((Label343.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label343.Text.Split(":"))(0)) * 60) + Val((Label343.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
             Else
@@ -126,7 +126,7 @@ Partial Public Class Form1
     Private Sub CheckBox60_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox60.CheckedChanged
         If Not CheckBox60.Checked Then
             ' For example, "2:05" at rate "3000" gives 125 × 50 = 6250.
-            md = ((Val((Label335.Text.Split(":"))(0)) * 60) + Val((Label335.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label335.Text.Split(":"))(0)) * 60) + Val((Label335.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 6250 the tens test is 6250 − 6200 = 50, so the amount rounds up.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 ' 6250 + 100 − 50 gives 6300.
@@ -160,7 +160,7 @@ Partial Public Class Form1
     Private Sub CheckBox63_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox63.CheckedChanged
         If Not CheckBox63.Checked Then
             ' For example, "0:07" at rate "5000" gives 583.33, which is stored as 583.
-            md = ((Val((Label353.Text.Split(":"))(0)) * 60) + Val((Label353.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label353.Text.Split(":"))(0)) * 60) + Val((Label353.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 583 the tens test is 580 − 500 = 80, which sends it to the round-up branch.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 ' 580 + 100 − 80 gives 600.
@@ -194,7 +194,7 @@ Partial Public Class Form1
     Private Sub CheckBox62_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox62.CheckedChanged
         If Not CheckBox62.Checked Then
             ' For example, "0:05" at rate "1200" gives 5 × 20 = 100.
-            md = ((Val((Label345.Text.Split(":"))(0)) * 60) + Val((Label345.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label345.Text.Split(":"))(0)) * 60) + Val((Label345.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 100 the tens test is 100 − 100 = 0, so no round-up.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 md = (10 * Int(md / 10)) + 100 - ((10 * Int(md / 10)) - (100 * Int(md / 100)))
@@ -227,7 +227,7 @@ Partial Public Class Form1
     Private Sub CheckBox65_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox65.CheckedChanged
         If Not CheckBox65.Checked Then
             ' For example, "0:03" at rate "1000" gives 3 × 16.67 = 50.
-            md = ((Val((Label399.Text.Split(":"))(0)) * 60) + Val((Label399.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label399.Text.Split(":"))(0)) * 60) + Val((Label399.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 50 the tens test is 50 − 0 = 50, so even a charge under one hundred is raised.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then
                 ' 50 + 100 − 50 gives 100.
@@ -263,7 +263,7 @@ Partial Public Class Form1
         If Not CheckBox64.Checked Then
             ' For example, "0:00" gives 0 at any rate, so the charge is 0 and the file total is
             ' rewritten unchanged.
-            md = ((Val((Label355.Text.Split(":"))(0)) * 60) + Val((Label355.Text.Split(":"))(1))) * (setting(1) / 60)
+            md = ((Val((Label355.Text.Split(":"))(0)) * 60) + Val((Label355.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 1205 the tens test is 1200 − 1200 = 0, so the lone units digit is dropped
             ' instead of rounded up.
             If ((10 * Int(md / 10)) - (100 * Int(md / 100))) >= 1 Then

@@ -80,7 +80,7 @@ Partial Public Class Form1
     Private Sub CheckBox66_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox66.CheckedChanged
         If CheckBox66.Checked = False Then
             ' For example, "2:15" at a rate of 4000 gives 135 minutes × 4000/60 = 9000.
-            md = (Val(Label400.Text.Split(":")(0)) * 60 + Val(Label400.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label400.Text.Split(":")(0)) * 60 + Val((Label400.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -104,7 +104,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox69_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox69.CheckedChanged
         If CheckBox69.Checked = False Then
-            md = (Val(Label403.Text.Split(":")(0)) * 60 + Val(Label403.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label403.Text.Split(":")(0)) * 60 + Val((Label403.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For example, 4150 has a tens part of 4150 − 4100 = 50, so it becomes 4150 + 100 − 50
             ' = 4200.
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
@@ -129,7 +129,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox68_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox68.CheckedChanged
         If CheckBox68.Checked = False Then
-            md = (Val(Label402.Text.Split(":")(0)) * 60 + Val(Label402.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label402.Text.Split(":")(0)) * 60 + Val((Label402.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -154,7 +154,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox71_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox71.CheckedChanged
         If CheckBox71.Checked = False Then
-            md = (Val(Label405.Text.Split(":")(0)) * 60 + Val(Label405.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label405.Text.Split(":")(0)) * 60 + Val((Label405.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -179,7 +179,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox70_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox70.CheckedChanged
         If CheckBox70.Checked = False Then
-            md = (Val(Label404.Text.Split(":")(0)) * 60 + Val(Label404.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label404.Text.Split(":")(0)) * 60 + Val((Label404.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 ' Even a small fee rises to a full hundred. For 50, the tens part is 50 − 0 = 50,
                 ' so it becomes 50 + 100 − 50 = 100.
@@ -205,7 +205,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox73_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox73.CheckedChanged
         If CheckBox73.Checked = False Then
-            md = (Val(Label407.Text.Split(":")(0)) * 60 + Val(Label407.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label407.Text.Split(":")(0)) * 60 + Val((Label407.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else

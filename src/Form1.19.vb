@@ -55,10 +55,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox72_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox72.CheckedChanged
         If CheckBox72.Checked = True Then : Else
-            ' Label406 must hold two ':'-separated parts: the first is weighted by 60, the second
+            ' Label406 holds two ':'-separated parts: the first is weighted by 60, the second
             ' is added, and the sum is priced at setting(1)/60 each. Example: '1:30' at a rate of
             ' 6000 gives 90 * 100 = 9000.
-            Me.md = ((Val(Label406.Text.Split(":")(0)) * 60) + Val(Label406.Text.Split(":")(1))) * (setting(1) / 60)
+            Me.md = ((Val(Label406.Text.Split(":")(0)) * 60) + Val((Label406.Text & ":").Split(":")(1))) * (setting(1) / 60)
             'I want to round off md to multiples of 100!
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
                 ' Int(md / 10) * 10 - Int(md / 100) * 100 isolates the tens part, and this sum
@@ -102,7 +102,7 @@ Partial Public Class Form1
         If CheckBox42.Checked = True Then : Else
             ' Example: '0:45' at a rate of 4000 gives 45 * 4000 / 60 = 3000, which the test below
             ' leaves at 3000 because its tens digit is 0.
-            md = ((Val(Label243.Text.Split(":")(0)) * 60) + Val(Label243.Text.Split(":")(1))) * (setting(1) / 60)
+            md = ((Val(Label243.Text.Split(":")(0)) * 60) + Val((Label243.Text & ":").Split(":")(1))) * (setting(1) / 60)
             'I want to round off md to multiples of 100!
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
                 ' A tens digit of 1 to 9 rounds up: 3120 gives 3120 + 100 - 20 = 3200.
@@ -136,7 +136,7 @@ Partial Public Class Form1
     Private Sub CheckBox52_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox52.CheckedChanged
         If CheckBox52.Checked = True Then : Else
             ' Uses the same weighting: '2:00' at 5000 gives 120 * 5000 / 60 = 10000.
-            Me.md = ((Val(Label293.Text.Split(":")(0)) * 60) + Val(Label293.Text.Split(":")(1))) * (setting(1) / 60)
+            Me.md = ((Val(Label293.Text.Split(":")(0)) * 60) + Val((Label293.Text & ":").Split(":")(1))) * (setting(1) / 60)
             'I want to round off md to multiples of 100!
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
                 ' 10010 has tens part 10, so it becomes 10010 + 100 - 10 = 10100.
@@ -154,7 +154,7 @@ Partial Public Class Form1
 
             ' Resets slot 72's time parts to zero.
             hour2(72) = 0 : minute2(72) = 0 : second2(72) = 0
-            ' Label293 must hold an 'a:b' value before the next uncheck.
+            ' Label293 reads as 0 minutes until the timer writes an 'a:b' value again.
             Label293.Text = "0"
             ' Refreshes the shared total label from the file just written.
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & My.Computer.Clock.LocalTime.Year.ToString & "-" & My.Computer.Clock.LocalTime.Month.ToString & "-" & My.Computer.Clock.LocalTime.Day.ToString & "-naghd.cb") Then Label397.Text = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & My.Computer.Clock.LocalTime.Year.ToString & "-" & My.Computer.Clock.LocalTime.Month.ToString & "-" & My.Computer.Clock.LocalTime.Day.ToString & "-naghd.cb")

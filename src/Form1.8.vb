@@ -23,9 +23,9 @@ Partial Public Class Form1
             ' Takes text before the first colon as hours and text after it as minutes; anything
             ' after a second colon is not read. The rate per hour is divided by 60 to get a rate
             ' per minute. Example: "0:50" at a rate of 5000 gives 50 × 83.33 = 4166.67, stored as
-            ' 4167. The text must contain a colon, otherwise element (1) does not exist. Val reads
+            ' 4167. Text without a colon reads as 0 minutes. Val reads
             ' only leading digits and gives 0 for text that does not start with a number.
-            md = (Val(Label11.Text.Split(":")(0)) * 60 + Val(Label11.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label11.Text.Split(":")(0)) * 60 + Val((Label11.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' Int(md / 10) * 10 drops the units digit, and Int(md / 100) * 100 drops units and
             ' tens, so their difference is the tens part alone. For 4167 that is 4160 - 4100 = 60,
@@ -105,7 +105,7 @@ Partial Public Class Form1
 
             ' Example: "2:15" at a rate of 4000 gives 135 minutes × 66.67 = 9000 exactly. Val
             ' parses "02" as 2, so leading zeros in the label do not change the result.
-            md = (Val(Label51.Text.Split(":")(0)) * 60 + Val(Label51.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label51.Text.Split(":")(0)) * 60 + Val((Label51.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' For 9000 the tens part is 9000 - 9000 = 0, so the else branch runs.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -170,7 +170,7 @@ Partial Public Class Form1
 
             ' Example: "0:0" gives 0. The message still appears and 0 is added to the file, so
             ' unchecking a controller that has no time still creates the day's file.
-            md = (Val(Label41.Text.Split(":")(0)) * 60 + Val(Label41.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label41.Text.Split(":")(0)) * 60 + Val((Label41.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
                 ' Example: 1290 has a tens part of 1290 - 1200 = 90, so it becomes 1290 + 100 - 90
@@ -235,7 +235,7 @@ Partial Public Class Form1
         If Not CheckBox7.Checked Then
 
             ' Example: "1:01" at a rate of 3000 gives 61 × 50 = 3050.
-            md = (Val(Label65.Text.Split(":")(0)) * 60 + Val(Label65.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label65.Text.Split(":")(0)) * 60 + Val((Label65.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' For 3050 the tens part is 3050 - 3000 = 50, so the charge is rounded up.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -298,7 +298,7 @@ Partial Public Class Form1
 
             ' Val stops at the first character that is not part of a number, so text such as "1h"
             ' before the colon counts as 1 hour.
-            md = (Val(Label63.Text.Split(":")(0)) * 60 + Val(Label63.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label63.Text.Split(":")(0)) * 60 + Val((Label63.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' The tens part is always a multiple of 10 between 0 and 90, so ">= 1" means the same
             ' as "not zero".
@@ -361,7 +361,7 @@ Partial Public Class Form1
         If Not CheckBox9.Checked Then
 
             ' Example: "3:00" at a rate of 2500 gives 180 × 41.67 = 7500.
-            md = (Val(Label77.Text.Split(":")(0)) * 60 + Val(Label77.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label77.Text.Split(":")(0)) * 60 + Val((Label77.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' For 7500 the tens part is 0, so the charge keeps its hundreds.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then
@@ -421,7 +421,7 @@ Partial Public Class Form1
         If Not CheckBox8.Checked Then
 
             ' Example: "0:30" at a rate of 6000 gives 30 × 100 = 3000, with no rounding needed.
-            md = (Val(Label75.Text.Split(":")(0)) * 60 + Val(Label75.Text.Split(":")(1))) * (CDbl(setting(1)) / 60)
+            md = (Val(Label75.Text.Split(":")(0)) * 60 + Val((Label75.Text & ":").Split(":")(1))) * (CDbl(setting(1)) / 60)
 
             ' For 3000 the tens part is 0.
             If Int(md / 10) * 10 - Int(md / 100) * 100 >= 1 Then

@@ -14,10 +14,10 @@ Partial Public Class Form1
         ' billing happens only at the moment the box is cleared.
         If CheckBox11.Checked = False Then
             ' Label text "a:b" gives a*60+b, and dividing the hourly rate by 60 gives a per-minute
-            ' price. Example: "1:30" with setting(1) = "12000" gives 90 * 200 = 18000. The text
-            ' must contain a colon, because field (1) is indexed. Val reads leading digits, so
+            ' price. Example: "1:30" with setting(1) = "12000" gives 90 * 200 = 18000. Text
+            ' without a colon reads its field (1) as 0. Val reads leading digits, so
             ' "01" counts as 1.
-            md = (Val(Label87.Text.Split(":")(0)) * 60 + Val(Label87.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label87.Text.Split(":")(0)) * 60 + Val((Label87.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' This isolates the tens digit times ten. 10*Int(md/10) drops the units,
             ' 100*Int(md/100) drops units and tens, and the difference is what lies between. For
             ' md = 1234 that is 1230 - 1200 = 30.
@@ -52,8 +52,8 @@ Partial Public Class Form1
             hour2(9) = 0
             minute2(9) = 0
             second2(9) = 0
-            ' Text "0" has no colon, so this label must show "a:b" again before the box is next
-            ' cleared.
+            ' Text "0" has no colon, so clearing the box again before the timer rewrites this
+            ' label bills nothing.
             Label87.Text = "0"
             ' The file was written just above, so this normally shows the total including md.
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Game Club\" & My.Computer.Clock.LocalTime.Year.ToString & "-" & My.Computer.Clock.LocalTime.Month.ToString & "-" & My.Computer.Clock.LocalTime.Day.ToString & "-naghd.cb") = True Then
@@ -68,7 +68,7 @@ Partial Public Class Form1
         If CheckBox10.Checked = False Then
             ' Example: "0:45" with setting(1) = "10000" gives 45 * 166.67, which rounds to md =
             ' 7500.
-            md = (Val(Label79.Text.Split(":")(0)) * 60 + Val(Label79.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label79.Text.Split(":")(0)) * 60 + Val((Label79.Text & ":").Split(":")(1))) * (setting(1) / 60)
             ' For 7500 the tens part is 7500 - 7500 = 0, so the else branch keeps 7500. For 7560
             ' it is 60, which gives 7560 + 100 - 60 = 7600.
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
@@ -100,7 +100,7 @@ Partial Public Class Form1
         If CheckBox13.Checked = False Then
             ' Example: "2:05" with setting(1) = "9000" gives 125 * 150 = 18750. The tens part is
             ' 18750 - 18700 = 50, so the charge becomes 18800.
-            md = (Val(Label91.Text.Split(":")(0)) * 60 + Val(Label91.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label91.Text.Split(":")(0)) * 60 + Val((Label91.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -128,7 +128,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
         If CheckBox12.Checked = False Then
-            md = (Val(Label89.Text.Split(":")(0)) * 60 + Val(Label89.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label89.Text.Split(":")(0)) * 60 + Val((Label89.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -157,7 +157,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox15.CheckedChanged
         If CheckBox15.Checked = False Then
-            md = (Val(Label101.Text.Split(":")(0)) * 60 + Val(Label101.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label101.Text.Split(":")(0)) * 60 + Val((Label101.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -186,7 +186,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         If CheckBox14.Checked = False Then
-            md = (Val(Label99.Text.Split(":")(0)) * 60 + Val(Label99.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label99.Text.Split(":")(0)) * 60 + Val((Label99.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
@@ -217,7 +217,7 @@ Partial Public Class Form1
         If CheckBox17.Checked = False Then
             ' Example: "0:1" with setting(1) = "1000" gives about 16.67, stored as md = 17. The
             ' tens part is 10 - 0 = 10, so even one minute is charged 100.
-            md = (Val(Label113.Text.Split(":")(0)) * 60 + Val(Label113.Text.Split(":")(1))) * (setting(1) / 60)
+            md = (Val(Label113.Text.Split(":")(0)) * 60 + Val((Label113.Text & ":").Split(":")(1))) * (setting(1) / 60)
             If (10 * Int(md / 10) - 100 * Int(md / 100)) >= 1 Then
                 md = 10 * Int(md / 10) + 100 - (10 * Int(md / 10) - 100 * Int(md / 100))
             Else
