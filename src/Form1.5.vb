@@ -364,17 +364,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Starts GC-Backup.exe from the application folder, shows Form8, then kills every running
-    ''' process named GC-Backup.
+    ''' Kills every running process named GC-Backup, then starts GC-Backup.exe from the
+    ''' application folder and shows Form8.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\GC-Backup.exe")
-        Form8.Show()
-
         Dim Proc() As Process = System.Diagnostics.Process.GetProcessesByName("GC-Backup")
         For Each P As Process In Proc
             P.Kill()
         Next
+
+        Process.Start(My.Application.Info.DirectoryPath & "\GC-Backup.exe")
+        Form8.Show()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
