@@ -429,13 +429,13 @@ Partial Public Class Form1
             ed = ""
             ' InputBox returns an empty string on Cancel, and the next test treats that as no
             ' change.
-            number = InputBox("شماره تلفن جدید را وارد نمایید", "Game Club")
+            number = InputBox("شماره تلفن جدید را وارد نمایید", "Game Club").Replace("-", "").Replace("`", "").Replace("~", "")
             If String.IsNullOrEmpty(number) Then : Else
                 ' The label shows only the new number, not the whole record.
                 Label367.Text = number
                 ' Keeps the first two '-' fields of users(k + 1) and puts the new number third,
                 ' dropping any further fields. Example: 'a-b-111' with input 222 becomes
-                ' 'a-b-222'. The typed number must not contain '-' or '~', since those split
+                ' 'a-b-222'. The typed number has lost any '-', '`' and '~', since those split
                 ' fields and records when the file is read back.
                 number = users(ComboBox1.SelectedIndex + 1).Split("-")(0) & "-" & users(ComboBox1.SelectedIndex + 1).Split("-")(1) & "-" & number
                 ' Text 'r0~r1~r2~' splits into r0, r1, r2 and an empty last item. Looping to

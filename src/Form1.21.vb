@@ -199,7 +199,7 @@ Partial Public Class Form1
         If ComboBox1.SelectedIndex = -1 Then
         Else
             ed2 = ""
-            nameed = InputBox("نام و نام خانوادگی جدید را وارد نمایید", "Game Club")
+            nameed = InputBox("نام و نام خانوادگی جدید را وارد نمایید", "Game Club").Replace("-", "").Replace("`", "").Replace("~", "")
             If String.IsNullOrEmpty(nameed) = False Then
                 nameed &= "-" & users(ComboBox1.SelectedIndex + 1).Split("-")(1) & "-" & users(ComboBox1.SelectedIndex + 1).Split("-")(2)
                 Dim j As Integer
