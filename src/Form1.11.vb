@@ -235,8 +235,8 @@ Partial Public Class Form1
     Private Sub بازیابیاطلاعاتتصاویرToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بازیابیاطلاعاتتصاویرToolStripMenuItem.Click
         If MessageBox.Show("آیا مطمئن هستید که میخواهید تصاویر را بازیابی نمایید ؟", "Game Club", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             FolderBrowserDialog1.Description = "پوشه حاوی تصاویر را انتخاب نمایید"
-            ' The dialog result is not checked; the choice is judged only by the path text below.
-            FolderBrowserDialog1.ShowDialog()
+            ' Cancel restores nothing; a chosen folder is judged only by the path text below.
+            If FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             ' Any path containing "GC-images-backup" anywhere is accepted as a backup folder.
             If FolderBrowserDialog1.SelectedPath.Contains("GC-images-backup") Then
                 ' The existing photos folder is deleted with all its contents before the copy, so

@@ -661,12 +661,11 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' The dialog result is not checked, so Cancel still applies ColorDialog1.Color, which keeps
-    ''' the last colour picked (black before any pick). All eight tab pages get the same colour, and
-    ''' this method does not store it anywhere.
+    ''' Cancel leaves the tabs as they are. All eight tab pages get the same colour, and this method
+    ''' does not store it anywhere.
     ''' </summary>
     Private Sub رنگزمینهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles رنگزمینهToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TabPage1.BackColor = ColorDialog1.Color
         TabPage2.BackColor = ColorDialog1.Color
         TabPage3.BackColor = ColorDialog1.Color
