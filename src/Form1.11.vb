@@ -194,6 +194,7 @@ Partial Public Class Form1
         ' TextChanged once more, and "0" passes.
         If IsNumeric(TextBox7.Text) = False Then
             TextBox7.Text = "0"
+            TextBox7.SelectionStart = TextBox7.Text.Length
         End If
     End Sub
 
@@ -290,6 +291,7 @@ Partial Public Class Form1
         ' a number.
         If IsNumeric(TextBox9.Text) = False Then
             TextBox9.Text = "0"
+            TextBox9.SelectionStart = TextBox9.Text.Length
         End If
     End Sub
 
@@ -297,6 +299,7 @@ Partial Public Class Form1
         ' Same rule as TextBox9: anything non-numeric becomes "0".
         If IsNumeric(TextBox10.Text) = False Then
             TextBox10.Text = "0"
+            TextBox10.SelectionStart = TextBox10.Text.Length
         End If
     End Sub
 

@@ -797,6 +797,7 @@ Partial Public Class Form1
     Private Sub TextBox25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox25.TextChanged
         If IsNumeric(TextBox25.Text) = False Then
             TextBox25.Text = "0"
+            TextBox25.SelectionStart = TextBox25.Text.Length
         End If
     End Sub
 

@@ -403,6 +403,7 @@ ta:
     Private Sub TextBox27_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
         If IsNumeric(TextBox27.Text) = False Then
             TextBox27.Text = "0"
+            TextBox27.SelectionStart = TextBox27.Text.Length
         End If
     End Sub
 

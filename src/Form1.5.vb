@@ -319,12 +319,14 @@ Partial Public Class Form1
     Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
         If Not IsNumeric(TextBox4.Text) Then
             TextBox4.Text = "0"
+            TextBox4.SelectionStart = TextBox4.Text.Length
         End If
     End Sub
 
     Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
         If Not IsNumeric(TextBox5.Text) Then
             TextBox5.Text = "0"
+            TextBox5.SelectionStart = TextBox5.Text.Length
         End If
     End Sub
 
@@ -512,6 +514,7 @@ Partial Public Class Form1
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
         If Not IsNumeric(TextBox6.Text) Then
             TextBox6.Text = "0"
+            TextBox6.SelectionStart = TextBox6.Text.Length
         End If
     End Sub
 End Class

@@ -63,6 +63,7 @@ Public Class Form10
         ' Empty text also fails IsNumeric, so clearing the box shows "0" again.
         If Not (IsNumeric(TextBox9.Text)) Then
             TextBox9.Text = "0"
+            TextBox9.SelectionStart = TextBox9.Text.Length
         End If
 
     End Sub

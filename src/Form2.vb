@@ -1034,6 +1034,7 @@ Public Class Form2
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         If Not IsNumeric(TextBox2.Text) Then
             TextBox2.Text = "0"
+            TextBox2.SelectionStart = TextBox2.Text.Length
         End If
     End Sub
 

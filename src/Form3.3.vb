@@ -148,7 +148,7 @@ Partial Public Class Form3
         Form5.Show()
     End Sub
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        If Not IsNumeric(TextBox2.Text) Then TextBox2.Text = "0"
+        If Not IsNumeric(TextBox2.Text) Then TextBox2.Text = "0" : TextBox2.SelectionStart = TextBox2.Text.Length
         Label13.Text = Val(TextBox2.Text) + Val(Label401.Text) + Val(Label5.Text) + Val(Label1.Text) - Val(Label16.Text)
         If Val(Label13.Text) < 0 Then
             Label13.ForeColor = Color.Red

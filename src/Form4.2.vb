@@ -278,99 +278,99 @@ Partial Public Class Form4
         ' Example: typing "a" after "12" gives "12a", which turns into "0" rather than "12".
         ' Deleting the last digit also yields "0", so the box can never be left blank. The 23
         ' handlers below repeat this rule for the other price boxes.
-        If Not IsNumeric(TextBox54.Text) Then TextBox54.Text = "0"
+        If Not IsNumeric(TextBox54.Text) Then TextBox54.Text = "0" : TextBox54.SelectionStart = TextBox54.Text.Length
     End Sub
 
     Private Sub TextBox56_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox56.TextChanged
-        If Not IsNumeric(TextBox56.Text) Then TextBox56.Text = "0"
+        If Not IsNumeric(TextBox56.Text) Then TextBox56.Text = "0" : TextBox56.SelectionStart = TextBox56.Text.Length
     End Sub
 
     Private Sub TextBox55_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox55.TextChanged
-        If Not IsNumeric(TextBox55.Text) Then TextBox55.Text = "0"
+        If Not IsNumeric(TextBox55.Text) Then TextBox55.Text = "0" : TextBox55.SelectionStart = TextBox55.Text.Length
     End Sub
 
     Private Sub TextBox53_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox53.TextChanged
-        If Not IsNumeric(TextBox53.Text) Then TextBox53.Text = "0"
+        If Not IsNumeric(TextBox53.Text) Then TextBox53.Text = "0" : TextBox53.SelectionStart = TextBox53.Text.Length
     End Sub
 
     Private Sub TextBox51_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox51.TextChanged
-        If Not IsNumeric(TextBox51.Text) Then TextBox51.Text = "0"
+        If Not IsNumeric(TextBox51.Text) Then TextBox51.Text = "0" : TextBox51.SelectionStart = TextBox51.Text.Length
     End Sub
 
     Private Sub TextBox52_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox52.TextChanged
-        If Not IsNumeric(TextBox52.Text) Then TextBox52.Text = "0"
+        If Not IsNumeric(TextBox52.Text) Then TextBox52.Text = "0" : TextBox52.SelectionStart = TextBox52.Text.Length
     End Sub
 
     Private Sub TextBox60_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox60.TextChanged
-        If Not IsNumeric(TextBox60.Text) Then TextBox60.Text = "0"
+        If Not IsNumeric(TextBox60.Text) Then TextBox60.Text = "0" : TextBox60.SelectionStart = TextBox60.Text.Length
     End Sub
 
     Private Sub TextBox62_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox62.TextChanged
-        If Not IsNumeric(TextBox62.Text) Then TextBox62.Text = "0"
+        If Not IsNumeric(TextBox62.Text) Then TextBox62.Text = "0" : TextBox62.SelectionStart = TextBox62.Text.Length
     End Sub
 
     Private Sub TextBox61_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox61.TextChanged
-        If Not IsNumeric(TextBox61.Text) Then TextBox61.Text = "0"
+        If Not IsNumeric(TextBox61.Text) Then TextBox61.Text = "0" : TextBox61.SelectionStart = TextBox61.Text.Length
     End Sub
 
     Private Sub TextBox59_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox59.TextChanged
-        If Not IsNumeric(TextBox59.Text) Then TextBox59.Text = "0"
+        If Not IsNumeric(TextBox59.Text) Then TextBox59.Text = "0" : TextBox59.SelectionStart = TextBox59.Text.Length
     End Sub
 
     Private Sub TextBox57_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox57.TextChanged
-        If Not IsNumeric(TextBox57.Text) Then TextBox57.Text = "0"
+        If Not IsNumeric(TextBox57.Text) Then TextBox57.Text = "0" : TextBox57.SelectionStart = TextBox57.Text.Length
     End Sub
 
     Private Sub TextBox58_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox58.TextChanged
-        If Not IsNumeric(TextBox58.Text) Then TextBox58.Text = "0"
+        If Not IsNumeric(TextBox58.Text) Then TextBox58.Text = "0" : TextBox58.SelectionStart = TextBox58.Text.Length
     End Sub
 
     Private Sub TextBox66_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox66.TextChanged
-        If Not IsNumeric(TextBox66.Text) Then TextBox66.Text = "0"
+        If Not IsNumeric(TextBox66.Text) Then TextBox66.Text = "0" : TextBox66.SelectionStart = TextBox66.Text.Length
     End Sub
 
     Private Sub TextBox68_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox68.TextChanged
-        If Not IsNumeric(TextBox68.Text) Then TextBox68.Text = "0"
+        If Not IsNumeric(TextBox68.Text) Then TextBox68.Text = "0" : TextBox68.SelectionStart = TextBox68.Text.Length
     End Sub
 
     Private Sub TextBox67_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox67.TextChanged
-        If Not IsNumeric(TextBox67.Text) Then TextBox67.Text = "0"
+        If Not IsNumeric(TextBox67.Text) Then TextBox67.Text = "0" : TextBox67.SelectionStart = TextBox67.Text.Length
     End Sub
 
     Private Sub TextBox65_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox65.TextChanged
-        If Not IsNumeric(TextBox65.Text) Then TextBox65.Text = "0"
+        If Not IsNumeric(TextBox65.Text) Then TextBox65.Text = "0" : TextBox65.SelectionStart = TextBox65.Text.Length
     End Sub
 
     Private Sub TextBox63_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox63.TextChanged
-        If Not IsNumeric(TextBox63.Text) Then TextBox63.Text = "0"
+        If Not IsNumeric(TextBox63.Text) Then TextBox63.Text = "0" : TextBox63.SelectionStart = TextBox63.Text.Length
     End Sub
 
     Private Sub TextBox64_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox64.TextChanged
-        If Not IsNumeric(TextBox64.Text) Then TextBox64.Text = "0"
+        If Not IsNumeric(TextBox64.Text) Then TextBox64.Text = "0" : TextBox64.SelectionStart = TextBox64.Text.Length
     End Sub
 
     Private Sub TextBox74_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox74.TextChanged
-        If Not IsNumeric(TextBox74.Text) Then TextBox74.Text = "0"
+        If Not IsNumeric(TextBox74.Text) Then TextBox74.Text = "0" : TextBox74.SelectionStart = TextBox74.Text.Length
     End Sub
 
     Private Sub TextBox72_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox72.TextChanged
-        If Not IsNumeric(TextBox72.Text) Then TextBox72.Text = "0"
+        If Not IsNumeric(TextBox72.Text) Then TextBox72.Text = "0" : TextBox72.SelectionStart = TextBox72.Text.Length
     End Sub
 
     Private Sub TextBox73_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox73.TextChanged
-        If Not IsNumeric(TextBox73.Text) Then TextBox73.Text = "0"
+        If Not IsNumeric(TextBox73.Text) Then TextBox73.Text = "0" : TextBox73.SelectionStart = TextBox73.Text.Length
     End Sub
 
     Private Sub TextBox71_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox71.TextChanged
-        If Not IsNumeric(TextBox71.Text) Then TextBox71.Text = "0"
+        If Not IsNumeric(TextBox71.Text) Then TextBox71.Text = "0" : TextBox71.SelectionStart = TextBox71.Text.Length
     End Sub
 
     Private Sub TextBox69_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox69.TextChanged
-        If Not IsNumeric(TextBox69.Text) Then TextBox69.Text = "0"
+        If Not IsNumeric(TextBox69.Text) Then TextBox69.Text = "0" : TextBox69.SelectionStart = TextBox69.Text.Length
     End Sub
 
     Private Sub TextBox70_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox70.TextChanged
-        If Not IsNumeric(TextBox70.Text) Then TextBox70.Text = "0"
+        If Not IsNumeric(TextBox70.Text) Then TextBox70.Text = "0" : TextBox70.SelectionStart = TextBox70.Text.Length
     End Sub
 
 

@@ -170,12 +170,14 @@ Partial Public Class Form4
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         If Not IsNumeric(TextBox2.Text) Then
             TextBox2.Text = "0"
+            TextBox2.SelectionStart = TextBox2.Text.Length
         End If
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         If Not IsNumeric(TextBox3.Text) Then
             TextBox3.Text = "0"
+            TextBox3.SelectionStart = TextBox3.Text.Length
         End If
     End Sub
 
@@ -186,6 +188,7 @@ Partial Public Class Form4
     Private Sub TextBox22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox22.TextChanged
         If Not IsNumeric(TextBox22.Text) Then
             TextBox22.Text = "0"
+            TextBox22.SelectionStart = TextBox22.Text.Length
         End If
     End Sub
 
@@ -196,42 +199,49 @@ Partial Public Class Form4
     Private Sub TextBox21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox21.TextChanged
         If Not IsNumeric(TextBox21.Text) Then
             TextBox21.Text = "0"
+            TextBox21.SelectionStart = TextBox21.Text.Length
         End If
     End Sub
 
     Private Sub TextBox20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox20.TextChanged
         If Not IsNumeric(TextBox20.Text) Then
             TextBox20.Text = "0"
+            TextBox20.SelectionStart = TextBox20.Text.Length
         End If
     End Sub
 
     Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox19.TextChanged
         If Not IsNumeric(TextBox19.Text) Then
             TextBox19.Text = "0"
+            TextBox19.SelectionStart = TextBox19.Text.Length
         End If
     End Sub
 
     Private Sub TextBox18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox18.TextChanged
         If Not IsNumeric(TextBox18.Text) Then
             TextBox18.Text = "0"
+            TextBox18.SelectionStart = TextBox18.Text.Length
         End If
     End Sub
 
     Private Sub TextBox23_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox23.TextChanged
         If Not IsNumeric(TextBox23.Text) Then
             TextBox23.Text = "0"
+            TextBox23.SelectionStart = TextBox23.Text.Length
         End If
     End Sub
 
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
         If Not IsNumeric(TextBox7.Text) Then
             TextBox7.Text = "0"
+            TextBox7.SelectionStart = TextBox7.Text.Length
         End If
     End Sub
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
         If Not IsNumeric(TextBox6.Text) Then
             TextBox6.Text = "0"
+            TextBox6.SelectionStart = TextBox6.Text.Length
         End If
     End Sub
 
@@ -242,222 +252,259 @@ Partial Public Class Form4
     Private Sub TextBox16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox16.TextChanged
         If Not IsNumeric(TextBox16.Text) Then
             TextBox16.Text = "0"
+            TextBox16.SelectionStart = TextBox16.Text.Length
         End If
     End Sub
 
     Private Sub TextBox15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged
         If Not IsNumeric(TextBox15.Text) Then
             TextBox15.Text = "0"
+            TextBox15.SelectionStart = TextBox15.Text.Length
         End If
     End Sub
 
     Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox14.TextChanged
         If Not IsNumeric(TextBox14.Text) Then
             TextBox14.Text = "0"
+            TextBox14.SelectionStart = TextBox14.Text.Length
         End If
     End Sub
 
     Private Sub TextBox13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox13.TextChanged
         If Not IsNumeric(TextBox13.Text) Then
             TextBox13.Text = "0"
+            TextBox13.SelectionStart = TextBox13.Text.Length
         End If
     End Sub
 
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged
         If Not IsNumeric(TextBox12.Text) Then
             TextBox12.Text = "0"
+            TextBox12.SelectionStart = TextBox12.Text.Length
         End If
     End Sub
 
     Private Sub TextBox17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox17.TextChanged
         If Not IsNumeric(TextBox17.Text) Then
             TextBox17.Text = "0"
+            TextBox17.SelectionStart = TextBox17.Text.Length
         End If
     End Sub
 
     Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged
         If Not IsNumeric(TextBox8.Text) Then
             TextBox8.Text = "0"
+            TextBox8.SelectionStart = TextBox8.Text.Length
         End If
     End Sub
 
     Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.TextChanged
         If Not IsNumeric(TextBox9.Text) Then
             TextBox9.Text = "0"
+            TextBox9.SelectionStart = TextBox9.Text.Length
         End If
     End Sub
 
     Private Sub TextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.TextChanged
         If Not IsNumeric(TextBox10.Text) Then
             TextBox10.Text = "0"
+            TextBox10.SelectionStart = TextBox10.Text.Length
         End If
     End Sub
 
     Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged
         If Not IsNumeric(TextBox11.Text) Then
             TextBox11.Text = "0"
+            TextBox11.SelectionStart = TextBox11.Text.Length
         End If
     End Sub
 
     Private Sub TextBox27_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.TextChanged
         If Not IsNumeric(TextBox27.Text) Then
             TextBox27.Text = "0"
+            TextBox27.SelectionStart = TextBox27.Text.Length
         End If
     End Sub
 
     Private Sub TextBox29_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.TextChanged
         If Not IsNumeric(TextBox29.Text) Then
             TextBox29.Text = "0"
+            TextBox29.SelectionStart = TextBox29.Text.Length
         End If
     End Sub
 
     Private Sub TextBox28_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.TextChanged
         If Not IsNumeric(TextBox28.Text) Then
             TextBox28.Text = "0"
+            TextBox28.SelectionStart = TextBox28.Text.Length
         End If
     End Sub
 
     Private Sub TextBox26_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox26.TextChanged
         If Not IsNumeric(TextBox26.Text) Then
             TextBox26.Text = "0"
+            TextBox26.SelectionStart = TextBox26.Text.Length
         End If
     End Sub
 
     Private Sub TextBox24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox24.TextChanged
         If Not IsNumeric(TextBox24.Text) Then
             TextBox24.Text = "0"
+            TextBox24.SelectionStart = TextBox24.Text.Length
         End If
     End Sub
 
     Private Sub TextBox25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox25.TextChanged
         If Not IsNumeric(TextBox25.Text) Then
             TextBox25.Text = "0"
+            TextBox25.SelectionStart = TextBox25.Text.Length
         End If
     End Sub
 
     Private Sub TextBox33_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox33.TextChanged
         If Not IsNumeric(TextBox33.Text) Then
             TextBox33.Text = "0"
+            TextBox33.SelectionStart = TextBox33.Text.Length
         End If
     End Sub
 
     Private Sub TextBox34_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox34.TextChanged
         If Not IsNumeric(TextBox34.Text) Then
             TextBox34.Text = "0"
+            TextBox34.SelectionStart = TextBox34.Text.Length
         End If
     End Sub
 
     Private Sub TextBox35_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox35.TextChanged
         If Not IsNumeric(TextBox35.Text) Then
             TextBox35.Text = "0"
+            TextBox35.SelectionStart = TextBox35.Text.Length
         End If
     End Sub
 
     Private Sub TextBox30_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox30.TextChanged
         If Not IsNumeric(TextBox30.Text) Then
             TextBox30.Text = "0"
+            TextBox30.SelectionStart = TextBox30.Text.Length
         End If
     End Sub
 
     Private Sub TextBox32_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.TextChanged
         If Not IsNumeric(TextBox32.Text) Then
             TextBox32.Text = "0"
+            TextBox32.SelectionStart = TextBox32.Text.Length
         End If
     End Sub
 
     Private Sub TextBox31_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.TextChanged
         If Not IsNumeric(TextBox31.Text) Then
             TextBox31.Text = "0"
+            TextBox31.SelectionStart = TextBox31.Text.Length
         End If
     End Sub
 
     Private Sub TextBox39_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox39.TextChanged
         If Not IsNumeric(TextBox39.Text) Then
             TextBox39.Text = "0"
+            TextBox39.SelectionStart = TextBox39.Text.Length
         End If
     End Sub
 
     Private Sub TextBox40_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox40.TextChanged
         If Not IsNumeric(TextBox40.Text) Then
             TextBox40.Text = "0"
+            TextBox40.SelectionStart = TextBox40.Text.Length
         End If
     End Sub
 
     Private Sub TextBox41_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox41.TextChanged
         If Not IsNumeric(TextBox41.Text) Then
             TextBox41.Text = "0"
+            TextBox41.SelectionStart = TextBox41.Text.Length
         End If
     End Sub
 
     Private Sub TextBox36_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox36.TextChanged
         If Not IsNumeric(TextBox36.Text) Then
             TextBox36.Text = "0"
+            TextBox36.SelectionStart = TextBox36.Text.Length
         End If
     End Sub
 
     Private Sub TextBox38_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox38.TextChanged
         If Not IsNumeric(TextBox38.Text) Then
             TextBox38.Text = "0"
+            TextBox38.SelectionStart = TextBox38.Text.Length
         End If
     End Sub
 
     Private Sub TextBox37_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox37.TextChanged
         If Not IsNumeric(TextBox37.Text) Then
             TextBox37.Text = "0"
+            TextBox37.SelectionStart = TextBox37.Text.Length
         End If
     End Sub
 
     Private Sub TextBox45_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox45.TextChanged
         If Not IsNumeric(TextBox45.Text) Then
             TextBox45.Text = "0"
+            TextBox45.SelectionStart = TextBox45.Text.Length
         End If
     End Sub
 
     Private Sub TextBox46_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox46.TextChanged
         If Not IsNumeric(TextBox46.Text) Then
             TextBox46.Text = "0"
+            TextBox46.SelectionStart = TextBox46.Text.Length
         End If
     End Sub
 
     Private Sub TextBox47_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox47.TextChanged
         If Not IsNumeric(TextBox47.Text) Then
             TextBox47.Text = "0"
+            TextBox47.SelectionStart = TextBox47.Text.Length
         End If
     End Sub
 
     Private Sub TextBox42_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox42.TextChanged
         If Not IsNumeric(TextBox42.Text) Then
             TextBox42.Text = "0"
+            TextBox42.SelectionStart = TextBox42.Text.Length
         End If
     End Sub
 
     Private Sub TextBox44_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox44.TextChanged
         If Not IsNumeric(TextBox44.Text) Then
             TextBox44.Text = "0"
+            TextBox44.SelectionStart = TextBox44.Text.Length
         End If
     End Sub
 
     Private Sub TextBox43_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox43.TextChanged
         If Not IsNumeric(TextBox43.Text) Then
             TextBox43.Text = "0"
+            TextBox43.SelectionStart = TextBox43.Text.Length
         End If
     End Sub
 
     Private Sub TextBox48_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox48.TextChanged
         If Not IsNumeric(TextBox48.Text) Then
             TextBox48.Text = "0"
+            TextBox48.SelectionStart = TextBox48.Text.Length
         End If
     End Sub
 
     Private Sub TextBox49_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox49.TextChanged
         If Not IsNumeric(TextBox49.Text) Then
             TextBox49.Text = "0"
+            TextBox49.SelectionStart = TextBox49.Text.Length
         End If
     End Sub
 
     Private Sub TextBox50_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox50.TextChanged
         If Not IsNumeric(TextBox50.Text) Then
             TextBox50.Text = "0"
+            TextBox50.SelectionStart = TextBox50.Text.Length
         End If
     End Sub
 End Class
