@@ -90,6 +90,9 @@ Public Class CashTests
                         main.DateTimePicker2.Value = Date.Today
                         Assert.Equal(cash.ToString, main.Label393.Text)
                         Assert.Equal(Number(Day("hesab")).ToString, main.Label394.Text)
+                        ' From the same day a year ago the range crosses a year end and still reaches today.
+                        main.DateTimePicker1.Value = Date.Today.AddYears(-1)
+                        Assert.Equal(cash.ToString, main.Label393.Text)
                         ' Deleting the range's cash reports and invoices: pw2, then two questions.
                         Inputs.Enqueue(main.pw2)
                         Answers.Enqueue(DialogResult.Yes)

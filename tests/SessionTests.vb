@@ -134,6 +134,10 @@ Public Class SessionTests
                         Assert.Equal(before + 300, Number(Day("naghd")))
                         Assert.Equal((before + 300).ToString, main.Label397.Text)
                         Assert.Equal("0", main.Label12.Text)
+                        ' Ticked and cleared again before the clock rewrites "0": nothing is charged.
+                        main.CheckBox2.Checked = True
+                        main.CheckBox2.Checked = False
+                        Assert.Equal(before + 300, Number(Day("naghd")))
                     End Sub)
     End Sub
 
@@ -254,8 +258,14 @@ Public Class SessionTests
     Public Sub Form3Button5MovesTheSessionToAnotherStation()
         Dialogs.Run(Sub()
                         Dim main = ShowMain()
+                        Start(main.Button7, "0", 1, 0)
                         Start(main.Button11, "0", 1, 0)
                         Dim f = Close(main.Button11)
+                        ' Station 12 (Button7) is in use: the move is refused and station 8 keeps its session.
+                        Answers.Enqueue(DialogResult.Yes)
+                        Inputs.Enqueue("12")
+                        f.Button5.PerformClick()
+                        Assert.Equal("پایان", main.Button11.Text)
                         Answers.Enqueue(DialogResult.Yes)
                         Inputs.Enqueue("9")
                         f.Button5.PerformClick()
@@ -275,6 +285,10 @@ Public Class SessionTests
                         Answers.Enqueue(DialogResult.Yes)
                         f.Button4.PerformClick()
                         Assert.Equal(0, main.jabeja(9))
+                        f = Close(main.Button7)
+                        Answers.Enqueue(DialogResult.Yes)
+                        f.Button4.PerformClick()
+                        Pump()
                     End Sub)
     End Sub
 
