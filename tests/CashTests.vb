@@ -1,4 +1,4 @@
-''' <summary>Jobs 11 (cash box tab) and 12 (special services, snack-bar sales, rentals), on the files the program writes.</summary>
+''' <summary>The cash box tab and the special services, snack-bar sales and rentals, on the files the program writes.</summary>
 Public Class CashTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")

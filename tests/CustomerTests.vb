@@ -1,4 +1,4 @@
-''' <summary>Jobs 9 (new customer), 10 (customer accounts) and 13 (backup and restore), from Form1's tabs and menus.</summary>
+''' <summary>New customers, customer accounts and backup and restore, from Form1's tabs and menus.</summary>
 Public Class CustomerTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")

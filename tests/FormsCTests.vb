@@ -1,10 +1,10 @@
-''' <summary>Forms 8, 12 and 13 and the jobs around them (issue 6, jobs 19 and 20), opened as Form1 opens them.</summary>
+''' <summary>Forms 8, 12 and 13 and the menu items around them, opened as Form1 opens them.</summary>
 Public Class FormsCTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
     ''' <summary>Clicks a label or picture box as the user would.</summary>
-    ''' <summary>Job 20: the tray's Exit starts GC-Backup, which writes its backup, and shows Form8;
+    ''' <summary>The tray's Exit starts GC-Backup, which writes its backup, and shows Form8;
     ''' its No keeps the program running (its Yes ends the process with End, so it is not pressed here).</summary>
     <Fact>
     Public Sub Form8ExitStartsTheBackupAndAsks()
@@ -30,7 +30,7 @@ Public Class FormsCTests
                     End Sub)
     End Sub
 
-    ''' <summary>Job 19: PictureBox335 and the update menu open Form12 with the installed version.</summary>
+    ''' <summary>PictureBox335 and the update menu open Form12 with the installed version.</summary>
     <Fact>
     Public Sub Form12ShowsTheInstalledVersion()
         Dialogs.Run(Sub()
@@ -78,7 +78,7 @@ Public Class FormsCTests
                     End Sub)
     End Sub
 
-    ''' <summary>Job 19: the background-colour item paints the tabs with the colour of ColorDialog1.</summary>
+    ''' <summary>The background-colour item paints the tabs with the colour of ColorDialog1.</summary>
     <Fact>
     Public Sub TabsTakeTheChosenBackgroundColour()
         Dialogs.Run(Sub()

@@ -1,4 +1,4 @@
-''' <summary>Form1's Load (job 1), the activation and licence (job 15) and the Form1 events issue 3 names.</summary>
+''' <summary>Form1's Load, the activation and licence, and Form1's other events.</summary>
 Public Class LoadTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")

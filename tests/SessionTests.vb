@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 and 4 to 8: a station's session from Form2 to Form3, extra controllers, the snack basket.</summary>
+''' <summary>A station's session from Form2 to Form3, extra controllers, the snack basket.</summary>
 Public Class SessionTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")

@@ -1,4 +1,4 @@
-''' <summary>Jobs 14 (settings, Form4), 17 (customers' report, Form20) and 18 (tray, hide and lock), from Form1's menus.</summary>
+''' <summary>The settings (Form4), the customers' report (Form20) and the tray, hide and lock, from Form1's menus.</summary>
 Public Class SettingsTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")

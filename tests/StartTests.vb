@@ -2,7 +2,7 @@
 <Assembly: TestCollectionOrderer("club6.ByName", "club6.Tests")>
 <Assembly: TestCaseOrderer("club6.ByName", "club6.Tests")>
 
-''' <summary>Job 1: the program's start.</summary>
+''' <summary>The program's start.</summary>
 Public Class StartTests
 
     <Fact>

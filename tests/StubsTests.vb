@@ -1,4 +1,4 @@
-''' <summary>The jobs that run through the stand-ins under stubs/: the alert sound (job 3) and the mail reports (job 16).</summary>
+''' <summary>The jobs that run through the stand-ins under stubs/: the alert sound and the mail reports.</summary>
 Public Class StubsTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
