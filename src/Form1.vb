@@ -136,7 +136,7 @@ Partial Public Class Form1
         shconsoles = My.Computer.FileSystem.ReadAllText(gc & "shconsoles.cb").Split(",")
         ' No station has an alert until Form11 sets one: -1, as Form3 leaves it (Nothing would match minute 0).
         For i = 0 To 40 : alert(i) = -1 : Next
-        ' Timer3 counts the extra controllers' time (Form1.7.vb); nothing else starts it.
+        ' Timer3 counts the extra controllers' time (Form1.ExtraControllerClock.vb); nothing else starts it.
         Timer3.Start()
         ' Timer5 mails the report every ComboBox4 index + 1 hours, as Form4 sets it after a save;
         ' index 10 is the once-a-day report that Timer1 sends.

@@ -1,5 +1,5 @@
-' Stand-in for My.Computer.Audio.Play (Microsoft.VisualBasic.Devices.Audio), which Form1.2.vb calls
-' for a station alert. Under Mono on a machine without a sound card, the real member returns but
+' Stand-in for My.Computer.Audio.Play (Microsoft.VisualBasic.Devices.Audio), which
+' Form1.StationClock.vb calls for a station alert. Under Mono on a machine without a sound card, the real member returns but
 ' leaves its player thread spinning at full CPU for good, one per alert. This one checks the file
 ' as the real member does (a missing file is a FileNotFoundException, thrown to the caller), loads
 ' it, and hands it to System.Media.SoundPlayer only where ALSA has a playback device (/dev/snd/pcm*).

@@ -1,6 +1,6 @@
 ' Stand-in for "GameClub SendMail.exe", the mail sender that club6 starts from its own folder
-' (Form1.2.vb daily report, Form1.20.vb closing report, Form1.21.vb Timer5); the original is not
-' to be had. It mails what club6 leaves in My Documents\Game Club: mailtext.cb (HTML body),
+' (Form1.StationClock.vb daily report, Form1.MenusAndInvoices.vb closing report,
+' Form1.LicenceMailAndRentals.vb Timer5); the original is not to be had. It mails what club6 leaves in My Documents\Game Club: mailtext.cb (HTML body),
 ' mailsubject.cb and mailset.cb (sender~password~recipient~mode~hour~minute~on, Form4.vb). The
 ' SMTP host comes from the environment: CLUB6_SMTP_HOST (port CLUB6_SMTP_PORT, default 25), or
 ' CLUB6_MAIL_PICKUP names a folder the message is written to as .eml. After a send it raises
