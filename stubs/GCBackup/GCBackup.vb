@@ -1,9 +1,10 @@
-' Stand-in for "GC-Backup.exe", the backup helper that club6 starts on exit (Form1.5.vb
-' ExitToolStripMenuItem, Form1.20.vb ToolStripMenuItem11) and kills right after; the original is
-' not to be had. When backupsett.cb (Form4.2.vb: flag~folder) holds "True" as its flag, it packs
-' the top-level .cb files of My Documents\Game Club into backup-day-month-year.cb in that folder,
-' in the format of club6's own backup (name|content^ per file, Form1.5.vb), which club6's restore
-' reads back. Otherwise it does nothing. The file is written in one go, since it is killed soon.
+' Stand-in for "GC-Backup.exe", the backup helper that club6 starts on exit, after ending any copy
+' still running (Form1.CashRangeBackupAndTray.vb ExitToolStripMenuItem, Form1.MenusAndInvoices.vb
+' ToolStripMenuItem11); the original is not to be had. When backupsett.cb
+' (Form4.LoadResetAndBackup.vb: flag~folder) holds "True" as its flag, it packs the top-level .cb
+' files of My Documents\Game Club into backup-day-month-year.cb in that folder, in the format of
+' club6's own backup (name|content^ per file, Form1.CashRangeBackupAndTray.vb), which club6's
+' restore reads back. Otherwise it does nothing. The file is written in one go.
 Module GCBackup
 
     Sub Main()
