@@ -303,7 +303,7 @@ L0:   End Sub
     End Sub
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         On Error GoTo L0
-        Dim percent As Double = CDbl(InputBox("چند درصد تخفیف اعمال گردد ؟", "تخفیف", "10"))
+        Dim percent As Double = Val(InputBox("چند درصد تخفیف اعمال گردد ؟", "تخفیف", "10"))
         If percent = 0 Then
             Exit Sub
         Else
