@@ -3,7 +3,6 @@ Public Class FormsCTests
 
     Private Shared ReadOnly Gc As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Game Club")
 
-    ''' <summary>Clicks a label or picture box as the user would.</summary>
     ''' <summary>The tray's Exit starts GC-Backup, which writes its backup, and shows Form8;
     ''' its No keeps the program running (its Yes ends the process with End, so it is not pressed here).</summary>
     <Fact>

@@ -117,7 +117,7 @@ Public Class SettingsTests
     Public Sub HiddenWindowComesBackThroughTheLogin()
         Dialogs.Run(Sub()
                         Dim main = ShowMain()
-                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PictureBox37, {EventArgs.Empty})
+                        Click(main.PictureBox37)
                         Assert.False(main.Visible)
                         main.LockToolStripMenuItem.PerformClick()
                         main.OpenToolStripMenuItem.PerformClick()
