@@ -75,10 +75,10 @@ Partial Public Class Form1
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         Label393.Text = "0"
         Label394.Text = "0"
-        ' Months are counted as year * 12 + month, so a range may cross a year end, and each
+        ' Months are counted as year * 12 + month - 1, so a range may cross a year end, and each
         ' file name is built with the year of the month being read.
-        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month
-        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month
+        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month - 1
+        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month - 1
         If mah1 = mah2 And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf mah2 < mah1 Then
@@ -87,6 +87,8 @@ Partial Public Class Form1
             ' Example: a range from 28 March to 2 May reads month 3 days 28..31, month 4 days
             ' 0..31, and month 5 days 0..2.
             For j = mah1 To mah2
+                Dim y As Integer = j \ 12
+                Dim m As Integer = j Mod 12 + 1
                 If mah1 = mah2 Then
                     ro1 = DateTimePicker1.Value.Day
                     ro2 = DateTimePicker2.Value.Day
@@ -107,13 +109,13 @@ Partial Public Class Form1
                 For i = ro1 To ro2
                     ' Month and day are written without leading zeros, for example
                     ' Year-3-5-naghd.cb, which matches the names Button40 creates.
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb") Then
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-naghd.cb") Then
                         ' The label text is the running total, and Val reads the leading number,
                         ' so a file holding "1500" adds 1500 and non-numeric content adds 0.
-                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb"))
+                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-naghd.cb"))
                     End If
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb") Then
-                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-hesab.cb") Then
+                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-hesab.cb"))
                     End If
                 Next
             Next
@@ -126,14 +128,16 @@ Partial Public Class Form1
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
         Label393.Text = "0"
         Label394.Text = "0"
-        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month
-        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month
+        Dim mah1 As Integer = DateTimePicker1.Value.Year * 12 + DateTimePicker1.Value.Month - 1
+        Dim mah2 As Integer = DateTimePicker2.Value.Year * 12 + DateTimePicker2.Value.Month - 1
         If mah1 = mah2 And DateTimePicker2.Value.Day < DateTimePicker1.Value.Day Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf mah2 < mah1 Then
             MessageBox.Show("تاریخ شروع جلوتر از تاریخ پایان انتخاب شده است ! لطفا تاریخ را درست انتخاب نمایید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             For j = mah1 To mah2
+                Dim y As Integer = j \ 12
+                Dim m As Integer = j Mod 12 + 1
                 If mah1 = mah2 Then
                     ro1 = DateTimePicker1.Value.Day
                     ro2 = DateTimePicker2.Value.Day
@@ -150,11 +154,11 @@ Partial Public Class Form1
                     End If
                 End If
                 For i = ro1 To ro2
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb") Then
-                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-naghd.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-naghd.cb") Then
+                        Label393.Text = Val(Label393.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-naghd.cb"))
                     End If
-                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb") Then
-                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & ((j - 1) \ 12).ToString & "-" & ((j - 1) Mod 12 + 1).ToString & "-" & i.ToString & "-hesab.cb"))
+                    If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-hesab.cb") Then
+                        Label394.Text = Val(Label394.Text) + Val(My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Game Club\" & y.ToString & "-" & m.ToString & "-" & i.ToString & "-hesab.cb"))
                     End If
                 Next
             Next
