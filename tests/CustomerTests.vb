@@ -114,6 +114,14 @@ Public Class CustomerTests
                         main.Button38.PerformClick()
                         Assert.Equal({"0", "2000"}, {main.Label371.Text, main.Label435.Text})
                         Assert.EndsWith("~" & code & "`-2000", Read("bedehkar.cb"))
+                        ' An amount typed with a thousands separator reaches the balance and the day's cash alike.
+                        main.TextBox6.Text = "3000"
+                        Inputs.Enqueue("console")
+                        main.Button40.PerformClick()
+                        main.TextBox5.Text = "1,000"
+                        main.Button38.PerformClick()
+                        Assert.EndsWith("~" & code & "`0", Read("bedehkar.cb"))
+                        Assert.Equal(naghd + 8000, Val(Read(Today & "-naghd.cb")))
                         main.TabControl1.SelectedIndex = 0
                     End Sub)
     End Sub
